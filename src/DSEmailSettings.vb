@@ -1,0 +1,6 @@
+Partial Class DSEmailSettings
+    Partial Class EmailSettingsDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,19 @@
+Public Class ValueDescriptionPair
+
+    Public Value As Integer
+    Public Description As String
+
+    Public Sub New(ByVal NewValue As Object, ByVal NewDescription As String)
+
+        Value = CInt(NewValue)
+        Description = NewDescription
+
+    End Sub
+
+    Public Overrides Function ToString() As String
+
+        Return Description
+
+    End Function
+
+End Class

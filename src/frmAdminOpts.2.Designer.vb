@@ -1,0 +1,65 @@
+Partial Class frmAdminOpts
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SandDockManager1 As TD.SandDock.SandDockManager
+    Friend WithEvents TabbedDocument1 As TD.SandDock.TabbedDocument
+    Friend WithEvents TabbedDocument2 As TD.SandDock.TabbedDocument
+    Friend WithEvents TabbedDocument3 As TD.SandDock.TabbedDocument
+    Friend WithEvents TabbedDocument4 As TD.SandDock.TabbedDocument
+    Friend WithEvents TabbedDocument5 As TD.SandDock.TabbedDocument
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Details_frame As System.Windows.Forms.GroupBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Notes_txt As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Colour_ID_txt As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents SeverityDesc_txt As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents SeverityID_txt As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Purple_cmd As System.Windows.Forms.Button
+    Friend WithEvents LightGreen_cmd As System.Windows.Forms.Button
+    Friend WithEvents Orange_cmd As System.Windows.Forms.Button
+    Friend WithEvents Yellow_cmd As System.Windows.Forms.Button
+    Friend WithEvents Blue_cmd As System.Windows.Forms.Button
+    Friend WithEvents Plumb_cmd As System.Windows.Forms.Button
+    Friend WithEvents Red_cmd As System.Windows.Forms.Button
+    Friend WithEvents Green_cmd As System.Windows.Forms.Button
+    Friend WithEvents Update_cmd As System.Windows.Forms.Button
+    Friend WithEvents Cancel_cmd As System.Windows.Forms.Button
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents CustomerCustomsBindingThing As System.Windows.Forms.BindingSource
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxAdminOpts As System.Windows.Forms.GroupBox
+    Friend WithEvents SLATimes_Grid As MegaDataGridView
+    Friend WithEvents GetSLATimesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DSSLAConfig As LorriLix.DSSLAConfig
+    Friend WithEvents GetSLATimesTableAdapter As LorriLix.DSSLAConfigTableAdapters.GetSLATimesTableAdapter
+    Friend WithEvents GetSLATimesIDsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents GetSLATimes_IDsTableAdapter As LorriLix.DSSLAConfigTableAdapters.GetSLATimes_IDsTableAdapter
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents lstCustomAvailableValues As System.Windows.Forms.ListBox
+    Friend WithEvents btnRemoveDropDownValue As System.Windows.Forms.Button
+    Friend WithEvents btnAddDropDownValue As System.Windows.Forms.Button
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents cmbCustomFieldType As System.Windows.Forms.ComboBox
+    Friend WithEvents chkCustomFieldEnabled As System.Windows.Forms.CheckBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents txtCustomFieldName As System.Windows.Forms.TextBox
+    Friend WithEvents lstCustomFields As System.Windows.Forms.ListBox
+    Friend WithEvents Main_frame As System.Windows.Forms.GroupBox
+    Friend WithEvents Edit_cmd As System.Windows.Forms.Button
+    Friend WithEvents Add_cmd As System.Windows.Forms.Button
+    Friend WithEvents Delete_cmd As System.Windows.Forms.Button
+    Friend WithEvents ListView1 As System.Windows.Forms.ListView
+    Friend WithEvents SLA_Summary As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdEditSLA As System.Windows.Forms.Button
+    Friend WithEvents cmdAddSla As System.Windows.Forms.Button
+
+End Class
