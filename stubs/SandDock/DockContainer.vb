@@ -128,7 +128,7 @@ Namespace Global.TD.SandDock
                     Dim w As Integer = 12 + TextRenderer.MeasureText(d.Caption, Font).Width
                     If d.TabImage IsNot Nothing Then w += 18
                     If d.AllowClose Then w += 16
-                    list.Add(New KeyValuePair(Of DockControl, Rectangle)(d, New Rectangle(x, 2, w, Height - 2)))
+                    list.Add(New KeyValuePair(Of DockControl, Rectangle)(d, New Rectangle(x, 1, w, Height - 1)))
                     x += w + 1
                 Next
                 Return list
@@ -143,6 +143,8 @@ Namespace Global.TD.SandDock
                 g.Clear(SystemColors.Control)
                 For Each kv In TabRects()
                     Dim d As DockControl = kv.Key, r As Rectangle = kv.Value
+                    ' The selected tab stands taller than the others.
+                    If d IsNot mOwner.Selected Then r = New Rectangle(r.X, r.Y + 2, r.Width, r.Height - 2)
                     Using b As New SolidBrush(If(d Is mOwner.Selected, d.BackColor, SystemColors.ControlLight))
                         g.FillRectangle(b, r)
                     End Using
