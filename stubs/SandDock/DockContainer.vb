@@ -67,9 +67,8 @@ Namespace Global.TD.SandDock
             d.Host = Me
             d.Dock = DockStyle.Fill
             If Not Tabs.Contains(d) Then Tabs.Add(d)
-            If Selected Is Nothing Then Selected = d
-            d.Visible = (d Is Selected)
             Controls.SetChildIndex(d, 0)
+            If Selected Is Nothing Then SelectTab(d) Else d.Visible = False
             RefreshTabs()
         End Sub
 
