@@ -6,6 +6,7 @@ Friend Module Functions
         SqliteFunction.RegisterFunction(GetType(GetDateFunction))
         SqliteFunction.RegisterFunction(GetType(DateDiffFunction))
         SqliteFunction.RegisterFunction(GetType(DateAddFunction))
+        SqliteFunction.RegisterFunction(GetType(RightFunction))
         SqliteFunction.RegisterFunction(GetType(TSqlCollation))
     End Sub
 
@@ -71,6 +72,18 @@ Friend Class DateAddFunction
             Case Else : d = d.AddMilliseconds(n)
         End Select
         Return SqlType.DateText(d)
+    End Function
+End Class
+
+' RIGHT(text, n): the last n characters (SQLite reads RIGHT( as a join, hence another name).
+<SqliteFunction(Name:="tsql_right", Arguments:=2, FuncType:=FunctionType.Scalar)>
+Friend Class RightFunction
+    Inherits SqliteFunction
+    Public Overrides Function Invoke(args As Object()) As Object
+        If args(0) Is DBNull.Value OrElse args(1) Is DBNull.Value Then Return DBNull.Value
+        Dim s = System.Convert.ToString(args(0), Globalization.CultureInfo.InvariantCulture)
+        Dim n = Math.Max(0, Math.Min(s.Length, CInt(SqlType.ToDecimal(args(1)))))
+        Return s.Substring(s.Length - n)
     End Function
 End Class
 

@@ -47,7 +47,7 @@ Friend Module TSql
     ' T-SQL functions written differently in SQLite: name -> SQLite name. Functions SQLite lacks are
     ' registered in Functions.vb.
     Friend ReadOnly FunctionNames As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
-        {"ISNULL", "ifnull"}, {"LEN", "length"}}
+        {"ISNULL", "ifnull"}, {"LEN", "length"}, {"RIGHT", "tsql_right"}}
 
     Function Tokenize(sql As String) As List(Of Tok)
         Dim toks As New List(Of Tok)
