@@ -1,16 +1,24 @@
-' The program's own data code against the SQL Server stand-in.
+Imports System.Data
+Imports System.Data.SqlClient
+
+' The program's own data code against the SQL Server stand-in, on databases made by the schema script.
 <Collection("SQL Server")>
 Public Class LicenceKeyTests
-    Private Const LicenceTable As String =
-        "CREATE TABLE dbo.licencekey (TableIndex int NOT NULL DEFAULT 1 PRIMARY KEY, BaseKey varchar(100), LicenceKey varchar(100))" & vbCrLf &
-        "INSERT INTO licencekey (TableIndex, BaseKey, LicenceKey) VALUES (1, '', '')"
-
     Private ReadOnly server As SqlServerFixture
     Private ReadOnly connection As String
 
     Public Sub New(server As SqlServerFixture)
         Me.server = server
-        connection = server.NewDatabase(LicenceTable)
+        connection = server.NewDatabase()
+    End Sub
+
+    <Fact>
+    Public Sub NewDatabaseRunsAsLite()
+        ' The script's licencekey row 1 has empty keys: read without error, no valid licence.
+        Dim licence As New LorriLix.clsLicenceKey(connection)
+        Assert.True(licence.GetData())
+        Assert.Equal("", licence.Licencekey)
+        Assert.False(licence.ValidateLicence())
     End Sub
 
     <Fact>
@@ -45,50 +53,96 @@ Public Class LicenceKeyTests
     <Fact>
     Public Sub GetDataFailsWithoutTheTable()
         ' A database without the schema: the server's error reaches GetData as SqlException.
-        Dim licence As New LorriLix.clsLicenceKey(server.NewDatabase())
+        Dim licence As New LorriLix.clsLicenceKey(server.NewDatabase(False))
         Assert.False(licence.GetData())
     End Sub
 End Class
 
 <Collection("SQL Server")>
 Public Class CustomFieldsTests
-    ' As the schema script will have them: the table, and the procedures the adapter calls.
-    Private Shared ReadOnly Schema As String() = {
-        "CREATE TABLE dbo.CustomFields (Field_ID numeric(18,0) IDENTITY(1,1) PRIMARY KEY, FormName nchar(20) NOT NULL, " &
-            "FieldNumber int NOT NULL, Text nvarchar(25) NOT NULL, Type int NOT NULL, DataField nvarchar(50), DropDown_ID numeric(18,0), Enabled bit)",
-        "CREATE PROCEDURE dbo.spGetCustomFields AS" & vbCrLf &
-            "SELECT FormName, FieldNumber, Text, Type, Field_ID, DataField, DropDown_ID, Enabled FROM CustomFields ORDER BY FormName, FieldNumber",
-        "CREATE PROCEDURE dbo.spInsertCustomField @FormName nchar(20), @FieldNumber int, @Text nvarchar(25), @Type int," & vbCrLf &
-            "    @DataField nvarchar(50), @DropDown_ID numeric(18,0), @Enabled bit" & vbCrLf &
-            "AS" & vbCrLf & "BEGIN" & vbCrLf & "SET NOCOUNT ON;" & vbCrLf &
-            "INSERT INTO CustomFields (FormName, FieldNumber, Text, Type, DataField, DropDown_ID, Enabled)" & vbCrLf &
-            "VALUES (@FormName, @FieldNumber, @Text, @Type, @DataField, @DropDown_ID, @Enabled)" & vbCrLf &
-            "SELECT FormName, FieldNumber, Text, Type, Field_ID, DataField, DropDown_ID, Enabled FROM CustomFields WHERE Field_ID = SCOPE_IDENTITY()" & vbCrLf &
-            "END"}
+    Private ReadOnly adapter As New LorriLix.DSCustomFieldsTableAdapters.CustomFieldsTableAdapter()
 
     Public Sub New(server As SqlServerFixture)
-        server.NewDatabase(Schema)
+        server.NewDatabase()
+    End Sub
+
+    Private Function Read() As LorriLix.DSCustomFields.CustomFieldsDataTable
+        Dim fields As New LorriLix.DSCustomFields()
+        adapter.Fill(fields.CustomFields)
+        Return fields.CustomFields
+    End Function
+
+    Private Function ReadOnlyField() As LorriLix.DSCustomFields.CustomFieldsRow
+        Dim fields = Read()
+        Assert.Equal(1, fields.Count)
+        Return fields(0)
+    End Function
+
+    ' A new field saved through the adapter, as frmAdminOpts saves the fields it shows.
+    Private Function AddField(fields As LorriLix.DSCustomFields.CustomFieldsDataTable) As LorriLix.DSCustomFields.CustomFieldsRow
+        Dim row = fields.NewCustomFieldsRow()
+        row.FormName = "ContCustomer" : row.FieldNumber = 2 : row.Text = "Account manager" : row.Type = 1 : row.Enabled = True
+        fields.AddCustomFieldsRow(row)
+        adapter.Update(fields)
+        Return row
+    End Function
+
+    <Fact>
+    Public Sub FieldInsertedUpdatedAndDeletedReadsBack()
+        ' spInsertCustomField, spUpdateCustomField and spDeleteCustomField, through the adapter's Update.
+        Dim fields = Read()
+        Dim row = AddField(fields)
+        Dim saved = ReadOnlyField()
+        Assert.Equal(row.Field_ID, saved.Field_ID)
+        Assert.Equal("ContCustomer", saved.FormName.TrimEnd())
+        Assert.Equal("Account manager", saved.Text)
+        Assert.True(saved.IsDataFieldNull())
+        Assert.True(saved.Enabled)
+
+        row.Text = "Manager"
+        row.DataField = "Custom2"
+        row.DropDown_ID = 7D
+        adapter.Update(fields)
+        saved = ReadOnlyField()
+        Assert.Equal("Manager", saved.Text)
+        Assert.Equal("Custom2", saved.DataField)
+        Assert.Equal(7D, saved.DropDown_ID)
+
+        row.Delete()
+        adapter.Update(fields)
+        Assert.Empty(Read())
     End Sub
 
     <Fact>
-    Public Sub InsertedFieldsAreFilledThroughTheProcedure()
-        Dim adapter As New LorriLix.DSCustomFieldsTableAdapters.CustomFieldsTableAdapter()
-        adapter.Insert("ContCustomer", 2, "Account manager", 1, "Custom2", 7D, True)
-        adapter.Insert("ContCall", 1, "Product", 0, Nothing, Nothing, False)
+    Public Sub ChangedElsewhereIsAConcurrencyError()
+        ' The procedures check the values the row was read with; ErrorHandling reports this exception.
+        Dim row = AddField(Read())
+        Dim other = Read()
+        other(0).Text = "Changed first"
+        adapter.Update(other)
 
-        Dim fields As New LorriLix.DSCustomFields()
-        adapter.Fill(fields.CustomFields)
+        row.Text = "Changed later"
+        Assert.Throws(Of DBConcurrencyException)(Sub() adapter.Update(row))
+        Assert.Equal("Changed first", ReadOnlyField().Text)
+    End Sub
+End Class
 
-        Assert.Equal(2, fields.CustomFields.Count)
-        Dim first = fields.CustomFields(0)
-        Assert.Equal("ContCall", first.FormName.TrimEnd())
-        Assert.Equal(2D, first.Field_ID)
-        Assert.True(first.IsDataFieldNull())
-        Assert.False(first.Enabled)
-        Dim second = fields.CustomFields(1)
-        Assert.Equal(1D, second.Field_ID)
-        Assert.Equal("Account manager", second.Text)
-        Assert.Equal(7D, second.DropDown_ID)
-        Assert.True(second.Enabled)
+<Collection("SQL Server")>
+Public Class DatabaseVersionTests
+    Private ReadOnly connection As String
+
+    Public Sub New(server As SqlServerFixture)
+        connection = server.NewDatabase()
+    End Sub
+
+    <Fact>
+    Public Sub GetDatabaseVersionReturnsTheScriptsVersion()
+        ' As ConfigWizard.CheckDatabaseVersion: line 1 from index 10, and the procedure run as command text.
+        Dim s = LorriLix.My.Resources.CreateDatabase
+        Dim expected = CInt(s.Substring(10, InStr(s, vbCrLf) - 11))
+        Using cnn As New SqlConnection(connection), cmd As New SqlCommand("GetDatabaseVersion", cnn)
+            cnn.Open()
+            Assert.Equal(expected, CInt(cmd.ExecuteScalar()))
+        End Using
     End Sub
 End Class

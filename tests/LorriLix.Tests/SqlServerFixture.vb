@@ -1,5 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.Net.Sockets
+Imports System.Text.RegularExpressions
 
 ' Starts the SQL Server stand-in (stubs/SqlServer, copied beside the tests) on port 14330 with a fresh data
 ' folder, and stops it at the end. Each test gets a new database, to which the program's connection
@@ -30,14 +31,16 @@ Public Class SqlServerFixture
         Return "Data Source=127.0.0.1," & Port & ";Initial Catalog=" & database & ";User ID=JalroBex;Password=YOUR_DB_PASSWORD"
     End Function
 
-    ' Creates a database, runs the batches (until the schema script exists, the tables a test needs)
-    ' and makes it the program's database.
-    Public Function NewDatabase(ParamArray batches As String()) As String
+    ' Creates a database, runs the program's schema script (My.Resources.CreateDatabase) batch by batch
+    ' as the first-run wizard does, and makes it the program's database.
+    Public Function NewDatabase(Optional withSchema As Boolean = True) As String
         Dim name = "Test" & Guid.NewGuid().ToString("N")
         Execute("master", "CREATE DATABASE " & name)
-        For Each batch In batches
-            Execute(name, batch)
-        Next
+        If withSchema Then
+            For Each batch In Regex.Split(LorriLix.My.Resources.CreateDatabase, "^GO\r?$", RegexOptions.Multiline)
+                If batch.Trim() <> "" Then Execute(name, batch)
+            Next
+        End If
         LorriLix.My.Settings.SetDatabase1ConnectionString(ConnectionString(name))
         Return ConnectionString(name)
     End Function
