@@ -948,10 +948,11 @@ INSERT INTO SEVERITIES (Severity_Name, ColourID) VALUES ('Medium', 5)
 INSERT INTO SEVERITIES (Severity_Name, ColourID) VALUES ('High', 1)
 INSERT INTO SLACONFIG (SLA_ID, SLA_Name, [Date], [Time], Description, SeverityID, Hours)
 VALUES (1, 'Standard', GETDATE(), GETDATE(), 'Standard service level', 1, 40)
+-- The rows of one SLA share its name, description, date and time (the SLA lists select them DISTINCT).
 INSERT INTO SLACONFIG (SLA_ID, SLA_Name, [Date], [Time], Description, SeverityID, Hours)
-VALUES (1, 'Standard', GETDATE(), GETDATE(), 'Standard service level', 2, 16)
+SELECT SLA_ID, SLA_Name, [Date], [Time], Description, 2, 16 FROM SLACONFIG WHERE SLA_ID = 1 AND SeverityID = 1
 INSERT INTO SLACONFIG (SLA_ID, SLA_Name, [Date], [Time], Description, SeverityID, Hours)
-VALUES (1, 'Standard', GETDATE(), GETDATE(), 'Standard service level', 3, 4)
+SELECT SLA_ID, SLA_Name, [Date], [Time], Description, 3, 4 FROM SLACONFIG WHERE SLA_ID = 1 AND SeverityID = 1
 INSERT INTO CustGroups (GroupName) VALUES ('General')
 INSERT INTO IssueGroups (IssueGroupName) VALUES ('General')
 INSERT INTO Issues (IssueGroupID, IssueName) VALUES (1, 'General')
