@@ -1,9 +1,9 @@
 -- Version 1
 -- Schema of the LorriLix database (SQL Server, database JalroBex).
 -- Line 1 carries the version that ConfigWizard.CheckDatabaseVersion reads (from the 11th character
--- to the end of the line); dbo.GetDatabaseVersion at the end returns the same number, so change both
--- together. Batches are separated by GO lines; the first-run wizard runs them in order against an
--- existing, empty database.
+-- to the end of the line); dbo.GetDatabaseVersion, the first procedure below, returns the same
+-- number, so change both together. Batches are separated by GO lines; the first-run wizard runs
+-- them in order against an existing, empty database.
 -- Analysts. User 1 is the administrator. ShowStart is read with CBool(ToString), so it is never NULL.
 CREATE TABLE dbo.Users (
     User_ID numeric(18,0) IDENTITY(1,1) PRIMARY KEY,
@@ -380,7 +380,8 @@ FROM Calls c
 WHERE c.CallID = @CallID
 GO
 -- Logs a new call, assigned to the logging analyst and the group given, and returns its CallID.
--- frmMain.New_call sends all eleven parameters; the calls adapter's Insert sends the first seven.
+-- frmMain.New_call sends all eleven parameters; the calls adapter's Insert sends the seven
+-- without a default.
 CREATE PROCEDURE dbo.NewCall
     @CustomerID int,
     @ContactID int,
