@@ -2,13 +2,13 @@ Imports System.Data.SqlClient
 Imports System.Net.Sockets
 Imports System.Text.RegularExpressions
 
-' Starts the SQL Server stand-in (stubs/SqlServer, copied beside the tests) on port 14330 with a fresh data
+' Starts the SQL Server stand-in (stubs/SqlServer, copied beside the tests) on a free port with a fresh data
 ' folder, and stops it at the end. Each test gets a new database, to which the program's connection
 ' string points.
 Public Class SqlServerFixture
     Implements IDisposable
 
-    Public Const Port As Integer = 14330
+    Public Shared ReadOnly Port As Integer = FreePort()
     Private ReadOnly dataFolder As String = Path.Combine(Path.GetTempPath(), "lorrilix-sql-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly server As Process
 
@@ -26,6 +26,14 @@ Public Class SqlServerFixture
             End Try
         Loop
     End Sub
+
+    Private Shared Function FreePort() As Integer
+        Dim probe As New TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim free = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Return free
+    End Function
 
     Public Shared Function ConnectionString(database As String) As String
         Return "Data Source=127.0.0.1," & Port & ";Initial Catalog=" & database & ";User ID=JalroBex;Password=YOUR_DB_PASSWORD"
