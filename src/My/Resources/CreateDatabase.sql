@@ -935,6 +935,82 @@ WHERE Field_ID = @Original_Field_ID AND FormName = @Original_FormName AND FieldN
     AND ((@IsNull_DropDown_ID = 1 AND DropDown_ID IS NULL) OR (DropDown_ID = @Original_DropDown_ID))
     AND ((@IsNull_Enabled = 1 AND Enabled IS NULL) OR (Enabled = @Original_Enabled))
 GO
+-- Knowledge base and e-mail history (KBase and DSEmails adapters).
+-- Adds a knowledge-base article and returns its KB_ID.
+CREATE PROCEDURE dbo.Insert_Kbase
+    @Heading nvarchar(100),
+    @Description nvarchar(4000),
+    @Notes nvarchar(50),
+    @CreatedBy nvarchar(50),
+    @CreatedOn datetime,
+    @AmendedBy nvarchar(50),
+    @AmendedOn datetime
+AS
+INSERT INTO Kbase (Heading, Description, Notes, CreatedBy, CreatedOn, AmendedBy, AmendedOn)
+VALUES (@Heading, @Description, @Notes, @CreatedBy, @CreatedOn, @AmendedBy, @AmendedOn)
+SELECT CAST(SCOPE_IDENTITY() AS int) AS KB_ID
+GO
+-- Saves an article; its Score stays as it is.
+CREATE PROCEDURE dbo.Update_Kbase
+    @KB_ID numeric(18,0),
+    @Heading nvarchar(100),
+    @Description nvarchar(4000),
+    @Notes nvarchar(50),
+    @CreatedBy nvarchar(50),
+    @CreatedOn datetime,
+    @AmendedBy nvarchar(50),
+    @AmendedOn datetime
+AS
+UPDATE Kbase SET Heading = @Heading, Description = @Description, Notes = @Notes, CreatedBy = @CreatedBy,
+    CreatedOn = @CreatedOn, AmendedBy = @AmendedBy, AmendedOn = @AmendedOn
+WHERE KB_ID = @KB_ID
+GO
+CREATE PROCEDURE dbo.Delete_Kbase
+    @KB_ID numeric(18,0)
+AS
+DELETE FROM Kbase WHERE KB_ID = @KB_ID
+GO
+-- The e-mails of a customer.
+CREATE PROCEDURE dbo.Get_Email_By_CustID
+    @CustID int
+AS
+SELECT EmailID, Datesent AS DateSent, CustID, EmailTo, EmailFrom, Subject, Body, Attachments
+FROM EmailHistory WHERE CustID = @CustID
+GO
+CREATE PROCEDURE dbo.Get_Email_By_EmailID
+    @EmailID int
+AS
+SELECT EmailID, Datesent AS DateSent, CustID, EmailTo, EmailFrom, Subject, Body, Attachments
+FROM EmailHistory WHERE EmailID = @EmailID
+GO
+-- Adds an e-mail (the customer tab's new e-mail) and returns its EmailID.
+CREATE PROCEDURE dbo.Insert_Email
+    @DateSent datetime,
+    @CustID int,
+    @EmailTo nvarchar(200),
+    @EmailFrom nvarchar(200),
+    @Subject nvarchar(100),
+    @Body nvarchar(max),
+    @Attachments nvarchar(500)
+AS
+INSERT INTO EmailHistory (Datesent, CustID, EmailTo, EmailFrom, Subject, Body, Attachments)
+VALUES (@DateSent, @CustID, @EmailTo, @EmailFrom, @Subject, @Body, @Attachments)
+SELECT CAST(SCOPE_IDENTITY() AS int) AS EmailID
+GO
+CREATE PROCEDURE dbo.Update_Email
+    @EmailID int,
+    @DateSent datetime,
+    @CustID int,
+    @EmailTo nvarchar(200),
+    @EmailFrom nvarchar(200),
+    @Subject nvarchar(100),
+    @Body nvarchar(max),
+    @Attachments nvarchar(500)
+AS
+UPDATE EmailHistory SET Datesent = @DateSent, CustID = @CustID, EmailTo = @EmailTo, EmailFrom = @EmailFrom,
+    Subject = @Subject, Body = @Body, Attachments = @Attachments
+WHERE EmailID = @EmailID
+GO
 -- The rows the program needs to start: the administrator (log on as Administrator, password admin)
 -- and his group, the statuses, severities, SLA 1 with its hours, the defaults that new customers and
 -- calls refer to (customer group 1, issue group 1 and issue 1), e-mail settings row 1, licence row 1
