@@ -111,3 +111,22 @@ Public Class EmailDataTests
         Assert.Equal(42, emails.EmailHistory(0).CustID)
     End Sub
 End Class
+
+<Collection("SQL Server")>
+Public Class ReportListTests
+    Public Sub New(server As SqlServerFixture)
+        server.NewDatabase()
+    End Sub
+
+    <Fact>
+    Public Sub ReportListKeepsTheCataloguesOrder()
+        ' contReportBuilder picks the filters by row position: 0-7 calls, 8 customers.
+        Dim reports As New LorriLix.DSReports()
+        reports.EnforceConstraints = False
+        Dim adapter As New LorriLix.DSReportsTableAdapters.ReportsTableAdapter()
+        adapter.Fill(reports.Reports)
+        Assert.Equal(9, reports.Reports.Count)
+        Assert.Equal("rptCallSum.rpt", reports.Reports(0)("ReportRealName"))
+        Assert.Equal("rptCustSum.rpt", reports.Reports(8)("ReportRealName"))
+    End Sub
+End Class
