@@ -46,11 +46,61 @@ Namespace My.Resources
         End Property
 
         '''<summary>
+        '''  The calls list's traffic light for a call with a quarter or more of its SLA time left.
+        '''</summary>
+        Friend ReadOnly Property BALL_GREEN_() As System.Drawing.Icon
+            Get
+                Dim obj As Object = ResourceManager.GetObject("BALL_GREEN_", resourceCulture)
+                Return CType(obj, System.Drawing.Icon)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  The calls list's traffic light for a call past its SLA time, or with no SLA hours.
+        '''</summary>
+        Friend ReadOnly Property BALL_RED_() As System.Drawing.Icon
+            Get
+                Dim obj As Object = ResourceManager.GetObject("BALL_RED_", resourceCulture)
+                Return CType(obj, System.Drawing.Icon)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  The calls list's traffic light for a call with less than a quarter of its SLA time left.
+        '''</summary>
+        Friend ReadOnly Property BALL_YELLOW_() As System.Drawing.Icon
+            Get
+                Dim obj As Object = ResourceManager.GetObject("BALL_YELLOW_", resourceCulture)
+                Return CType(obj, System.Drawing.Icon)
+            End Get
+        End Property
+
+        '''<summary>
         '''  The schema script; its first line carries the database version.
         '''</summary>
         Friend ReadOnly Property CreateDatabase() As String
             Get
                 Return ResourceManager.GetString("CreateDatabase", resourceCulture)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  The reassign menus' mark for an analyst who is logged on.
+        '''</summary>
+        Friend ReadOnly Property LED_Square_Green() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("LED_Square_Green", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        '''<summary>
+        '''  The reassign menus' mark for an analyst who is not logged on.
+        '''</summary>
+        Friend ReadOnly Property LED_Square_Red() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("LED_Square_Red", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
             End Get
         End Property
 
