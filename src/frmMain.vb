@@ -1014,7 +1014,7 @@ Public Class frmMain
     Private Sub RestoreDatabaseToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RestoreDatabaseToolStripMenuItem.Click
 
         Dim frmWizard As New RestoreWizard()
-        frmWizard.a()
+        frmWizard.Initialise()
 
     End Sub
 

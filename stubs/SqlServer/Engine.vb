@@ -55,6 +55,7 @@ Friend Interface IReply
     Sub Done(token As Byte, count As Long, curCmd As Integer)
     Sub ReturnStatus(value As Integer)
     Sub DatabaseChanged(newDb As String, oldDb As String)
+    Sub Info(number As Integer, message As String)
 End Interface
 
 ' The data folder: one SQLite file per database. Statements of all sessions run one at a time.
@@ -240,6 +241,7 @@ Friend Class Session
     End Sub
 
     Private Sub Run(t As List(Of Tok), scope As Scope)
+        If RunServerStatement(t, scope) Then Return ' Backup.vb
         Select Case t(0).Text.ToUpperInvariant()
             Case "SELECT" : RunSelect(t, scope)
             Case "INSERT", "UPDATE", "DELETE" : RunChange(t, scope)
