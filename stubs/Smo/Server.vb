@@ -24,7 +24,6 @@ Namespace Global.Microsoft.SqlServer.Management.Smo
 
         ''' <summary>Ends the sessions that hold the database, other than this one.</summary>
         Public Sub KillAllProcesses(ByVal databaseName As String)
-            Connection.ExecuteWithResults("USE master")
             For Each row As DataRow In Connection.ExecuteWithResults("SELECT DISTINCT request_session_id FROM master.sys.dm_tran_locks WHERE resource_type = 'DATABASE' AND resource_database_id = db_id(" & Literal(databaseName) & ") and request_session_id > 50").Rows
                 Connection.ExecuteWithResults("KILL " & CInt(row(0)))
             Next
