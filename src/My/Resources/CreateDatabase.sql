@@ -935,6 +935,92 @@ WHERE Field_ID = @Original_Field_ID AND FormName = @Original_FormName AND FieldN
     AND ((@IsNull_DropDown_ID = 1 AND DropDown_ID IS NULL) OR (DropDown_ID = @Original_DropDown_ID))
     AND ((@IsNull_Enabled = 1 AND Enabled IS NULL) OR (Enabled = @Original_Enabled))
 GO
+-- Calls data: the procedures of the call adapters (DSCall, DSCalls, DSAllCalls).
+-- The calls of a customer, open and closed, for the call history tab.
+CREATE PROCEDURE dbo.Get_calls_by_CustID
+    @CustID int
+AS
+SELECT c.CallID, c.CustomerID, cu.CustomerName, c.ContactID, co.ContactName, c.SeverityID, sv.Severity_Name AS SeverityName,
+    c.StatusID, s.StatusName, c.CallHeading, c.CallDesc, c.CallLoggedDate, c.CallLoggedAnalystID,
+    la.User_Name AS CallLoggedAnalystName, c.CallAnalystID, ca.User_Name AS CallAnalystName, c.CallGroupID,
+    g.Group_Name AS CallGroupName, c.CallTime, c.WorkTime, c.TotalTime, c.Cat1ID, c.Cat2ID,
+    c.Custom1, c.Custom2, c.Custom3, c.Custom4, c.Custom5, c.Custom6, c.IssueGroupID, c.IssueID, c.SLAHours,
+    RIGHT(CAST(1000000 + c.CallID AS varchar(7)), 6) AS PaddedCallID
+FROM Calls c
+    LEFT JOIN Customers cu ON cu.CustID = c.CustomerID
+    LEFT JOIN Contacts co ON co.ContactID = c.ContactID
+    LEFT JOIN Status s ON s.StatusID = c.StatusID
+    LEFT JOIN Users la ON la.User_ID = c.CallLoggedAnalystID
+    LEFT JOIN Users ca ON ca.User_ID = c.CallAnalystID
+    LEFT JOIN Groups g ON g.Group_Id = c.CallGroupID
+    LEFT JOIN SEVERITIES sv ON sv.Severity_ID = c.SeverityID
+WHERE c.CustomerID = @CustID
+ORDER BY c.CallID
+GO
+-- Every call, open and closed, for the stats.
+CREATE PROCEDURE dbo.get_calls_all
+AS
+SELECT c.CallID, c.CustomerID, cu.CustomerName, c.ContactID, co.ContactName, c.SeverityID, sv.Severity_Name AS SeverityName,
+    c.StatusID, s.StatusName, c.CallHeading, c.CallDesc, c.CallLoggedDate, c.CallLoggedAnalystID,
+    la.User_Name AS CallLoggedAnalystName, c.CallAnalystID, ca.User_Name AS CallAnalystName, c.CallGroupID,
+    g.Group_Name AS CallGroupName, c.CallTime, c.WorkTime, c.TotalTime, c.Cat1ID, c.Cat2ID,
+    c.Custom1, c.Custom2, c.Custom3, c.Custom4, c.Custom5, c.Custom6, c.IssueGroupID, c.IssueID, c.SLAHours,
+    RIGHT(CAST(1000000 + c.CallID AS varchar(7)), 6) AS PaddedCallID, g.Group_Id AS Group_ID, c.CallLoggedGroupID,
+    g.Group_Name, c.SLABreached, c.CallClosureDate, c.CallClosureAnalystID, c.CallClosureGroupID, c.CallClosureNotes,
+    ca.User_Name, i.IssueName AS IssueDetailName, ig.IssueGroupName AS IssueGroupsName
+FROM Calls c
+    LEFT JOIN Customers cu ON cu.CustID = c.CustomerID
+    LEFT JOIN Contacts co ON co.ContactID = c.ContactID
+    LEFT JOIN Status s ON s.StatusID = c.StatusID
+    LEFT JOIN Users la ON la.User_ID = c.CallLoggedAnalystID
+    LEFT JOIN Users ca ON ca.User_ID = c.CallAnalystID
+    LEFT JOIN Groups g ON g.Group_Id = c.CallGroupID
+    LEFT JOIN SEVERITIES sv ON sv.Severity_ID = c.SeverityID
+    LEFT JOIN Issues i ON i.IssueID = c.IssueID
+    LEFT JOIN IssueGroups ig ON ig.IssueGroupID = c.IssueGroupID
+ORDER BY c.CallID
+GO
+-- The open calls of each group and of each analyst, as get_calls lists them.
+CREATE PROCEDURE dbo.get_GroupCalls
+AS
+SELECT CallGroupID AS GroupID, COUNT(*) AS CallCount FROM Calls WHERE StatusID <> 0 GROUP BY CallGroupID
+GO
+CREATE PROCEDURE dbo.get_AnalystCalls
+AS
+SELECT CallAnalystID AS AnalystID, COUNT(*) AS CallCount FROM Calls WHERE StatusID <> 0 GROUP BY CallAnalystID
+GO
+CREATE PROCEDURE dbo.Get_IssueGroups
+AS
+SELECT IssueGroupID, IssueGroupName FROM IssueGroups ORDER BY IssueGroupID
+GO
+CREATE PROCEDURE dbo.Get_Issues
+AS
+SELECT IssueID, IssueGroupID AS issueGroupID, IssueName AS issueName FROM Issues ORDER BY IssueID
+GO
+CREATE PROCEDURE dbo.Get_Severities_All
+AS
+SELECT Severity_ID, Severity_Name, ColourID, Colour, Time_Length, Notes FROM SEVERITIES ORDER BY Severity_ID
+GO
+-- The hours of one severity under one SLA.
+CREATE PROCEDURE dbo.Get_Hours
+    @SeverityID int,
+    @SLA_ID int
+AS
+SELECT SLA_ID, SLA_Name, [Date], [Time], Description, SeverityID, Hours
+FROM SLACONFIG
+WHERE SeverityID = @SeverityID AND SLA_ID = @SLA_ID
+GO
+CREATE PROCEDURE dbo.Insert_link
+    @CustID int,
+    @CallID int,
+    @KBID int,
+    @Type nvarchar(50),
+    @ID int,
+    @Description nvarchar(150)
+AS
+INSERT INTO Links (CustID, CallID, KBID, Type, ID, Description)
+VALUES (@CustID, @CallID, @KBID, @Type, @ID, @Description)
+GO
 -- The rows the program needs to start: the administrator (log on as Administrator, password admin)
 -- and his group, the statuses, severities, SLA 1 with its hours, the defaults that new customers and
 -- calls refer to (customer group 1, issue group 1 and issue 1), e-mail settings row 1, licence row 1
