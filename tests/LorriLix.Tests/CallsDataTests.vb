@@ -132,6 +132,40 @@ Public Class CallsDataTests
     End Sub
 
     <Fact>
+    Public Sub ReassignedCallMovesToItsNewGroupAndAnalyst()
+        ' As ContCalls.reassign_Click: ReassignCall on the calls adapter's connection, then the list reloads.
+        Dim id = NewCall(1, 1)
+        Dim cmd As New SqlCommand("ReassignCall", calls.Connection) With {.CommandType = CommandType.StoredProcedure}
+        cmd.Parameters.Add("@CallGroupID", SqlDbType.Int).Value = 2
+        cmd.Parameters.Add("@CallAnalystID", SqlDbType.Int).Value = 2
+        cmd.Parameters.Add("@CallID", SqlDbType.Int).Value = id
+        calls.Connection.Open()
+        cmd.ExecuteScalar()
+        calls.Connection.Close()
+        Dim ds = LoadCalls()
+        Assert.Equal({"Support", "Jo"}, {ds.getcalls.Rows(0)("CallGroupName"), ds.getcalls.Rows(0)("CallAnalystName")})
+        Assert.Equal({0, 1, 0, 1}, {CountOf(ds.GroupCalls, "GroupID", 1D), CountOf(ds.GroupCalls, "GroupID", 2D),
+                                    CountOf(ds.AnalystCalls, "AnalystID", 1D), CountOf(ds.AnalystCalls, "AnalystID", 2D)})
+    End Sub
+
+    <Fact>
+    Public Sub NoteAddedIsLastAndItsAmendmentIsSaved()
+        ' As ContCall's Add Note (a blank note at once, then MoveLast) and Update Note (Update of the table).
+        Dim id = NewCall(1, 1)
+        Dim ds As New LorriLix.DSCall()
+        Dim notes As New GetCallNotesTableAdapter()
+        notes.Insert(id, "", "first", Now, 1, "Administrator", 1, "Administrator", "", "", 1, Now, Now, Now)
+        notes.Insert(id, "", "", Now, 2, "Jo", 2, "Jo", "", "", 1, Now, Now, Now)
+        notes.Fill(ds.GetCallNotes, id)
+        Dim last = ds.GetCallNotes(1)
+        Assert.Equal("Jo", last.LoggingAnalystName)
+        last.NoteDescription = "Rebooted" : last.AmendAnalystID = 1 : last.AmendDate = Now
+        notes.Update(ds.GetCallNotes)
+        notes.Fill(ds.GetCallNotes, id)
+        Assert.Equal({"first", "Rebooted", "1"}, {ds.GetCallNotes(0).NoteDescription, ds.GetCallNotes(1).NoteDescription, ds.GetCallNotes(1).AmendAnalystID.ToString})
+    End Sub
+
+    <Fact>
     Public Sub LinkAndAttachmentInsertReadBackAndDelete()
         Dim id = NewCall(1, 1)
         Dim ds As New LorriLix.DSCall()
