@@ -1010,6 +1010,7 @@ AS
 UPDATE EmailHistory SET Datesent = @DateSent, CustID = @CustID, EmailTo = @EmailTo, EmailFrom = @EmailFrom,
     Subject = @Subject, Body = @Body, Attachments = @Attachments
 WHERE EmailID = @EmailID
+GO
 -- Calls data: the procedures of the call adapters (DSCall, DSCalls, DSAllCalls).
 -- The calls of a customer, open and closed, for the call history tab.
 CREATE PROCEDURE dbo.Get_calls_by_CustID
