@@ -13,4 +13,5 @@ Public Enum StartConfigReason
     ConnectionFailed
     DatabaseTooOld
     DatabaseTooNew
+    DatabaseCorrupt
 End Enum

@@ -97,11 +97,11 @@ Public Class frmMain
 
         ' Check database version.
         Select Case objWizard.CheckDatabaseVersion
-            Case ErrorReason.EntryDatabaseTooNew
+            Case ConnectionTestResult.DatabaseTooNew
                 blnProceed = objWizard.StartupConfig(StartConfigReason.DatabaseTooNew) ' If config sucessful, proceed.
-            Case ErrorReason.EntryDatabaseTooOld
+            Case ConnectionTestResult.DatabaeTooOld
                 blnProceed = objWizard.StartupConfig(StartConfigReason.DatabaseTooOld) ' If config sucessful, proceed.
-            Case ErrorReason.EntryConnectionFailure ' try again.
+            Case ConnectionTestResult.Failed ' try again.
                 blnProceed = objWizard.StartupConfig(StartConfigReason.ConnectionFailed)
             Case Else
                 blnProceed = True ' If database version ok, proceed.
