@@ -48,6 +48,7 @@ Public Class ConfigWizCreateDatabase
         Next
         _cn.Close()
 
+        ' The instance's folder (as ...\MSSQL.1\MSSQL) is under the instance id its setup recorded.
         Dim _instance As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Microsoft SQL Server\Instance Names\SQL", "JALROBEX", "")
         mvarSQLInstancePath = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Microsoft SQL Server\" & _instance & "\Setup", "SQLPath", "") & ""
     End Sub
