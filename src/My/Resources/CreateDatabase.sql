@@ -1022,7 +1022,8 @@ AS
 INSERT INTO SEVERITIES (Severity_Name, ColourID) VALUES (@Severity_Name, 1)
 SELECT CAST(SCOPE_IDENTITY() AS int) AS Severity_ID
 GO
--- Get_IssueGroups and Get_Issues as in the calls data's block (the DSCall adapters use them too).
+-- Get_IssueGroups and Get_Issues: the same two procedures are in the calls data's block (the DSCall
+-- adapters use them too); where both blocks are joined, one copy stays.
 CREATE PROCEDURE dbo.Get_IssueGroups
 AS
 SELECT IssueGroupID, IssueGroupName FROM IssueGroups ORDER BY IssueGroupID
