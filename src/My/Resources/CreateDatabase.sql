@@ -1097,6 +1097,128 @@ AS
 INSERT INTO Links (CustID, CallID, KBID, Type, ID, Description)
 VALUES (@CustID, @CallID, @KBID, @Type, @ID, @Description)
 GO
+-- Admin data: the procedures of the DSUsers, DSSLAConfig, DSSeverity, DSIssues and DSProducts adapters.
+-- The analysts connected now: logged on and seen in the last minute, as the login counts them.
+CREATE PROCEDURE dbo.GetNumberOfConnectedUsers
+AS
+SELECT COUNT(*) FROM Users WHERE Connected = 1 AND DATEDIFF(minute, LastSeen, GETDATE()) < 1
+GO
+-- Adds a blank analyst in a group, for Admin Options to fill in, and returns its User_ID.
+CREATE PROCEDURE dbo.AddNewUser
+    @Group_ID numeric(18,0)
+AS
+INSERT INTO Users (User_Name, Password, Group_ID, Connected, ShowStart, Registered, ShowFeedback)
+VALUES ('', '', @Group_ID, 0, 1, 0, 0)
+SELECT CAST(SCOPE_IDENTITY() AS int) AS User_ID
+GO
+-- The analyst leaves the program (frmMain closing).
+CREATE PROCEDURE dbo.UserLogout
+    @User_ID int
+AS
+UPDATE Users SET Connected = 0 WHERE User_ID = @User_ID
+GO
+-- The analyst is still there (frmMain's timer, once a minute).
+CREATE PROCEDURE dbo.UpdateLastSeen
+    @User_ID int
+AS
+UPDATE Users SET LastSeen = GETDATE() WHERE User_ID = @User_ID
+GO
+-- One row per SLA: the row of its first severity (a new SLA's rows are written one by one, each with
+-- the time of its own insert, until the SLA is saved).
+CREATE PROCEDURE dbo.GetSLAs
+AS
+SELECT SLA_ID, SLA_Name, Description, [Date], [Time] FROM SLACONFIG
+WHERE SeverityID = (SELECT MIN(SeverityID) FROM SLACONFIG AS s WHERE s.SLA_ID = SLACONFIG.SLA_ID)
+ORDER BY SLA_ID
+GO
+-- The hours of one severity under each SLA.
+CREATE PROCEDURE dbo.GetSLATimes
+    @SeverityID int
+AS
+SELECT SLA_ID, SLA_Name, [Date], [Time], Description, SeverityID, Hours
+FROM SLACONFIG WHERE SeverityID = @SeverityID ORDER BY SLA_ID
+GO
+-- The hours of one SLA for each severity.
+CREATE PROCEDURE dbo.GetSLATimes_IDs
+    @SLA_ID int
+AS
+SELECT SLA_ID, SLA_Name, [Date], [Time], Description, SeverityID, Hours
+FROM SLACONFIG WHERE SLA_ID = @SLA_ID ORDER BY SeverityID
+GO
+CREATE PROCEDURE dbo.GetSeverityTimes
+    @SLA_ID int
+AS
+SELECT SLACONFIG.SLA_ID, SLACONFIG.SLA_Name, SLACONFIG.[Date], SLACONFIG.[Time], SLACONFIG.Description,
+    SLACONFIG.SeverityID, SLACONFIG.Hours, SEVERITIES.Severity_Name
+FROM SLACONFIG INNER JOIN SEVERITIES ON SLACONFIG.SeverityID = SEVERITIES.Severity_ID
+WHERE SLACONFIG.SLA_ID = @SLA_ID ORDER BY SLACONFIG.SeverityID
+GO
+-- Adds the row of one SLA and severity.
+CREATE PROCEDURE dbo.Insert_SLAs
+    @SLA_ID int,
+    @SLA_Name varchar(50),
+    @Description varchar(max),
+    @SeverityID int,
+    @Hours int,
+    @Date datetime,
+    @Time datetime
+AS
+INSERT INTO SLACONFIG (SLA_ID, SLA_Name, [Date], [Time], Description, SeverityID, Hours)
+VALUES (@SLA_ID, @SLA_Name, @Date, @Time, @Description, @SeverityID, @Hours)
+GO
+-- Removes a severity's rows from every SLA.
+CREATE PROCEDURE dbo.Delete_SLAConfig_by_sevrity
+    @SeverityID int
+AS
+DELETE FROM SLACONFIG WHERE SeverityID = @SeverityID
+GO
+CREATE PROCEDURE dbo.Get_Severites
+    @Severity_ID numeric(18,0)
+AS
+SELECT Severity_ID, Severity_Name, ColourID, Colour, Time_Length, Notes FROM SEVERITIES WHERE Severity_ID = @Severity_ID
+GO
+-- Adds a severity in colour 1 (red), as Admin Options shows a new one, and returns its Severity_ID.
+CREATE PROCEDURE dbo.InsertSeverity
+    @Severity_Name varchar(50)
+AS
+INSERT INTO SEVERITIES (Severity_Name, ColourID) VALUES (@Severity_Name, 1)
+SELECT CAST(SCOPE_IDENTITY() AS int) AS Severity_ID
+GO
+CREATE PROCEDURE dbo.Get_Issues_by_IssueID
+    @IssueID int
+AS
+SELECT IssueID, IssueGroupID AS issueGroupID, IssueName AS issueName FROM Issues WHERE IssueID = @IssueID
+GO
+-- Adds an issue and returns its IssueID.
+CREATE PROCEDURE dbo.InsertIssue
+    @IssueGroupID int,
+    @IssueName varchar(100)
+AS
+INSERT INTO Issues (IssueGroupID, IssueName) VALUES (@IssueGroupID, @IssueName)
+SELECT CAST(SCOPE_IDENTITY() AS int) AS IssueID
+GO
+CREATE PROCEDURE dbo.Get_ProdGroups
+AS
+SELECT ProdGroupID, ProdGroupName, Notes FROM ProdGroups ORDER BY ProdGroupID
+GO
+CREATE PROCEDURE dbo.Get_ProdDetails
+AS
+SELECT ProdDetailID, ProdGroupID, ProdDetailName, Notes FROM ProdDetails ORDER BY ProdDetailID
+GO
+CREATE PROCEDURE dbo.Get_ProdDetails_by_ProdDetailID
+    @ProdDetailID int
+AS
+SELECT ProdDetailID, ProdGroupID, ProdDetailName, Notes FROM ProdDetails WHERE ProdDetailID = @ProdDetailID
+GO
+-- Adds a product detail and returns its ProdDetailID.
+CREATE PROCEDURE dbo.InsertProdDetails
+    @ProdGroupID int,
+    @ProdDetailName varchar(50),
+    @Notes varchar(500)
+AS
+INSERT INTO ProdDetails (ProdGroupID, ProdDetailName, Notes) VALUES (@ProdGroupID, @ProdDetailName, @Notes)
+SELECT CAST(SCOPE_IDENTITY() AS int) AS ProdDetailID
+GO
 -- The rows the program needs to start: the administrator (log on as Administrator, password admin)
 -- and his group, the statuses, severities, SLA 1 with its hours, the defaults that new customers and
 -- calls refer to (customer group 1, issue group 1 and issue 1), e-mail settings row 1, licence row 1
