@@ -935,6 +935,88 @@ WHERE Field_ID = @Original_Field_ID AND FormName = @Original_FormName AND FieldN
     AND ((@IsNull_DropDown_ID = 1 AND DropDown_ID IS NULL) OR (DropDown_ID = @Original_DropDown_ID))
     AND ((@IsNull_Enabled = 1 AND Enabled IS NULL) OR (Enabled = @Original_Enabled))
 GO
+-- Customers data: the procedures of the customer adapters (DSCustomer, DSCustomers, DSCustomFields).
+-- The contacts of a customer.
+CREATE PROCEDURE dbo.Get_Contacts_by_CustomerID
+    @CustomerID int
+AS
+SELECT ContactID, ContactName, CustId, Phone, Mobile, Notes, WorkNo, Email
+FROM Contacts
+WHERE CustId = @CustomerID
+ORDER BY ContactID
+GO
+-- Adds a contact to a customer and returns its ContactID.
+CREATE PROCEDURE dbo.AddNewContact
+    @ContactName nvarchar(max),
+    @CustId int,
+    @Phone nvarchar(max),
+    @Mobile nvarchar(max),
+    @Email nvarchar(max)
+AS
+INSERT INTO Contacts (ContactName, CustId, Phone, Mobile, Email) VALUES (@ContactName, @CustId, @Phone, @Mobile, @Email)
+SELECT CAST(SCOPE_IDENTITY() AS int) AS ContactID
+GO
+-- The products of a customer, with their product groups.
+CREATE PROCEDURE dbo.Get_Products_by_CustID
+    @CustID int
+AS
+SELECT cp.ProductID, cp.CustID, cp.Notes, pd.ProdDetailName, pg.ProdGroupName, pg.ProdGroupID
+FROM CustProducts cp
+    INNER JOIN ProdDetails pd ON pd.ProdDetailID = cp.ProductID
+    LEFT JOIN ProdGroups pg ON pg.ProdGroupID = pd.ProdGroupID
+WHERE cp.CustID = @CustID
+ORDER BY cp.CustProdID
+GO
+-- The products of a customer in one product group.
+CREATE PROCEDURE dbo.Get_Products_by_CustId_ProdGroup
+    @CustID int,
+    @ProdGroupID int
+AS
+SELECT cp.ProductID, cp.CustID, pd.ProdDetailName, pg.ProdGroupName, cp.Notes, pg.ProdGroupID, cp.CustProdID
+FROM CustProducts cp
+    INNER JOIN ProdDetails pd ON pd.ProdDetailID = cp.ProductID
+    INNER JOIN ProdGroups pg ON pg.ProdGroupID = pd.ProdGroupID
+WHERE cp.CustID = @CustID AND pd.ProdGroupID = @ProdGroupID
+ORDER BY cp.CustProdID
+GO
+-- The calls of a customer, open and closed, for the call history tab.
+CREATE PROCEDURE dbo.Get_calls_by_CustID
+    @CustID int
+AS
+SELECT c.CallID, c.CustomerID, cu.CustomerName, c.ContactID, co.ContactName, c.SeverityID, sv.Severity_Name AS SeverityName,
+    c.StatusID, s.StatusName, c.CallHeading, c.CallDesc, c.CallLoggedDate, c.CallLoggedAnalystID,
+    la.User_Name AS CallLoggedAnalystName, c.CallAnalystID, ca.User_Name AS CallAnalystName, c.CallGroupID,
+    g.Group_Name AS CallGroupName, c.CallTime, c.WorkTime, c.TotalTime, c.Cat1ID, c.Cat2ID,
+    c.Custom1, c.Custom2, c.Custom3, c.Custom4, c.Custom5, c.Custom6, c.IssueGroupID, c.IssueID, c.SLAHours,
+    RIGHT(CAST(1000000 + c.CallID AS varchar(7)), 6) AS PaddedCallID
+FROM Calls c
+    LEFT JOIN Customers cu ON cu.CustID = c.CustomerID
+    LEFT JOIN Contacts co ON co.ContactID = c.ContactID
+    LEFT JOIN Status s ON s.StatusID = c.StatusID
+    LEFT JOIN Users la ON la.User_ID = c.CallLoggedAnalystID
+    LEFT JOIN Users ca ON ca.User_ID = c.CallAnalystID
+    LEFT JOIN Groups g ON g.Group_Id = c.CallGroupID
+    LEFT JOIN SEVERITIES sv ON sv.Severity_ID = c.SeverityID
+WHERE c.CustomerID = @CustID
+ORDER BY c.CallID
+GO
+-- The hours of one severity under one SLA.
+CREATE PROCEDURE dbo.Get_Hours
+    @SeverityID int,
+    @SLA_ID int
+AS
+SELECT SLA_ID, SLA_Name, [Date], [Time], Description, SeverityID, Hours
+FROM SLACONFIG
+WHERE SeverityID = @SeverityID AND SLA_ID = @SLA_ID
+GO
+-- Adds a value to a custom field's drop-down list.
+CREATE PROCEDURE dbo.NewDropDownValue
+    @DropDown_ID numeric(18,0),
+    @Text varchar(50),
+    @Value varchar(50)
+AS
+INSERT INTO DropDownValues (DropDown_ID, Text, Value) VALUES (@DropDown_ID, @Text, @Value)
+GO
 -- The rows the program needs to start: the administrator (log on as Administrator, password admin)
 -- and his group, the statuses, severities, SLA 1 with its hours, the defaults that new customers and
 -- calls refer to (customer group 1, issue group 1 and issue 1), e-mail settings row 1, licence row 1
