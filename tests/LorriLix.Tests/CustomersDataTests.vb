@@ -116,6 +116,20 @@ Public Class CustomersDataTests
     End Sub
 
     <Fact>
+    Public Sub CallHistoryListsTheCustomersCallsOnly()
+        Dim id = NewCustomer()
+        Using cnn As New SqlConnection(LorriLix.My.Settings.Database1ConnectionString)
+            cnn.Open()
+            Call New SqlCommand("INSERT INTO Calls (CustomerID, ContactID, SeverityID, StatusID, CallGroupID, CallHeading) VALUES (" & id & ", 0, 1, 0, 1, 'Printer') " &
+                                "INSERT INTO Calls (CustomerID, ContactID, SeverityID, StatusID, CallGroupID, CallHeading) VALUES (" & id + 1 & ", 0, 1, 1, 1, 'Other')", cnn).ExecuteNonQuery()
+        End Using
+        Dim ds As New LorriLix.DSCustomer()
+        Call New Get_calls_by_CustIDTableAdapter().Fill(ds.Get_calls_by_CustID, id)
+        Assert.Single(ds.Get_calls_by_CustID)
+        Assert.Equal({"Printer", "Closed", "000001"}, {ds.Get_calls_by_CustID(0).CallHeading, ds.Get_calls_by_CustID(0).StatusName, ds.Get_calls_by_CustID(0).PaddedCallID})
+    End Sub
+
+    <Fact>
     Public Sub AttachmentsAndLinksOfACustomer()
         Dim id = NewCustomer()
         Dim ds As New LorriLix.DSCustomer()
