@@ -53,6 +53,16 @@ Public Class CustomersDataTests
     End Sub
 
     <Fact>
+    Public Sub NewCustomerClosedUnsavedIsRemoved()
+        ' ContCustomer.Delete: the row is deleted and the adapter sends dbo.DeleteCustomer.
+        Dim saved = GetCustomer(NewCustomer())
+        Dim kept = NewCustomer()
+        saved.Rows(0).Delete()
+        customer.Update(saved)
+        Assert.Equal({kept}, CustomerList().Rows.Cast(Of DataRow).Select(Function(r) CInt(r("CustID"))).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub DeleteMarkedCustomersLeaveTheListAndComeBack()
         Dim kept = NewCustomer()
         Dim deleted = NewCustomer()
