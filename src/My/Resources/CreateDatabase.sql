@@ -1219,6 +1219,58 @@ AS
 INSERT INTO ProdDetails (ProdGroupID, ProdDetailName, Notes) VALUES (@ProdGroupID, @ProdDetailName, @Notes)
 SELECT CAST(SCOPE_IDENTITY() AS int) AS ProdDetailID
 GO
+-- Customers data: the procedures of the customer adapters (DSCustomer, DSCustomers, DSCustomFields).
+-- The contacts of a customer.
+CREATE PROCEDURE dbo.Get_Contacts_by_CustomerID
+    @CustomerID int
+AS
+SELECT ContactID, ContactName, CustId, Phone, Mobile, Notes, WorkNo, Email
+FROM Contacts
+WHERE CustId = @CustomerID
+ORDER BY ContactID
+GO
+-- Adds a contact to a customer and returns its ContactID.
+CREATE PROCEDURE dbo.AddNewContact
+    @ContactName nvarchar(max),
+    @CustId int,
+    @Phone nvarchar(max),
+    @Mobile nvarchar(max),
+    @Email nvarchar(max)
+AS
+INSERT INTO Contacts (ContactName, CustId, Phone, Mobile, Email) VALUES (@ContactName, @CustId, @Phone, @Mobile, @Email)
+SELECT CAST(SCOPE_IDENTITY() AS int) AS ContactID
+GO
+-- The products of a customer, with their product groups.
+CREATE PROCEDURE dbo.Get_Products_by_CustID
+    @CustID int
+AS
+SELECT cp.ProductID, cp.CustID, cp.Notes, pd.ProdDetailName, pg.ProdGroupName, pg.ProdGroupID
+FROM CustProducts cp
+    INNER JOIN ProdDetails pd ON pd.ProdDetailID = cp.ProductID
+    LEFT JOIN ProdGroups pg ON pg.ProdGroupID = pd.ProdGroupID
+WHERE cp.CustID = @CustID
+ORDER BY cp.CustProdID
+GO
+-- The products of a customer in one product group.
+CREATE PROCEDURE dbo.Get_Products_by_CustId_ProdGroup
+    @CustID int,
+    @ProdGroupID int
+AS
+SELECT cp.ProductID, cp.CustID, pd.ProdDetailName, pg.ProdGroupName, cp.Notes, pg.ProdGroupID, cp.CustProdID
+FROM CustProducts cp
+    INNER JOIN ProdDetails pd ON pd.ProdDetailID = cp.ProductID
+    INNER JOIN ProdGroups pg ON pg.ProdGroupID = pd.ProdGroupID
+WHERE cp.CustID = @CustID AND pd.ProdGroupID = @ProdGroupID
+ORDER BY cp.CustProdID
+GO
+-- Adds a value to a custom field's drop-down list.
+CREATE PROCEDURE dbo.NewDropDownValue
+    @DropDown_ID numeric(18,0),
+    @Text varchar(50),
+    @Value varchar(50)
+AS
+INSERT INTO DropDownValues (DropDown_ID, Text, Value) VALUES (@DropDown_ID, @Text, @Value)
+GO
 -- The rows the program needs to start: the administrator (log on as Administrator, password admin)
 -- and his group, the statuses, severities, SLA 1 with its hours, the defaults that new customers and
 -- calls refer to (customer group 1, issue group 1 and issue 1), e-mail settings row 1, licence row 1
