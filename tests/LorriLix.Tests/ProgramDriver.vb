@@ -14,10 +14,33 @@ Public Module ProgramDriver
 
     Public Sub Run(fixture As SqlServerFixture, job As Action(Of LorriLix.frmMain))
         Dim connection As New SqlConnectionStringBuilder(fixture.NewDatabase())
-        Execute(connection.ConnectionString, "UPDATE Users SET Registered = 1, ShowFeedback = 1 WHERE User_ID = 1")
-        File.WriteAllText(Path.Combine(Application.StartupPath, "settings.txt"),
-                          "Database=" & connection.InitialCatalog & vbCrLf & "Server=" & connection.DataSource & vbCrLf & "END" & vbCrLf)
-        answers.Clear()
+        File.WriteAllText(SettingsFile, "Database=" & connection.InitialCatalog & vbCrLf & "Server=" & connection.DataSource & vbCrLf & "END" & vbCrLf)
+        RunProgram(job)
+    End Sub
+
+    ' A first run: no settings.txt, and the local instance's service (MSSQL$JALROBEX, through the
+    ' service manager stand-in) is the fixture's server, which answers the SQL Server Browser for
+    ' .\JALROBEX. netsh (stubs/bin) records the firewall exceptions in the program's folder.
+    Public Sub RunFirstStart(fixture As SqlServerFixture, job As Action(Of LorriLix.frmMain))
+        If File.Exists(SettingsFile) Then File.Delete(SettingsFile)
+        Environment.SetEnvironmentVariable("MSSQL_JALROBEX", SqlServerFixture.Port & " mono")
+        Environment.SetEnvironmentVariable("PATH", Path.GetFullPath(Path.Combine(Application.StartupPath, "../../../../../stubs/bin")) & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Environment.CurrentDirectory = Application.StartupPath
+        If File.Exists("firewall.txt") Then File.Delete("firewall.txt")
+        Try
+            RunProgram(job)
+        Finally
+            Environment.SetEnvironmentVariable("MSSQL_JALROBEX", Nothing)
+        End Try
+    End Sub
+
+    Public ReadOnly Property SettingsFile As String
+        Get
+            Return Path.Combine(Application.StartupPath, "settings.txt")
+        End Get
+    End Property
+
+    Private Sub RunProgram(job As Action(Of LorriLix.frmMain))
         errorReport = Nothing
         Dim failure As Exception = Nothing
         Dim finished As New ManualResetEvent(False)
@@ -34,6 +57,7 @@ Public Module ProgramDriver
         Dim giveUp = DateTime.Now.AddSeconds(90)
         Do Until finished.WaitOne(100) OrElse errorReport IsNot Nothing OrElse DateTime.Now > giveUp
         Loop
+        answers.Clear()
         If errorReport IsNot Nothing Then Throw New Exception("The program reported an error: " & errorReport)
         If failure IsNot Nothing Then Throw New Exception("The job failed: " & failure.Message, failure)
         If Not finished.WaitOne(0) Then Throw New TimeoutException("The job did not end; open forms: " &
@@ -69,6 +93,8 @@ Public Module ProgramDriver
                 Return
             ElseIf TypeOf form Is LorriLix.LoginForm AndAlso form.Tag Is Nothing Then
                 form.Tag = "answered"
+                ' Analyst 1 is registered and has given feedback, so neither form comes up.
+                Execute(LorriLix.My.Settings.Database1ConnectionString, "UPDATE Users SET Registered = 1, ShowFeedback = 1 WHERE User_ID = 1")
                 Dim login = DirectCast(form, LorriLix.LoginForm)
                 login.Users_cmb.Text = "Administrator"
                 login.Password_txt.Text = "admin"

@@ -22,4 +22,17 @@ Public Class ProgramTests
                                        Assert.DoesNotContain(main.SandDockManager1.Documents, Function(d) d.Name = "CA000001")
                                    End Sub)
     End Sub
+
+    ' The first run on a computer with the local instance: the wizard creates database JalroBex from
+    ' the schema script, records the firewall exceptions, saves .\JALROBEX / JalroBex in settings.txt,
+    ' and the version check passes, so the login comes up and the main window opens.
+    <Fact>
+    Public Sub FirstStartCreatesTheDatabaseAndReachesTheLogin()
+        ProgramDriver.WhenOpens("Configuration Wizard", Sub(page) ProgramDriver.Click(page, "Next"))
+        ProgramDriver.RunFirstStart(fixture, Sub(main)
+                                                 Assert.Equal("Database=JalroBex|Server=.\JALROBEX|END", String.Join("|", File.ReadAllLines(ProgramDriver.SettingsFile)))
+                                                 Assert.Equal(2, File.ReadAllLines(Path.Combine(Windows.Forms.Application.StartupPath, "firewall.txt")).Length)
+                                                 Assert.Equal("Administrator", main.CurrentUser.AnalystName)
+                                             End Sub)
+    End Sub
 End Class
