@@ -126,6 +126,7 @@ Public Class frmFeedBack
     End Function
 
     Private Sub btnSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubmit.Click
+        If Check_Fields() = 0 Then Exit Sub
         HourGlass(True)
 
         Dim sentOK As Boolean
@@ -134,7 +135,7 @@ Public Class frmFeedBack
 
         sentOK = False
         Try
-            skyFeedback.LeaveFeedback("", Me.txtCompany.Text, Me.txtContact.Text, Me.txtPhone.Text, Me.txtEmail.Text, Me.txtComments.Text, Me.txtSuggestions.Text, "yes")
+            skyFeedback.LeaveFeedback("", Me.txtCompany.Text, Me.txtContact.Text, Me.txtPhone.Text, Me.txtEmail.Text, Me.txtComments.Text, Me.txtSuggestions.Text, IIf(optYes.Checked, "yes", "no"))
             ' This is reached only if LeaveFeedback returned. Only a WebException counts as a
             ' failed send; other exceptions propagate.
             sentOK = True

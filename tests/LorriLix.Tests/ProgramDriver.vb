@@ -98,14 +98,17 @@ Public Module ProgramDriver
                 Dim login = DirectCast(form, LorriLix.LoginForm)
                 login.Users_cmb.Text = "Administrator"
                 login.Password_txt.Text = "admin"
-                login.OK.PerformClick()
+                login.BeginInvoke(New MethodInvoker(AddressOf login.OK.PerformClick))
                 Return
             End If
             Dim awaited = answers.FirstOrDefault(Function(a) form.Text.StartsWith(a.Key) AndAlso form.Tag Is Nothing)
             If awaited.Value IsNot Nothing Then
                 answers.Remove(awaited)
                 form.Tag = "answered"
-                awaited.Value.Invoke(form)
+                ' Run from the message loop, not inside this tick, so a dialog that the answer opens
+                ' gets its own answer.
+                Dim answer = awaited.Value
+                form.BeginInvoke(New MethodInvoker(Sub() answer(form)))
                 Return
             End If
         Next

@@ -1,11 +1,22 @@
 ' The program as its user runs it (ProgramDriver): the main window after the login, and its tabs.
 <Collection("SQL Server")>
 Public Class ProgramTests
+    Implements IClassFixture(Of WebServicesFixture)
     Private ReadOnly fixture As SqlServerFixture
+    Private ReadOnly web As WebServicesFixture
 
-    Public Sub New(fixture As SqlServerFixture)
+    ' The web services' URL settings point at this class's web-service stand-in.
+    Public Sub New(fixture As SqlServerFixture, web As WebServicesFixture)
         Me.fixture = fixture
+        Me.web = web
+        For Each service In {"JalroBex_jalrobexerrorreport_ErrorReport", "JalroBex_com_jalrobex_www_Feedback", "JalroBex_jalrobexRegisterProduct_RegisterProduct"}
+            LorriLix.My.MySettings.Default(service) = LorriLix.My.MySettings.Default(service).ToString().Replace(":8088/", ":" & web.Port & "/")
+        Next
     End Sub
+
+    Private Function Submission(service As String) As String
+        Return File.ReadAllText(Directory.GetFiles(web.DataFolder, service & "-*.txt").Max())
+    End Function
 
     ' After the login the main window runs as Lite with the help start page; a call logged with
     ' New_call opens as the active tab of its manager, and closing the tab takes it out.
@@ -34,5 +45,66 @@ Public Class ProgramTests
                                                  Assert.Equal(2, File.ReadAllLines(Path.Combine(Windows.Forms.Application.StartupPath, "firewall.txt")).Length)
                                                  Assert.Equal("Administrator", main.CurrentUser.AnalystName)
                                              End Sub)
+    End Sub
+
+    ' Analyst 1, not yet registered, fills in the registration form that frmMain_Load shows: it is sent
+    ' to the registration service and the analyst is marked registered.
+    <Fact>
+    Public Sub RegistrationIsSentAndMarksTheAnalyst()
+        ProgramDriver.Run(fixture, Sub(main)
+                                       ProgramDriver.Execute(LorriLix.My.Settings.Database1ConnectionString, "UPDATE Users SET Registered = 0 WHERE User_ID = 1")
+                                       ProgramDriver.WhenOpens("Register JalroBex", Sub(form)
+                                                                                    ProgramDriver.Find(Of TextBox)(form, "txtCompany").Text = "Acme Ltd"
+                                                                                    ProgramDriver.Find(Of TextBox)(form, "txtEmail").Text = "jane@acme.test"
+                                                                                    ProgramDriver.Click(form, "Register")
+                                                                                End Sub)
+                                       ProgramDriver.WhenOpens("Registration Received", Sub(box) ProgramDriver.Click(box, "OK"))
+                                       Dim register As New LorriLix.frmRegister
+                                       register.ShowDialog()
+                                       Assert.True(main.CurrentUser.Registered)
+                                       Assert.Equal(True, ProgramDriver.Scalar(LorriLix.My.Settings.Database1ConnectionString, "SELECT Registered FROM Users WHERE User_ID = 1"))
+                                   End Sub)
+        Assert.Contains("strCompany: Acme Ltd" & vbLf, Submission("RegisterProduct"))
+    End Sub
+
+    ' Help > Leave Feedback: the mandatory fields are checked before anything is sent, and the
+    ' answer to "willing to pay" is sent as given.
+    <Fact>
+    Public Sub FeedbackChecksItsFieldsAndSendsTheAnswers()
+        ProgramDriver.Run(fixture, Sub(main)
+                                       ProgramDriver.WhenOpens("Tell us what you think", Sub(form)
+                                                                                         ProgramDriver.WhenOpens("Missing Field", Sub(box)
+                                                                                                                                     ProgramDriver.Click(box, "OK")
+                                                                                                                                     ProgramDriver.Find(Of TextBox)(form, "txtCompany").Text = "Acme Ltd"
+                                                                                                                                     ProgramDriver.Find(Of TextBox)(form, "txtContact").Text = "Jane Doe"
+                                                                                                                                     ProgramDriver.Find(Of TextBox)(form, "txtEmail").Text = "jane@acme.test"
+                                                                                                                                     ProgramDriver.Click(form, "Submit")
+                                                                                                                                 End Sub)
+                                                                                         ProgramDriver.WhenOpens("Feedback Received", Sub(box) ProgramDriver.Click(box, "OK"))
+                                                                                         ProgramDriver.Click(form, "Submit")
+                                                                                     End Sub)
+                                       main.LeaveFeedbackToolStripMenuItem.PerformClick()
+                                   End Sub)
+        Dim record = Submission("Feedback")
+        Assert.Contains("strCompany: Acme Ltd" & vbLf, record)
+        Assert.Contains("strPayFor: no" & vbLf, record)
+        Assert.Single(Directory.GetFiles(web.DataFolder, "Feedback-*.txt"))
+    End Sub
+
+    ' An unexpected error: its report is written to the ErrorReports folder, and Send Report sends it
+    ' through the error-report service.
+    <Fact>
+    Public Sub ErrorReportIsWrittenAndSent()
+        Dim failure As New InvalidOperationException("Something broke")
+        Dim reports = Path.Combine(Windows.Forms.Application.StartupPath, "ErrorReports")
+        If Directory.Exists(reports) Then Directory.Delete(reports, True)
+        LorriLix.ErrorHandling.WriteErrorReport(failure)
+        Assert.StartsWith("Something broke", File.ReadAllText(Directory.GetFiles(reports).Single()))
+        Using form As New LorriLix.frmErrorReport(failure)
+            form.Show()
+            ProgramDriver.Click(form, "Send Report")
+            ProgramDriver.Click(form, "Send Report")
+        End Using
+        Assert.Contains("ErrorMessage: Something broke" & vbLf, Submission("ErrorReport"))
     End Sub
 End Class

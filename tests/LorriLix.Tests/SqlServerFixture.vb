@@ -27,7 +27,7 @@ Public Class SqlServerFixture
         Loop
     End Sub
 
-    Private Shared Function FreePort() As Integer
+    Friend Shared Function FreePort() As Integer
         Dim probe As New TcpListener(Net.IPAddress.Loopback, 0)
         probe.Start()
         Dim free = CType(probe.LocalEndpoint, Net.IPEndPoint).Port

@@ -1,10 +1,10 @@
 Imports System.Diagnostics
 
-' Starts the web-service stand-in (stubs/WebServices) on 127.0.0.1:18088 with a fresh data folder.
+' Starts the web-service stand-in (stubs/WebServices) on a free port of 127.0.0.1 with a fresh data folder.
 Public Class WebServicesFixture
     Implements IDisposable
 
-    Public Const Port As Integer = 18088
+    Public ReadOnly Port As Integer = SqlServerFixture.FreePort()
     Public ReadOnly DataFolder As String = Path.Combine(Path.GetTempPath(), "lorrilix-ws-" & Guid.NewGuid().ToString("N"))
     Private standIn As Process
 
@@ -48,21 +48,9 @@ Public Class WebServicesTests
 
     Private Function NewFeedback() As LorriLix.jalrobexfeedback.Feedback
         Dim proxy As New LorriLix.jalrobexfeedback.Feedback()
-        proxy.Url = "http://127.0.0.1:" & WebServicesFixture.Port & "/Feedback.asmx"
+        proxy.Url = "http://127.0.0.1:" & fixture.Port & "/Feedback.asmx"
         Return proxy
     End Function
-
-    <Fact>
-    Public Sub LeaveFeedbackIsRecordedAndAnswersTrue()
-        Assert.True(NewFeedback().LeaveFeedback("", "Acme & Co", "Ann Lee", "555 0100", "ann@acme.test", "Works well", "More reports", "yes"))
-
-        Dim record As String = File.ReadAllText(Directory.GetFiles(fixture.DataFolder, "Feedback-*.txt").Single())
-        For Each line As String In {"Service: Feedback", "strFeedback: ", "strCompany: Acme & Co", "strContact: Ann Lee",
-                                    "strPhone: 555 0100", "strEmail: ann@acme.test", "strComments: Works well",
-                                    "strSuggestions: More reports", "strPayFor: yes"}
-            Assert.Contains(line & vbLf, record)
-        Next
-    End Sub
 
     <Fact>
     Public Sub StoppedServiceRaisesWebException()
