@@ -244,9 +244,9 @@ Public Class ContStats
         Select Case intColumn
             Case 1
                 If intRow = 0 Then
-                    lblFilter.Text = CallsView.Count.ToString & " calls open as at " & "(" & CStr(DateAdd(DateInterval.Day, 1, DateTo.Value.Date)) & ")" & " for All " & strFilter & "s"
+                    lblFilter.Text = CallsView.Count.ToString & " calls open as at " & "(" & CStr(DateAdd(DateInterval.Day, -1, DateFrom.Value.Date)) & ")" & " for All " & strFilter & "s"
                 Else
-                    lblFilter.Text = CallsView.Count.ToString & " calls open as at " & "(" & CStr(DateTo.Value.Date) & ")" & " for " & TypeName
+                    lblFilter.Text = CallsView.Count.ToString & " calls open as at " & "(" & CStr(DateAdd(DateInterval.Day, -1, DateFrom.Value.Date)) & ")" & " for " & TypeName
                 End If
             Case 3
                 If intRow = 0 Then
