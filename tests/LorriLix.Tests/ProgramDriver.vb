@@ -11,6 +11,8 @@ Imports System.Windows.Forms
 Public Module ProgramDriver
     Private ReadOnly answers As New List(Of KeyValuePair(Of String, Action(Of Form)))
     Private errorReport As String
+    ' The forms answered while they show; a default instance shown again is answered again.
+    Private ReadOnly answered As New HashSet(Of Form)
 
     Public Sub Run(fixture As SqlServerFixture, job As Action(Of LorriLix.frmMain))
         Dim connection As New SqlConnectionStringBuilder(fixture.NewDatabase())
@@ -21,9 +23,10 @@ Public Module ProgramDriver
     ' A first run: no settings.txt, and the local instance's service (MSSQL$JALROBEX, through the
     ' service manager stand-in) is the fixture's server, which answers the SQL Server Browser for
     ' .\JALROBEX. netsh (stubs/bin) records the firewall exceptions in the program's folder.
-    Public Sub RunFirstStart(fixture As SqlServerFixture, job As Action(Of LorriLix.frmMain))
+    ' Without localInstance, no such service is installed.
+    Public Sub RunFirstStart(job As Action(Of LorriLix.frmMain), Optional localInstance As Boolean = True)
         If File.Exists(SettingsFile) Then File.Delete(SettingsFile)
-        Environment.SetEnvironmentVariable("MSSQL_JALROBEX", SqlServerFixture.Port & " mono")
+        If localInstance Then Environment.SetEnvironmentVariable("MSSQL_JALROBEX", SqlServerFixture.Port & " mono")
         Environment.SetEnvironmentVariable("PATH", Path.GetFullPath(Path.Combine(Application.StartupPath, "../../../../../stubs/bin")) & ":" & Environment.GetEnvironmentVariable("PATH"))
         Environment.CurrentDirectory = Application.StartupPath
         If File.Exists("firewall.txt") Then File.Delete("firewall.txt")
@@ -84,15 +87,16 @@ Public Module ProgramDriver
 
     ' Answers the login, fails on an error report, and gives each awaited dialog its answer.
     Private Sub Answer(poller As Windows.Forms.Timer)
+        answered.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)
         For Each form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not form.Visible Then Continue For
+            If Not form.Visible OrElse answered.Contains(form) Then Continue For
             If TypeOf form Is LorriLix.frmErrorReport Then
                 poller.Stop()
                 Dim reports = Path.Combine(Application.StartupPath, "ErrorReports")
                 errorReport = If(Directory.Exists(reports), File.ReadAllText(Directory.GetFiles(reports).Max()), "(no file)")
                 Return
-            ElseIf TypeOf form Is LorriLix.LoginForm AndAlso form.Tag Is Nothing Then
-                form.Tag = "answered"
+            ElseIf TypeOf form Is LorriLix.LoginForm Then
+                answered.Add(form)
                 ' Analyst 1 is registered and has given feedback, so neither form comes up.
                 Execute(LorriLix.My.Settings.Database1ConnectionString, "UPDATE Users SET Registered = 1, ShowFeedback = 1 WHERE User_ID = 1")
                 Dim login = DirectCast(form, LorriLix.LoginForm)
@@ -101,10 +105,10 @@ Public Module ProgramDriver
                 login.BeginInvoke(New MethodInvoker(AddressOf login.OK.PerformClick))
                 Return
             End If
-            Dim awaited = answers.FirstOrDefault(Function(a) form.Text.StartsWith(a.Key) AndAlso form.Tag Is Nothing)
+            Dim awaited = answers.FirstOrDefault(Function(a) (form.Text.StartsWith(a.Key) OrElse form.GetType().Name = a.Key))
             If awaited.Value IsNot Nothing Then
                 answers.Remove(awaited)
-                form.Tag = "answered"
+                answered.Add(form)
                 ' Run from the message loop, not inside this tick, so a dialog that the answer opens
                 ' gets its own answer.
                 Dim answer = awaited.Value
@@ -114,7 +118,8 @@ Public Module ProgramDriver
         Next
     End Sub
 
-    ' The next dialog or message box whose caption starts with this text gets this answer.
+    ' The next dialog or message box whose caption starts with this text, or whose class has this
+    ' name, gets this answer.
     Public Sub WhenOpens(caption As String, answer As Action(Of Form))
         answers.Add(New KeyValuePair(Of String, Action(Of Form))(caption, answer))
     End Sub

@@ -40,7 +40,7 @@ Public Class ProgramTests
     <Fact>
     Public Sub FirstStartCreatesTheDatabaseAndReachesTheLogin()
         ProgramDriver.WhenOpens("Configuration Wizard", Sub(page) ProgramDriver.Click(page, "Next"))
-        ProgramDriver.RunFirstStart(fixture, Sub(main)
+        ProgramDriver.RunFirstStart(Sub(main)
                                                  Assert.Equal("Database=JalroBex|Server=.\JALROBEX|END", String.Join("|", File.ReadAllLines(ProgramDriver.SettingsFile)))
                                                  Assert.Equal(2, File.ReadAllLines(Path.Combine(Windows.Forms.Application.StartupPath, "firewall.txt")).Length)
                                                  Assert.Equal("Administrator", main.CurrentUser.AnalystName)
@@ -106,5 +106,45 @@ Public Class ProgramTests
             ProgramDriver.Click(form, "Send Report")
         End Using
         Assert.Contains("ErrorMessage: Something broke" & vbLf, Submission("ErrorReport"))
+    End Sub
+
+    ' A first run with no local instance: the wizard asks for the server and database; an unknown
+    ' server fails the connection test, Change Connection asks again, and a good one reaches the login.
+    <Fact>
+    Public Sub FirstStartWithoutLocalInstanceAsksForTheConnection()
+        Dim database As New Data.SqlClient.SqlConnectionStringBuilder(fixture.NewDatabase())
+        ProgramDriver.WhenOpens("ConfigWizConnectionString", Sub(page)
+                                                            ProgramDriver.Find(Of TextBox)(page, "txtServer").Text = "127.0.0.1,1"
+                                                            ProgramDriver.Find(Of TextBox)(page, "txtDatabase").Text = database.InitialCatalog
+                                                            ProgramDriver.Click(page, "Next")
+                                                        End Sub)
+        ProgramDriver.WhenOpens("ConfigWizConnectionFailed", Sub(page) ProgramDriver.Click(page, "Change Connection"))
+        ProgramDriver.WhenOpens("ConfigWizConnectionString", Sub(page)
+                                                            ProgramDriver.Find(Of TextBox)(page, "txtServer").Text = database.DataSource
+                                                            ProgramDriver.Click(page, "Next")
+                                                        End Sub)
+        ProgramDriver.RunFirstStart(Sub(main)
+                                        Assert.Contains("Server=" & database.DataSource, File.ReadAllLines(ProgramDriver.SettingsFile))
+                                        Assert.Equal("JalroBex Lite", main.Text)
+                                    End Sub, localInstance:=False)
+    End Sub
+
+    ' The login refuses an analyst who is logged in on another machine; closing the main window logs
+    ' the analyst out.
+    <Fact>
+    Public Sub LoginRefusesAnotherMachineAndExitLogsOut()
+        Dim connection = ""
+        ProgramDriver.Run(fixture, Sub(main)
+                                       connection = LorriLix.My.Settings.Database1ConnectionString
+                                       Assert.Equal(True, ProgramDriver.Scalar(connection, "SELECT Connected FROM Users WHERE User_ID = 1"))
+                                       ProgramDriver.Execute(connection, "UPDATE Users SET MachineName = 'OTHERPC' WHERE User_ID = 1")
+                                       Dim login As New LorriLix.LoginForm
+                                       ProgramDriver.WhenOpens("Login Failed", Sub(box)
+                                                                                   ProgramDriver.Click(box, "OK")
+                                                                                   login.Close()
+                                                                               End Sub)
+                                       login.ShowDialog()
+                                   End Sub)
+        Assert.Equal(False, ProgramDriver.Scalar(connection, "SELECT Connected FROM Users WHERE User_ID = 1"))
     End Sub
 End Class
