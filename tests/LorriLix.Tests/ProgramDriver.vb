@@ -89,7 +89,7 @@ Public Module ProgramDriver
     Private Sub Answer(poller As Windows.Forms.Timer)
         answered.RemoveWhere(Function(f) f.IsDisposed OrElse Not f.Visible)
         For Each form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not form.Visible OrElse answered.Contains(form) Then Continue For
+            If form.InvokeRequired OrElse Not form.Visible OrElse answered.Contains(form) Then Continue For
             If TypeOf form Is LorriLix.frmErrorReport Then
                 poller.Stop()
                 Dim reports = Path.Combine(Application.StartupPath, "ErrorReports")

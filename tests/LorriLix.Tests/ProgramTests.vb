@@ -147,4 +147,19 @@ Public Class ProgramTests
                                    End Sub)
         Assert.Equal(False, ProgramDriver.Scalar(connection, "SELECT Connected FROM Users WHERE User_ID = 1"))
     End Sub
+
+    ' Help > Help opens the start page again in a tab of its own; View > Toolbar and Status Bar hide
+    ' and show the bars.
+    <Fact>
+    Public Sub HelpReopensAndViewHidesTheBars()
+        ProgramDriver.Run(fixture, Sub(main)
+                                       main.HelpToolStripMenuItem.PerformClick()
+                                       Assert.Equal(2, main.SandDockManager1.Documents.Count(Function(d) d.Text = "Help"))
+                                       Assert.Contains("Welcome to JalroBex", ProgramDriver.Find(Of RichTextBox)(main.SandDockManager1.ActiveTabbedDocument, "txtHelp").Text)
+                                       main.ToolBarToolStripMenuItem.PerformClick()
+                                       main.StatusBarToolStripMenuItem.PerformClick()
+                                       Assert.False(main.ToolStrip.Visible)
+                                       Assert.False(main.StatusStrip.Visible)
+                                   End Sub)
+    End Sub
 End Class
