@@ -97,6 +97,9 @@ Partial Public Class ContCustomer
         Dim thedock As DockControl
         Dim GUIDDETS As Guid
 
+        ' Under Mono a bound combo box selects the first item of its list once the tab joins the
+        ' main form; this puts the customer's group, SLA and custom values back into the controls.
+        Me.BindingSource1.ResetBindings(False)
         Me.SandDockManager1.Renderer = New TD.SandDock.Rendering.Office2003Renderer()
         System.Windows.Forms.ToolStripManager.VisualStylesEnabled = True
 
