@@ -528,12 +528,12 @@ Public Class ContComms
                 ' The old file is deleted first because WriteAllText is called in append mode, so
                 ' the file holds only this run's failures. Each line lists ID, name, address and
                 ' the error message.
-                If My.Computer.FileSystem.FileExists("C:\EmailsFailed.txt") Then
-                    My.Computer.FileSystem.DeleteFile("C:\EmailsFailed.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+                If My.Computer.FileSystem.FileExists("\EmailsFailed.txt") Then
+                    My.Computer.FileSystem.DeleteFile("\EmailsFailed.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
                 End If
-                My.Computer.FileSystem.WriteAllText("C:\EmailsFailed.txt", strFailed, True)
+                My.Computer.FileSystem.WriteAllText("\EmailsFailed.txt", strFailed, True)
                 If MsgBox("There were " & Str(intFailed) & " email(s), that were not sent. Do you wish to view these emails?", MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNo, "Emails Failed") = MsgBoxResult.Yes Then
-                    System.Diagnostics.Process.Start("C:\EmailsFailed.txt")
+                    System.Diagnostics.Process.Start("\EmailsFailed.txt")
                 End If
 
                 MsgBox(Trim(Str(intTotal)) & " email(s) sent successfully", MsgBoxStyle.Information, "Emails Sent")
@@ -552,9 +552,9 @@ Public Class ContComms
         Do
             If CustomersDataGrid.SelectedRows.Count > 0 Then
                 If CustomersDataGrid.SelectedRows.Count > 1 Then
-                    CustomersDataGrid.Rows.RemoveAt(CustomersDataGrid.SelectedRows(0).Index)
+                    CustomersDataGrid.SelectedRows(0).DataBoundItem.Delete()
                 Else
-                    CustomersDataGrid.Rows.RemoveAt(CustomersDataGrid.SelectedRows(0).Index)
+                    CustomersDataGrid.SelectedRows(0).DataBoundItem.Delete()
                     Count_lbl.Text = CustomersView.Count & " customers"
                     Exit Do
                 End If
