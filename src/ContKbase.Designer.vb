@@ -163,7 +163,7 @@ Partial Class ContKbase
         Me.MegaDataGridView2.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle6
         Me.MegaDataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MegaDataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.AttachNameDataGridViewTextBoxColumn})
-        Me.MegaDataGridView2.DataSource = Me.AttachmentsBindingSource1
+        Me.MegaDataGridView2.DataSource = Me.AttachmentsBindingSource
         Me.MegaDataGridView2.Location = New System.Drawing.Point(18, 36)
         Me.MegaDataGridView2.MultiSelect = False
         Me.MegaDataGridView2.Name = "MegaDataGridView2"

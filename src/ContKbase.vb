@@ -48,6 +48,7 @@ Public Class ContKbase
         If bNew = True Then
             ' A new article records the current user and time as both creator and amender.
             KbaseTableAdapter.Update_Kbase(KB_ID, txtHeading.Text, txtDescription.Text, "", frmMain.CurrentUser.AnalystName, Now, frmMain.CurrentUser.AnalystName, Now)
+            bNew = False
         Else
             ' Current is Nothing when FillByKbaseID found no row for KB_ID, meaning the article
             ' was removed elsewhere. The tab then closes without saving.

@@ -175,8 +175,8 @@ Public Class frmEmail
                 smtpMail.UseDefaultCredentials = False
 
                 Mailmsg.From = New System.Net.Mail.MailAddress(txtFrom.Text)
-                ' The recipient is cleared after a successful Send, so sending again from the same
-                ' window does not add the address twice.
+                ' The recipient and attachments are cleared after a successful Send, so sending again
+                ' from the same window does not add them twice.
                 Mailmsg.To.Add(strEmail)
 
                 Mailmsg.Subject = txtSubject.Text
@@ -215,6 +215,7 @@ Public Class frmEmail
 
                 smtpMail.Send(Mailmsg)
                 Mailmsg.To.Clear()
+                Mailmsg.Attachments.Clear()
 
                 ' The row is written only after Send succeeds, stamped with the current time.
                 ' Clearing bNew afterwards keeps Cancel from deleting a sent email.
