@@ -95,6 +95,29 @@ Public Class CommsJobTests
         End Using
     End Sub
 
+    ' Lite: with 100 emails in the history, Send says so and asks nothing more.
+    <Fact>
+    Public Sub LiteSendsNoMoreThan100Emails()
+        ProgramDriver.Run(fixture, Sub(main)
+                                       Dim db = LorriLix.My.Settings.Database1ConnectionString
+                                       Dim id = NewCustomer("Acme")
+                                       For i = 1 To 100
+                                           ProgramDriver.Execute(db, "INSERT INTO EmailHistory (CustID, Subject) VALUES (" & id & ", 'Old')")
+                                       Next
+                                       main.mvarEmail = New LorriLix.Email(True, "127.0.0.1", False, "", "", "25", "helpdesk@example.com")
+                                       main.ToolStripComms.PerformClick()
+                                       Dim comms = DirectCast(main.SandDockManager1.ActiveTabbedDocument, LorriLix.ContComms)
+                                       Dim told = False
+                                       ProgramDriver.WhenOpens("LorriLix", Sub(box)
+                                                                               told = True
+                                                                               ProgramDriver.Click(box, "OK")
+                                                                           End Sub)
+                                       comms.ToolStripSend.PerformClick()
+                                       Assert.True(told)
+                                       Assert.Equal(100, CInt(ProgramDriver.Scalar(db, "SELECT COUNT(*) FROM EmailHistory")))
+                                   End Sub)
+    End Sub
+
     ' A new email from a customer's Email History tab is sent to that customer and saved; sent
     ' again, it carries its attachment once.
     <Fact>
