@@ -93,6 +93,7 @@ Partial Class frmAddLink
         'Filter_txt
         '
         Me.Filter_txt.Name = "Filter_txt"
+        Me.Filter_txt.AutoSize = False
         Me.Filter_txt.Size = New System.Drawing.Size(250, 25)
         '
         'count_lbl

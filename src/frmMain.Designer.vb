@@ -419,6 +419,7 @@ Partial Class frmMain
         Me.txtOpenCall.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtOpenCall.MaxLength = 6
         Me.txtOpenCall.Name = "txtOpenCall"
+        Me.txtOpenCall.AutoSize = False
         Me.txtOpenCall.Size = New System.Drawing.Size(100, 35)
         '
         'ToolStripLabel1
@@ -434,6 +435,7 @@ Partial Class frmMain
         Me.txtOpenCustomer.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtOpenCustomer.MaxLength = 6
         Me.txtOpenCustomer.Name = "txtOpenCustomer"
+        Me.txtOpenCustomer.AutoSize = False
         Me.txtOpenCustomer.Size = New System.Drawing.Size(100, 35)
         '
         'ToolStripLabel2
