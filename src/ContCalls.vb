@@ -2,9 +2,10 @@ Imports System.Drawing.Color
 
 Public Class ContCalls
     Dim CorrectColor As Drawing.Color
-    Dim GreenImage As Icon = My.Resources.BALL_GREEN_
-    Dim AmberImage As Icon = My.Resources.BALL_YELLOW_
-    Dim RedImage As Icon = My.Resources.BALL_RED_
+    ' The traffic lights are icons; the grid's image column (under Mono) paints only images.
+    Dim GreenImage As Image = My.Resources.BALL_GREEN_.ToBitmap
+    Dim AmberImage As Image = My.Resources.BALL_YELLOW_.ToBitmap
+    Dim RedImage As Image = My.Resources.BALL_RED_.ToBitmap
 
     Dim imgLoggedOn As Image = My.Resources.LED_Square_Green
     Dim imgNotLoggedOn As Image = My.Resources.LED_Square_Red
@@ -392,14 +393,14 @@ Public Class ContCalls
 
             Dim startDate As Date
             startDate = Date.Now()
-            Elapsed_Time = DateDiff(DateInterval.Hour, DataGrid_calls.Rows(e.RowIndex).Cells(DataGrid_calls.Columns("CALLLOGGEDDATE").Index).Value, Date.Now())
+            Elapsed_Time = DateDiff(DateInterval.Hour, DataGrid_calls.Rows(e.RowIndex).Cells(DataGrid_calls.Columns("CallLoggedDate").Index).Value, Date.Now())
 
             Dim timeSpan As TimeSpan
             Dim endDate As Date
             Dim h2 As String
             Dim strHours As String
             Dim strMinutes As String
-            endDate = CType(DataGrid_calls.Rows(e.RowIndex).Cells(DataGrid_calls.Columns("CALLLOGGEDDATE").Index).Value, DateTime)
+            endDate = CType(DataGrid_calls.Rows(e.RowIndex).Cells(DataGrid_calls.Columns("CallLoggedDate").Index).Value, DateTime)
 
             timeSpan = startDate.Subtract(endDate)
             h2 = timeSpan.Days().ToString
@@ -413,26 +414,26 @@ Public Class ContCalls
             Elapsed_Time = (CDbl(h2) * 24) + CDbl(strHours) + (CDbl(strMinutes) / 60)
 
             If Elapsed_Time > 0 Then
-                BadSla = IsDBNull(DataGrid_calls.Rows(e.RowIndex).Cells(DataGrid_calls.Columns("SLAHOURS").Index).Value)
+                BadSla = IsDBNull(DataGrid_calls.Rows(e.RowIndex).Cells(DataGrid_calls.Columns("slahours").Index).Value)
                 If Not BadSla Then
                     ' Share of the SLA still left: 27.5 hours against 40 gives 1 - 0.6875 = 0.3125
                     ' (green), 32 of 40 gives 0.2 (amber), and 40 or more gives 0 or less (red).
-                    Rip_overdue = 1 - (Elapsed_Time / DataGrid_calls.Rows(e.RowIndex).Cells(DataGrid_calls.Columns("SLAHOURS").Index).Value)
+                    Rip_overdue = 1 - (Elapsed_Time / DataGrid_calls.Rows(e.RowIndex).Cells(DataGrid_calls.Columns("slahours").Index).Value)
                 Else
                     ' A call with no SLA hours counts as overdue and shows red.
                     Rip_overdue = 0
                 End If
                 If Rip_overdue <= 0 Then
-                    DataGrid_calls.Rows(e.RowIndex).Cells(DataGrid_calls.Columns("TRAFFIC").Index).Value = RedImage
+                    DataGrid_calls.Rows(e.RowIndex).Cells(DataGrid_calls.Columns("Traffic").Index).Value = RedImage
                 ElseIf Rip_overdue < 0.25 Then
-                    DataGrid_calls.Rows(e.RowIndex).Cells(DataGrid_calls.Columns("TRAFFIC").Index).Value = AmberImage
+                    DataGrid_calls.Rows(e.RowIndex).Cells(DataGrid_calls.Columns("Traffic").Index).Value = AmberImage
                 Else
-                    DataGrid_calls.Rows(e.RowIndex).Cells(DataGrid_calls.Columns("TRAFFIC").Index).Value = GreenImage
+                    DataGrid_calls.Rows(e.RowIndex).Cells(DataGrid_calls.Columns("Traffic").Index).Value = GreenImage
                 End If
 
             Else
                 ' A logged date at or after the current time shows green.
-                DataGrid_calls.Rows(e.RowIndex).Cells(DataGrid_calls.Columns("TRAFFIC").Index).Value = GreenImage
+                DataGrid_calls.Rows(e.RowIndex).Cells(DataGrid_calls.Columns("Traffic").Index).Value = GreenImage
             End If
         End If
     End Sub
