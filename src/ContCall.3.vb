@@ -169,6 +169,10 @@ Partial Public Class ContCall
         Me.Get_calls_by_CustIDTableAdapter.Fill(Me.DsCall.Get_calls_by_CustID, iCustid)
         Me.Get_IssueGroupsTableAdapter.Fill(Me.DsCall.Get_IssueGroups)
         Me.Get_IssuesTableAdapter.Fill(Me.DsCall.Get_Issues)
+        ' Under Mono a BindingSource over a relation of another BindingSource finds the relation only
+        ' while the parent has rows, so the issue list is bound to it again once they are filled.
+        Me.GetIssueGroupsGetIssuesBindingSource1.DataMember = ""
+        Me.GetIssueGroupsGetIssuesBindingSource1.DataMember = "Get_IssueGroups_Get_Issues"
         Me.CallgroupsTableAdapter.Fill(Me.DsCall.Callgroups)
 
         Me.CallUsersTableAdapter.Fill(Me.DsCall.CallUsers)

@@ -1276,8 +1276,8 @@ GO
 -- calls refer to (customer group 1, issue group 1 and issue 1), e-mail settings row 1, licence row 1
 -- with empty keys (Lite) and the report catalogue.
 INSERT INTO Groups (Group_Name) VALUES ('Administrators')
-INSERT INTO Users (User_Name, Password, Group_ID, Connected, ShowStart, Registered, ShowFeedback)
-VALUES ('Administrator', 'admin', 1, 0, 1, 0, 0)
+INSERT INTO Users (User_Name, Password, Email, Group_ID, Connected, ShowStart, Registered, ShowFeedback)
+VALUES ('Administrator', 'admin', '', 1, 0, 1, 0, 0)
 INSERT INTO Status (StatusName) VALUES ('Closed')
 INSERT INTO Status (StatusName) VALUES ('Open')
 INSERT INTO SEVERITIES (Severity_Name, ColourID) VALUES ('Low', 3)
