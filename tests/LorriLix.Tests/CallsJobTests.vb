@@ -1,0 +1,158 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+
+' The calls jobs as their user does them (ProgramDriver): the calls list, a new call edited and saved,
+' Find Call, notes, closing and re-opening, reassigning, links and Refresh Data.
+<Collection("SQL Server")>
+Public Class CallsJobTests
+    Private ReadOnly fixture As SqlServerFixture
+
+    Public Sub New(fixture As SqlServerFixture)
+        Me.fixture = fixture
+    End Sub
+
+    Private Shared Function Db(sql As String) As Object
+        Return ProgramDriver.Scalar(LorriLix.My.Settings.Database1ConnectionString, sql)
+    End Function
+
+    ' A call for a new customer, logged as Create Call does, in its tab.
+    Private Shared Function NewCall(main As LorriLix.frmMain) As LorriLix.ContCall
+        main.New_call(CInt(Db("NewCustomer")), "", "1", 0, True)
+        Return DirectCast(main.SandDockManager1.ActiveTabbedDocument, LorriLix.ContCall)
+    End Function
+
+    ' What the user types goes to the focused control; a tool strip click leaves the focus there.
+    Private Shared Sub Type(tab As LorriLix.ContCall, box As Control, text As String)
+        box.Focus()
+        box.Text = text
+    End Sub
+
+    Private Shared Sub Raise(target As Object, method As String, e As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
+    End Sub
+
+    ' The list paints its traffic lights, finds the typed text by column, and Refresh Data brings in
+    ' a call logged since.
+    <Fact>
+    Public Sub CallsListShowsLightsFindsColumnHitsAndRefreshes()
+        ProgramDriver.Run(fixture, Sub(main)
+                                       Dim tab = NewCall(main)
+                                       Type(tab, tab.txtCallHeading, "Printer jams")
+                                       tab.cmdSaveClose.PerformClick()
+                                       main.mnuCalls.PerformClick()
+                                       Dim calls = DirectCast(main.SandDockManager1.ActiveTabbedDocument, LorriLix.ContCalls)
+                                       Assert.StartsWith("0 Days", calls.DataGrid_calls.Rows(0).Cells("Elapsed").FormattedValue.ToString())
+                                       Assert.IsAssignableFrom(Of Drawing.Image)(calls.DataGrid_calls.Rows(0).Cells("Traffic").Value)
+                                       Assert.True(calls.Filter_txt.Width > 0)
+                                       calls.Filter_txt.Text = "jams"
+                                       calls.btnRunFilter.PerformClick()
+                                       Assert.Contains(calls.Selected_results.Items.Cast(Of ToolStripItem)(), Function(i) i.Text = "CallHeading ( 1)")
+                                       Db("INSERT INTO Calls (CustomerID, ContactID, SeverityID, StatusID, CallHeading, CallLoggedDate, CallAnalystID, CallGroupID, SLAHours) VALUES (1, 0, 1, 1, 'Later', GETDATE(), 1, 1, 40)")
+                                       calls.Filter_txt.Text = ""
+                                       main.RefreshData.PerformClick()
+                                       Assert.Equal(2, calls.DataGrid_calls.Rows.Count)
+                                   End Sub)
+    End Sub
+
+    ' Heading and description typed, severity changed (its SLA hours follow) and saved with the
+    ' description still focused; closing a new call unsaved asks, and No removes it.
+    <Fact>
+    Public Sub NewCallIsSavedWithWhatIsTypedAndDiscardedUnsaved()
+        ProgramDriver.Run(fixture, Sub(main)
+                                       Dim tab = NewCall(main)
+                                       Type(tab, tab.txtCallHeading, "Printer jams")
+                                       Type(tab, tab.txtCallDescription, "Floor 2")
+                                       Assert.True(tab.cboPriority.Focus())
+                                       tab.cboPriority.SelectedIndex = 2
+                                       Raise(tab.cboPriority, "OnSelectionChangeCommitted", EventArgs.Empty)
+                                       tab.cmdSaveCall.PerformClick()
+                                       Assert.Equal("Floor 2", Db("SELECT CallDesc FROM Calls WHERE CallHeading = 'Printer jams' AND SeverityID = 3"))
+                                       Assert.Equal(4, Db("SELECT SLAHours FROM Calls"))
+                                       tab.Close()
+                                       Dim discarded = NewCall(main)
+                                       Type(discarded, discarded.txtCallHeading, "Never mind")
+                                       ProgramDriver.WhenOpens("Unsaved Changes", Sub(box) ProgramDriver.Click(box, "No"))
+                                       discarded.Close()
+                                       Assert.Equal(1, Db("SELECT COUNT(*) FROM Calls"))
+                                   End Sub)
+    End Sub
+
+    ' A call number typed in the toolbar's Find Call box and Enter open that call's tab.
+    <Fact>
+    Public Sub FindCallBoxOpensTheCall()
+        ProgramDriver.Run(fixture, Sub(main)
+                                       NewCall(main).Close()
+                                       main.txtOpenCall.Text = "1"
+                                       Raise(main.txtOpenCall.TextBox, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                                       Assert.Equal("CA000001", main.SandDockManager1.ActiveTabbedDocument.Name)
+                                   End Sub)
+    End Sub
+
+    ' Add Note stores a blank note at once; Edit and Update Note store its text.
+    <Fact>
+    Public Sub NoteIsAddedAndEdited()
+        ProgramDriver.Run(fixture, Sub(main)
+                                       Dim tab = NewCall(main)
+                                       tab.btnAddNote.PerformClick()
+                                       tab.txtNoteDescription.Text = "Rollers cleaned"
+                                       tab.btnUpdateNote.PerformClick()
+                                       tab.btnEditnote.PerformClick()
+                                       tab.txtNoteDescription.Text = "Drum replaced"
+                                       tab.btnUpdateNote.PerformClick()
+                                       Assert.Equal("Drum replaced", Db("SELECT NoteDescription FROM Call_Notes WHERE Call_ID = 1"))
+                                   End Sub)
+    End Sub
+
+    ' Close Call stamps the closure with the notes typed; Re-open clears it and refills the call
+    ' (the issue list is bound again).
+    <Fact>
+    Public Sub CallIsClosedAndReopened()
+        ProgramDriver.Run(fixture, Sub(main)
+                                       Dim tab = NewCall(main)
+                                       tab.cmdCloseCall.PerformClick()
+                                       Type(tab, tab.txtCallClosureNotes, "Fixed")
+                                       tab.cmdSaveCall.PerformClick()
+                                       Assert.Equal("Fixed", Db("SELECT CallClosureNotes FROM Calls WHERE StatusID = 0 AND CallClosureAnalystID = 1 AND CallClosureDate IS NOT NULL"))
+                                       ProgramDriver.WhenOpens("Re-open?", Sub(box) ProgramDriver.Click(box, "Yes"))
+                                       tab.cmdReopenCall.PerformClick()
+                                       Assert.Equal(1, Db("SELECT StatusID FROM Calls WHERE CallClosureDate IS NULL"))
+                                       Assert.Equal("General", tab.cboIssue.Text)
+                                   End Sub)
+    End Sub
+
+    ' Reassigning in the call tab saves the analyst and, with e-mail on, offers to tell them; analyst 1
+    ' has no address (an empty one), which the program says.
+    <Fact>
+    Public Sub CallIsReassignedAndTheAnalystWithoutAddressIsSaidSo()
+        ProgramDriver.Run(fixture, Sub(main)
+                                       NewCall(main).Close()
+                                       Db("INSERT INTO Users (User_Name, Password, Group_ID, Connected) VALUES ('Bob', 'bob', 1, 0)")
+                                       Db("UPDATE Calls SET CallAnalystID = 2")
+                                       main.Open_call(1)
+                                       Dim tab = DirectCast(main.SandDockManager1.ActiveTabbedDocument, LorriLix.ContCall)
+                                       main.mvarEmail = New LorriLix.Email(True, "127.0.0.1", False, "", "", "25", "")
+                                       Dim told = False
+                                       ProgramDriver.WhenOpens("LorriLix", Sub(box) ProgramDriver.Click(box, "Yes"))
+                                       ProgramDriver.WhenOpens("Email Analyst?", Sub(box) ProgramDriver.Click(box, "Yes"))
+                                       ProgramDriver.WhenOpens("No Email Found", Sub(box)
+                                                                                   told = True
+                                                                                   ProgramDriver.Click(box, "OK")
+                                                                               End Sub)
+                                       DirectCast(tab.mnuReassign.DropDownItems(0), ToolStripMenuItem).DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = "Administrator").PerformClick()
+                                       Assert.True(told)
+                                       Assert.Equal(1, Db("SELECT CallAnalystID FROM Calls"))
+                                   End Sub)
+    End Sub
+
+    ' Add Link > Customer offers the customers; OK links the chosen one to the call.
+    <Fact>
+    Public Sub CustomerIsLinkedToTheCall()
+        ProgramDriver.Run(fixture, Sub(main)
+                                       Dim tab = NewCall(main)
+                                       ProgramDriver.WhenOpens("Add Link", Sub(dialog) ProgramDriver.Click(dialog, "OK"))
+                                       tab.mnuLinkCustomer.PerformClick()
+                                       Assert.Equal(1, Db("SELECT ID FROM Links WHERE CallID = 1 AND Type = 'CUST'"))
+                                       Assert.Equal(1, tab.LinksBindingSource.Count)
+                                   End Sub)
+    End Sub
+End Class
