@@ -98,7 +98,8 @@ Public Class ContCalls
                 frmMain.RefreshCalls()
                 If frmMain.mvarEmail.UseEmail Then
                     If MsgBox("Do you wish to email " & CType(Sender, ToolStripMenuItem).Text & " to let them know they have a call assigned to them?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Email Analyst?") = MsgBoxResult.Yes Then
-                        EmailUser(UserID, DataGrid_calls.SelectedRows(0).Cells("paddedcallid").Value)
+                        ' The list was refreshed above, so the selected row may be another call now.
+                        EmailUser(UserID, Format(CallID, "000000"))
                     End If
                 End If
             End If

@@ -144,6 +144,49 @@ Public Class CallsJobTests
                                    End Sub)
     End Sub
 
+    ' Reassigning the second call of the list e-mails its new analyst that call's number, though the
+    ' refreshed list has the first row selected again.
+    <Fact>
+    Public Sub ListReassignEmailsTheAnalystTheReassignedCall()
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Dim mail As String = ""
+        Dim sink = Threading.Tasks.Task.Run(Sub()
+                                                 Using client = listener.AcceptTcpClient(), stream = client.GetStream(), reader As New IO.StreamReader(stream), writer As New IO.StreamWriter(stream) With {.AutoFlush = True, .NewLine = vbCrLf}
+                                                     writer.WriteLine("220 sink")
+                                                     Dim line = reader.ReadLine()
+                                                     Do Until line Is Nothing OrElse line.StartsWith("QUIT")
+                                                         If line = "DATA" Then
+                                                             writer.WriteLine("354 go on")
+                                                             Do Until line = "."
+                                                                 line = reader.ReadLine()
+                                                                 mail &= line & vbLf
+                                                             Loop
+                                                         End If
+                                                         writer.WriteLine("250 ok")
+                                                         line = reader.ReadLine()
+                                                     Loop
+                                                     writer.WriteLine("221 bye")
+                                                 End Using
+                                             End Sub)
+        ProgramDriver.Run(fixture, Sub(main)
+                                       Db("INSERT INTO Users (User_Name, Password, Email, Group_ID, Connected) VALUES ('Bob', 'bob', 'bob@example.test', 1, 0)")
+                                       NewCall(main).cmdSaveClose.PerformClick()
+                                       NewCall(main).cmdSaveClose.PerformClick()
+                                       main.mvarEmail = New LorriLix.Email(True, "127.0.0.1", False, "", "", CStr(CType(listener.LocalEndpoint, Net.IPEndPoint).Port), "help@example.test")
+                                       main.mnuCalls.PerformClick()
+                                       Dim calls = DirectCast(main.SandDockManager1.ActiveTabbedDocument, LorriLix.ContCalls)
+                                       calls.DataGrid_calls.Rows(1).Selected = True
+                                       ProgramDriver.WhenOpens("LorriLix", Sub(box) ProgramDriver.Click(box, "Yes"))
+                                       ProgramDriver.WhenOpens("Email Analyst?", Sub(box) ProgramDriver.Click(box, "Yes"))
+                                       DirectCast(calls.mnuReassign.DropDownItems(0), ToolStripMenuItem).DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = "Bob").PerformClick()
+                                       Assert.Equal(2, Db("SELECT CallID FROM Calls WHERE CallAnalystID = 2"))
+                                   End Sub)
+        Assert.True(sink.Wait(10000))
+        listener.Stop()
+        Assert.Contains("Subject: You have been assigned the following call ID 000002", mail)
+    End Sub
+
     ' Add Link > Customer offers the customers; OK links the chosen one to the call.
     <Fact>
     Public Sub CustomerIsLinkedToTheCall()
