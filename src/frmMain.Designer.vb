@@ -422,7 +422,6 @@ Partial Class frmMain
         Me.txtOpenCall.AutoSize = False
         Me.txtOpenCall.Size = New System.Drawing.Size(100, 35)
         ' Mono lays a tool strip's text box out at its preferred width, which is 0 while it is empty.
-        Me.txtOpenCall.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'ToolStripLabel1
         '
