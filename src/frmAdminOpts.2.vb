@@ -399,6 +399,8 @@ Partial Public Class frmAdminOpts
         GetSLATimesBindingSource.EndEdit()
         Me.GetSLATimesTableAdapter.Update(Me.DSSLAConfig.GetSLATimes)
 
+        ' The colour buttons set the read-only Colour ID box, which never validates, so its value is written here.
+        Colour_ID_txt.DataBindings("Text").WriteValue()
         GetSeveritesBindingSource.EndEdit()
         Me.Get_SeveritesTableAdapter.Update(Me.DSSeverity.Get_Severites)
 

@@ -285,6 +285,7 @@ Partial Public Class frmAdminOpts
             cmbGroups.Refresh()
 
             'actually save the change
+            GroupsBindingSource.EndEdit()
             GroupsTableAdapter.Update(DSUsers.Groups)
         End If
     End Sub
@@ -454,6 +455,7 @@ Partial Public Class frmAdminOpts
             cmbProductGroup.Refresh()
 
             'actually save the change
+            GetProdGroupsBindingSource.EndEdit()
             Get_ProdGroupsTableAdapter.Update(DSProducts.Get_ProdGroups)
         End If
     End Sub

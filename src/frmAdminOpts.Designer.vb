@@ -464,7 +464,7 @@ Partial Public Class frmAdminOpts
         Me.HoursDataGridViewTextBoxColumn.HeaderText = "Hours"
         Me.HoursDataGridViewTextBoxColumn.MaxInputLength = 3
         Me.HoursDataGridViewTextBoxColumn.Name = "HoursDataGridViewTextBoxColumn"
-        Me.HoursDataGridViewTextBoxColumn.ReadOnly = True
+        Me.HoursDataGridViewTextBoxColumn.ReadOnly = False
         '
         'GetSLATimesBindingSource
         '
@@ -958,7 +958,7 @@ Partial Public Class frmAdminOpts
         Me.HoursDataGridViewTextBoxColumn1.DefaultCellStyle = DataGridViewCellStyle5
         Me.HoursDataGridViewTextBoxColumn1.HeaderText = "Hours"
         Me.HoursDataGridViewTextBoxColumn1.Name = "HoursDataGridViewTextBoxColumn1"
-        Me.HoursDataGridViewTextBoxColumn1.ReadOnly = True
+        Me.HoursDataGridViewTextBoxColumn1.ReadOnly = False
         '
         'GetSeverityTimesBindingSource
         '

@@ -63,7 +63,11 @@ Public Class CustomFieldsTests
     Private ReadOnly adapter As New LorriLix.DSCustomFieldsTableAdapters.CustomFieldsTableAdapter()
 
     Public Sub New(server As SqlServerFixture)
-        server.NewDatabase()
+        ' These tests save a field of their own: the script's fields are taken out first.
+        Using cnn As New SqlConnection(server.NewDatabase()), cmd As New SqlCommand("DELETE FROM CustomFields", cnn)
+            cnn.Open()
+            cmd.ExecuteNonQuery()
+        End Using
     End Sub
 
     Private Function Read() As LorriLix.DSCustomFields.CustomFieldsDataTable

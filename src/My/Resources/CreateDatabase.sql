@@ -1291,6 +1291,36 @@ SELECT SLA_ID, SLA_Name, [Date], [Time], Description, 2, 16 FROM SLACONFIG WHERE
 INSERT INTO SLACONFIG (SLA_ID, SLA_Name, [Date], [Time], Description, SeverityID, Hours)
 SELECT SLA_ID, SLA_Name, [Date], [Time], Description, 3, 4 FROM SLACONFIG WHERE SLA_ID = 1 AND SeverityID = 1
 INSERT INTO CustGroups (GroupName) VALUES ('General')
+-- The custom fields of the customer and call screens, off until the administrator names and enables them;
+-- each field's drop-down list is its own (DropDown_ID = Field_ID).
+INSERT INTO CustomFields (FormName, FieldNumber, Text, Type, DataField, Enabled) VALUES
+('ContCustomer', 1, 'Custom 1', 0, 'Custom1', 0),
+('ContCustomer', 2, 'Custom 2', 0, 'Custom2', 0),
+('ContCustomer', 3, 'Custom 3', 0, 'Custom3', 0),
+('ContCustomer', 4, 'Custom 4', 0, 'Custom4', 0),
+('ContCustomer', 5, 'Custom 5', 0, 'Custom5', 0),
+('ContCustomer', 6, 'Custom 6', 0, 'Custom6', 0),
+('ContCustomer', 7, 'Custom 7', 0, 'Custom7', 0),
+('ContCustomer', 8, 'Custom 8', 0, 'Custom8', 0),
+('ContCustomer', 9, 'Custom 9', 0, 'Custom9', 0),
+('ContCustomer', 10, 'Custom 10', 0, 'Custom10', 0),
+('ContCustomer', 11, 'Custom 11', 0, 'Custom11', 0),
+('ContCustomer', 12, 'Custom 12', 0, 'Custom12', 0),
+('ContCustomer', 13, 'Custom 13', 0, 'Custom13', 0),
+('ContCustomer', 14, 'Custom 14', 0, 'Custom14', 0),
+('ContCustomer', 15, 'Custom 15', 0, 'Custom15', 0),
+('ContCustomer', 16, 'Custom 16', 0, 'Custom16', 0),
+('ContCustomer', 17, 'Custom 17', 0, 'Custom17', 0),
+('ContCustomer', 18, 'Custom 18', 0, 'Custom18', 0),
+('ContCustomer', 19, 'Custom 19', 0, 'Custom19', 0),
+('ContCustomer', 20, 'Custom 20', 0, 'Custom20', 0),
+('ContCall', 1, 'Custom 1', 0, 'Custom1', 0),
+('ContCall', 2, 'Custom 2', 0, 'Custom2', 0),
+('ContCall', 3, 'Custom 3', 0, 'Custom3', 0),
+('ContCall', 4, 'Custom 4', 0, 'Custom4', 0),
+('ContCall', 5, 'Custom 5', 0, 'Custom5', 0),
+('ContCall', 6, 'Custom 6', 0, 'Custom6', 0)
+UPDATE CustomFields SET DropDown_ID = Field_ID
 INSERT INTO IssueGroups (IssueGroupName) VALUES ('General')
 INSERT INTO Issues (IssueGroupID, IssueName) VALUES (1, 'General')
 INSERT INTO EmailSettings (ID, UseEmail, Port, UseCred) VALUES (1, 0, '25', 0)
