@@ -503,8 +503,8 @@ Partial Public Class frmAdminOpts
         End With
 
 
-        cmbCustomFieldFormChooser.DataSource = comboCustomFieldChooserValues
         cmbCustomFieldFormChooser.ValueMember = "Value"
+        cmbCustomFieldFormChooser.DataSource = comboCustomFieldChooserValues
         cmbCustomFieldFormChooser.DisplayMember = "Description"
 
 
