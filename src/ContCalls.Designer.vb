@@ -321,7 +321,7 @@ Partial Class ContCalls
         'Filter_txt
         '
         Me.Filter_txt.Name = "Filter_txt"
-        Me.Filter_txt.AutoSize = False
+        Me.Filter_txt.TextBox.MinimumSize = New System.Drawing.Size(150, 0)
         Me.Filter_txt.Size = New System.Drawing.Size(150, 25)
         ' Mono lays a tool strip's text box out at its preferred width, which is 0 while it is empty.
         '

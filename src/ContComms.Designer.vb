@@ -614,7 +614,7 @@ Partial Class ContComms
         'Filter_txt
         '
         Me.Filter_txt.Name = "Filter_txt"
-        Me.Filter_txt.AutoSize = False
+        Me.Filter_txt.TextBox.MinimumSize = New System.Drawing.Size(150, 0)
         Me.Filter_txt.Size = New System.Drawing.Size(150, 25)
         '
         'btnRunFilter

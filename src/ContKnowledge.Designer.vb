@@ -227,7 +227,7 @@ Partial Class ContKnowledge
         'Filter_txt
         '
         Me.Filter_txt.Name = "Filter_txt"
-        Me.Filter_txt.AutoSize = False
+        Me.Filter_txt.TextBox.MinimumSize = New System.Drawing.Size(150, 0)
         Me.Filter_txt.Size = New System.Drawing.Size(150, 25)
         '
         'Count_lbl

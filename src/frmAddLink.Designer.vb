@@ -93,7 +93,7 @@ Partial Class frmAddLink
         'Filter_txt
         '
         Me.Filter_txt.Name = "Filter_txt"
-        Me.Filter_txt.AutoSize = False
+        Me.Filter_txt.TextBox.MinimumSize = New System.Drawing.Size(250, 0)
         Me.Filter_txt.Size = New System.Drawing.Size(250, 25)
         ' Mono lays a tool strip's text box out at its preferred width, which is 0 while it is empty.
         '

@@ -419,7 +419,7 @@ Partial Class frmMain
         Me.txtOpenCall.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtOpenCall.MaxLength = 6
         Me.txtOpenCall.Name = "txtOpenCall"
-        Me.txtOpenCall.AutoSize = False
+        Me.txtOpenCall.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         Me.txtOpenCall.Size = New System.Drawing.Size(100, 35)
         ' Mono lays a tool strip's text box out at its preferred width, which is 0 while it is empty.
         '
@@ -436,7 +436,7 @@ Partial Class frmMain
         Me.txtOpenCustomer.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.txtOpenCustomer.MaxLength = 6
         Me.txtOpenCustomer.Name = "txtOpenCustomer"
-        Me.txtOpenCustomer.AutoSize = False
+        Me.txtOpenCustomer.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         Me.txtOpenCustomer.Size = New System.Drawing.Size(100, 35)
         '
         'ToolStripLabel2
