@@ -94,7 +94,7 @@ Public Class CustomersJobTests
                                        Dim cs = LorriLix.My.Settings.Database1ConnectionString
                                        Dim acme = TwoCustomers()
                                        ProgramDriver.Execute(cs, "UPDATE Customers SET Custom1 = 'Bob' WHERE CustID = " & acme)
-                                       ProgramDriver.Execute(cs, "INSERT INTO CustomFields (FormName, FieldNumber, Text, Type, DataField, Enabled) VALUES ('ContCustomer', 1, 'Account', 0, 'Custom1', 1)")
+                                       ProgramDriver.Execute(cs, "UPDATE CustomFields SET Text = 'Account', Enabled = 1 WHERE FormName = 'ContCustomer' AND FieldNumber = 1")
                                        main.RefeshCustomers()
                                        main.CustomFieldsTableAdapter1.Fill(main.DsCustomFields1.CustomFields)
                                        main.Open_customer(acme)
