@@ -155,7 +155,7 @@ Partial Public Class ContCall
     'have unsaved data if they want to exit
 
     'check if the datasets have changes
-    WriteFocusedValue()
+    WriteFocusedValue(Me)
     CallBindingSource.EndEdit()
     ' This is true when the dataset has changes. EndEdit above must run first so edits still
     ' pending in bound controls are counted.
@@ -266,7 +266,7 @@ Partial Public Class ContCall
 
     HourGlass(True)
 
-    WriteFocusedValue()
+    WriteFocusedValue(Me)
     CallBindingSource.EndEdit()
     CallNotesBindingSource.EndEdit()
     GetCallTableAdapter.Update(DsCall.GetCall)
@@ -276,21 +276,6 @@ Partial Public Class ContCall
     bNewCall = False
     HourGlass(False)
 
-  End Sub
-  ''' <summary>
-  ''' Under Mono EndEdit does not take the value still pending in the focused bound control (and
-  ''' Validate is not implemented there), so that control's changed bindings are written first.
-  ''' </summary>
-  Private Sub WriteFocusedValue()
-    Dim ctl As Control = Me.ActiveControl
-    Do While TypeOf ctl Is ContainerControl
-      ctl = CType(ctl, ContainerControl).ActiveControl
-    Loop
-    If ctl IsNot Nothing Then
-      For Each b As Binding In ctl.DataBindings
-        If CallByName(ctl, b.PropertyName, CallType.Get) & "" <> b.BindingManagerBase.Current(b.BindingMemberInfo.BindingField) & "" Then b.WriteValue()
-      Next
-    End If
   End Sub
   Private Sub Savecmd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Savecmd.Click
     SaveCallDetails()

@@ -9,6 +9,21 @@ Module modFunctions
     Public PlumbColor As Color = Color.FromArgb(CType(213, Byte), CType(164, Byte), CType(187, Byte))
     Public RedColor As Color = Color.FromArgb(CType(238, Byte), CType(149, Byte), CType(151, Byte))
     Public BlueColor As Color = Color.FromArgb(CType(138, Byte), CType(168, Byte), CType(228, Byte))
+    ''' <summary>
+    ''' Under Mono EndEdit does not take the value still pending in the focused bound control (and
+    ''' Validate is not implemented there), so that control's changed bindings are written first.
+    ''' </summary>
+    Public Sub WriteFocusedValue(ByVal form As ContainerControl)
+        Dim ctl As Control = form.ActiveControl
+        Do While TypeOf ctl Is ContainerControl
+            ctl = CType(ctl, ContainerControl).ActiveControl
+        Loop
+        If ctl IsNot Nothing Then
+            For Each b As Binding In ctl.DataBindings
+                If CallByName(ctl, b.PropertyName, CallType.Get) & "" <> b.BindingManagerBase.Current(b.BindingMemberInfo.BindingField) & "" Then b.WriteValue()
+            Next
+        End If
+    End Sub
     Function z_right(ByVal input_number As Object, ByVal String_length As Integer) As String
 
         Dim temp_string As String

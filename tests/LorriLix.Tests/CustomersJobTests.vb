@@ -41,7 +41,8 @@ Public Class CustomersJobTests
     End Sub
 
     ' A customer of group VIP keeps that group when saved from its tab (under Mono the group combo
-    ' showed the list's first group); delete and undelete mark the record.
+    ' showed the list's first group), and Save takes the name still in its box; delete and undelete
+    ' mark the record.
     <Fact>
     Public Sub CustomerIsEditedSavedDeletedAndUndeleted()
         ProgramDriver.Run(fixture, Sub(main)
@@ -51,8 +52,8 @@ Public Class CustomersJobTests
                                        Dim tab = CType(main.SandDockManager1.ActiveTabbedDocument, ContCustomer)
                                        Assert.Equal("VIP", ProgramDriver.Find(Of Windows.Forms.ComboBox)(tab, "ComboBox1").Text)
                                        tab.btnEditCustomer.PerformClick()
+                                       tab.Customer_txt.Select()
                                        tab.Customer_txt.Text = "Acme Ltd"
-                                       tab.Customer_txt.DataBindings("Text").WriteValue()
                                        tab.Savecmd.PerformClick()
                                        Assert.Equal("Acme Ltd", ProgramDriver.Scalar(cs, "SELECT CustomerName FROM Customers WHERE GroupID = 2"))
                                        ProgramDriver.WhenOpens("Delete?", Sub(box) ProgramDriver.Click(box, "Yes"))
