@@ -148,14 +148,21 @@ Public Class ProgramTests
         Assert.Equal(False, ProgramDriver.Scalar(connection, "SELECT Connected FROM Users WHERE User_ID = 1"))
     End Sub
 
-    ' Help > Help opens the start page again in a tab of its own; View > Toolbar and Status Bar hide
-    ' and show the bars.
+    ' Help > Help opens the start page again in a tab of its own, Help > About names the program;
+    ' View > Toolbar and Status Bar hide and show the bars.
     <Fact>
     Public Sub HelpReopensAndViewHidesTheBars()
         ProgramDriver.Run(fixture, Sub(main)
                                        main.HelpToolStripMenuItem.PerformClick()
                                        Assert.Equal(2, main.SandDockManager1.Documents.Count(Function(d) d.Text = "Help"))
                                        Assert.Contains("Welcome to JalroBex", ProgramDriver.Find(Of RichTextBox)(main.SandDockManager1.ActiveTabbedDocument, "txtHelp").Text)
+                                       Dim about = ""
+                                       ProgramDriver.WhenOpens("About", Sub(box)
+                                                                            about = box.Text
+                                                                            ProgramDriver.Click(box, "OK")
+                                                                        End Sub)
+                                       main.AboutToolStripMenuItem.PerformClick()
+                                       Assert.Equal("About LorriLix", about)
                                        main.ToolBarToolStripMenuItem.PerformClick()
                                        main.StatusBarToolStripMenuItem.PerformClick()
                                        Assert.False(main.ToolStrip.Visible)
