@@ -155,7 +155,7 @@ Partial Public Class ContCall
     'have unsaved data if they want to exit
 
     'check if the datasets have changes
-    WriteFocusedValue(Me)
+    WriteBoundValues(Me)
     CallBindingSource.EndEdit()
     ' This is true when the dataset has changes. EndEdit above must run first so edits still
     ' pending in bound controls are counted.
@@ -238,6 +238,12 @@ Partial Public Class ContCall
     ' Only custom fields defined for this form are shown.
     custview.RowFilter = "FormName = 'Contcall'"
     CustomFieldPanel1.InitialiseFields(custview, CallBindingSource)
+    ' Under Mono a bound combo box selects the first item of its list once the tab joins the main
+    ' form, and finds the call's Int32 severity among the list's Decimal IDs only as a Decimal; this
+    ' puts the call's contact, issue, severity and custom values back into the controls.
+    AddHandler cboPriority.DataBindings("SelectedValue").Format, Sub(s As Object, ev As ConvertEventArgs) ev.Value = CDec(ev.Value)
+    CallBindingSource.ResetBindings(False)
+    HoldBoundValues(Me)
 
     'reset first opened
     FirstOpened = False
@@ -266,7 +272,7 @@ Partial Public Class ContCall
 
     HourGlass(True)
 
-    WriteFocusedValue(Me)
+    WriteBoundValues(Me)
     CallBindingSource.EndEdit()
     CallNotesBindingSource.EndEdit()
     GetCallTableAdapter.Update(DsCall.GetCall)

@@ -62,7 +62,7 @@ Partial Public Class ContCustomer
 
         ' EndEdit pushes edits still held in bound controls into the dataset. Without it,
         ' HasChanges could miss the last field typed.
-        WriteFocusedValue(Me)
+        WriteBoundValues(Me)
         Me.BindingSource1.EndEdit()
         If Me.DsCustomer1.HasChanges Then
             'ask if user wants to save changes
@@ -161,6 +161,7 @@ Partial Public Class ContCustomer
             ToolStripDeleteCustomer.Visible = True
             ToolStripUnDeleteCustomer.Visible = True
         End If
+        HoldBoundValues(Me)
 
     End Sub
     ''' <summary>
@@ -178,7 +179,7 @@ Partial Public Class ContCustomer
     ''' </summary>
     Private Sub SaveChanges()
         HourGlass(True)
-        WriteFocusedValue(Me)
+        WriteBoundValues(Me)
         Me.BindingSource1.EndEdit()
         Me.GetCustomerTableAdapter1.Update(DsCustomer1.GetCustomer)
         bnewCustomerSave = True

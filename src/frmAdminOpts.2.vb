@@ -108,6 +108,11 @@ Partial Public Class frmAdminOpts
         CustomerCustomsSetup()
 
         UsersSetup()
+        ' Under Mono a combo box whose list is filled with more than one row shows none of them, though
+        ' the list below it shows the first group's rows; this shows that group in the box.
+        cmbGroups.SelectedIndex = GroupsBindingSource.Position
+        cmbProductGroup.SelectedIndex = GetProdGroupsBindingSource.Position
+        cmbIssueGroups.SelectedIndex = IssueGroupsBindingSource.Position
         Load_list()
 
     End Sub

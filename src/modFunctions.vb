@@ -10,19 +10,34 @@ Module modFunctions
     Public RedColor As Color = Color.FromArgb(CType(238, Byte), CType(149, Byte), CType(151, Byte))
     Public BlueColor As Color = Color.FromArgb(CType(138, Byte), CType(168, Byte), CType(228, Byte))
     ''' <summary>
-    ''' Under Mono EndEdit does not take the value still pending in the focused bound control (and
-    ''' Validate is not implemented there), so that control's changed bindings are written first.
+    ''' Under Mono a bound control writes its value into the row each time it loses the focus, changed
+    ''' or not, and a row given its own value counts as changed; EndEdit writes no value still in the
+    ''' controls. On .NET both write only what the user changed. So a tab holds its bindings from
+    ''' writing (HoldBoundValues, once its controls are bound), and before EndEdit WriteBoundValues
+    ''' writes each value that an enabled control shows and its row does not hold, as Mono shows it
+    ''' (through the value's type converter, since it formats none). A list showing no item, as for
+    ''' a value that is not in it, has nothing to write.
     ''' </summary>
-    Public Sub WriteFocusedValue(ByVal form As ContainerControl)
-        Dim ctl As Control = form.ActiveControl
-        Do While TypeOf ctl Is ContainerControl
-            ctl = CType(ctl, ContainerControl).ActiveControl
-        Loop
-        If ctl IsNot Nothing Then
+    Public Sub HoldBoundValues(ByVal container As Control)
+        For Each ctl As Control In container.Controls
             For Each b As Binding In ctl.DataBindings
-                If CallByName(ctl, b.PropertyName, CallType.Get) & "" <> b.BindingManagerBase.Current(b.BindingMemberInfo.BindingField) & "" Then b.WriteValue()
+                b.DataSourceUpdateMode = DataSourceUpdateMode.Never
             Next
-        End If
+            HoldBoundValues(ctl)
+        Next
+    End Sub
+
+    Public Sub WriteBoundValues(ByVal container As Control)
+        For Each ctl As Control In container.Controls
+            For Each b As Binding In ctl.DataBindings
+                If ctl.Enabled AndAlso b.BindingManagerBase IsNot Nothing AndAlso b.BindingManagerBase.Position > -1 Then
+                    Dim value As Object = b.BindingManagerBase.Current(b.BindingMemberInfo.BindingField)
+                    Dim shown As Object = CallByName(ctl, b.PropertyName, CallType.Get)
+                    If shown IsNot Nothing AndAlso shown & "" <> ComponentModel.TypeDescriptor.GetConverter(value).ConvertToString(value) Then b.WriteValue()
+                End If
+            Next
+            WriteBoundValues(ctl)
+        Next
     End Sub
     Function z_right(ByVal input_number As Object, ByVal String_length As Integer) As String
 

@@ -198,4 +198,63 @@ Public Class CallsJobTests
                                        Assert.Equal(1, tab.LinksBindingSource.Count)
                                    End Sub)
     End Sub
+    ' A customer with contacts Ann (1) and Ben (2), and issue group 2 Hardware with issues 2 Printer and
+    ' 3 Screen; a call of it saved, with Ben and Hardware / Printer; returns the call's tab.
+    Private Shared Function HardwareCall(main As LorriLix.frmMain) As LorriLix.ContCall
+        Dim cust = CInt(Db("NewCustomer"))
+        Db("INSERT INTO Contacts (ContactName, CustId, Phone) VALUES ('Ann', " & cust & ", '0100'), ('Ben', " & cust & ", '0200')")
+        Db("INSERT INTO IssueGroups (IssueGroupName) VALUES ('Hardware')")
+        Db("INSERT INTO Issues (IssueGroupID, IssueName) VALUES (2, 'Printer'), (2, 'Screen')")
+        main.New_call(cust, "", "1", 2, True)
+        DirectCast(main.SandDockManager1.ActiveTabbedDocument, LorriLix.ContCall).cmdSaveClose.PerformClick()
+        Db("UPDATE Calls SET IssueGroupID = 2, IssueID = 2")
+        main.Open_call(1)
+        Return DirectCast(main.SandDockManager1.ActiveTabbedDocument, LorriLix.ContCall)
+    End Function
+
+    ' A call of the customer's second contact, issue Hardware / Printer and a call drop-down field set
+    ' to its second value reopens showing them, and Save keeps them.
+    <Fact>
+    Public Sub ReopenedCallShowsItsContactIssueAndCustomValue()
+        ProgramDriver.Run(fixture, Sub(main)
+                                       Db("UPDATE CustomFields SET Text = 'Site', Type = 1, Enabled = 1 WHERE FormName = 'ContCall' AND FieldNumber = 1")
+                                       Dim dropDown = Db("SELECT DropDown_ID FROM CustomFields WHERE FormName = 'ContCall' AND FieldNumber = 1")
+                                       Db("INSERT INTO DropDownValues (DropDown_ID, Text, Value) VALUES (" & dropDown & ", 'North', 'N'), (" & dropDown & ", 'South', 'S')")
+                                       main.CustomFieldsTableAdapter1.Fill(main.DsCustomFields1.CustomFields)
+                                       main.DropDownValuesTableAdapter1.Fill(main.DsCustomFields1.DropDownValues)
+                                       HardwareCall(main).Close()
+                                       Db("UPDATE Calls SET Custom1 = 'S'")
+                                       main.Open_call(1)
+                                       Dim tab = DirectCast(main.SandDockManager1.ActiveTabbedDocument, LorriLix.ContCall)
+                                       Assert.Equal("Ben", tab.cboContacts.Text)
+                                       Assert.Equal("0200", tab.txtContactPhone.Text)
+                                       Assert.Equal("Hardware", tab.cboIssueGroup.Text)
+                                       Assert.Equal("Printer", tab.cboIssue.Text)
+                                       Assert.Equal("South", tab.CustomFieldPanel1.CustomControls(0).Text)
+                                       tab.cmdSaveClose.PerformClick()
+                                       Assert.Equal(1, Db("SELECT COUNT(*) FROM Calls WHERE ContactID = 2 AND IssueGroupID = 2 AND IssueID = 2 AND Custom1 = 'S'"))
+                                   End Sub)
+    End Sub
+
+    ' An untouched call tab closes without asking; picking another issue group sets the group's first
+    ' issue, which Save stores though the issue box never had the focus.
+    <Fact>
+    Public Sub UntouchedTabClosesQuietlyAndIssueGroupChangeSavesItsFirstIssue()
+        ProgramDriver.Run(fixture, Sub(main)
+                                       Dim asked = False
+                                       ProgramDriver.WhenOpens("Unsaved Changes", Sub(box)
+                                                                                      asked = True
+                                                                                      ProgramDriver.Click(box, "No")
+                                                                                  End Sub)
+                                       HardwareCall(main).Close()
+                                       Assert.False(asked)
+                                       main.Open_call(1)
+                                       Dim tab = DirectCast(main.SandDockManager1.ActiveTabbedDocument, LorriLix.ContCall)
+                                       Assert.True(tab.cboIssueGroup.Focus())
+                                       tab.cboIssueGroup.SelectedIndex = 0
+                                       Assert.Equal("General", tab.cboIssue.Text)
+                                       tab.cmdSaveCall.PerformClick()
+                                       Assert.Equal(1, Db("SELECT COUNT(*) FROM Calls WHERE IssueGroupID = 1 AND IssueID = 1"))
+                                   End Sub)
+    End Sub
 End Class
