@@ -452,12 +452,14 @@ Public Class ContCalls
                 Dim rowBounds As Rectangle = GetRowBounds(sender, e.RowBounds)
 
                 e.Graphics.FillRectangle(rowBrush, rowBounds)
+                ' Mono's grid paints over the fill above, so the row's cells take its colour too and
+                ' paint it as their background (a selected row keeps its selection colour).
+                DataGrid_calls.Rows(e.RowIndex).DefaultCellStyle.BackColor = rowBrush.Color
                 rowBrush.Dispose()
 
                 e.PaintHeader(False)
-                ' Background is left out of PaintParts so the colour filled above is not painted
-                ' over.
-                e.PaintParts = DataGridViewPaintParts.Border Or DataGridViewPaintParts.ContentBackground Or DataGridViewPaintParts.ContentForeground Or DataGridViewPaintParts.ErrorIcon Or DataGridViewPaintParts.Focus Or DataGridViewPaintParts.SelectionBackground
+                ' Background paints the cells in the row's colour set above.
+                e.PaintParts = DataGridViewPaintParts.Background Or DataGridViewPaintParts.Border Or DataGridViewPaintParts.ContentBackground Or DataGridViewPaintParts.ContentForeground Or DataGridViewPaintParts.ErrorIcon Or DataGridViewPaintParts.Focus Or DataGridViewPaintParts.SelectionBackground
             End If
         Catch ex As Exception
             ' Any error, such as painting before Load_Severites has filled the arrays, is only

@@ -278,6 +278,18 @@ Public Class ContStats
         btnRefresh.Enabled = False
     End Sub
 
+    ''' <summary>
+    ''' A count cell holds the ID, the name, 50 spaces and the count, and the designer's MiddleRight
+    ''' style shows only the count; Mono's button cell draws its text from the left whatever its
+    ''' alignment, so the cell shows the count alone. Its Value stays whole for the click.
+    ''' </summary>
+    Private Sub StatsGrid_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles StatsGrid.CellFormatting
+        If TypeOf StatsGrid.Columns(e.ColumnIndex) Is DataGridViewButtonColumn AndAlso e.Value IsNot Nothing Then
+            e.Value = CStr(e.Value).Substring(CStr(e.Value).LastIndexOf(" ") + 1)
+            e.FormattingApplied = True
+        End If
+    End Sub
+
     Private Sub StatsGrid_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles StatsGrid.CellContentClick
         Dim sTemp As String
         Dim nTest As Integer

@@ -32,7 +32,7 @@ Public Class CallsJobTests
     End Sub
 
     ' The list paints its traffic lights, finds the typed text by column, and Refresh Data brings in
-    ' a call logged since.
+    ' a call logged since, coloured by its severity.
     <Fact>
     Public Sub CallsListShowsLightsFindsColumnHitsAndRefreshes()
         ProgramDriver.Run(fixture, Sub(main)
@@ -47,10 +47,18 @@ Public Class CallsJobTests
                                        calls.Filter_txt.Text = "jams"
                                        calls.btnRunFilter.PerformClick()
                                        Assert.Contains(calls.Selected_results.Items.Cast(Of ToolStripItem)(), Function(i) i.Text = "CallHeading ( 1)")
-                                       Db("INSERT INTO Calls (CustomerID, ContactID, SeverityID, StatusID, CallHeading, CallLoggedDate, CallAnalystID, CallGroupID, SLAHours) VALUES (1, 0, 1, 1, 'Later', GETDATE(), 1, 1, 40)")
+                                       Db("INSERT INTO Calls (CustomerID, ContactID, SeverityID, StatusID, CallHeading, CallLoggedDate, CallAnalystID, CallGroupID, SLAHours) VALUES (1, 0, 3, 1, 'Later', GETDATE(), 1, 1, 40)")
                                        calls.Filter_txt.Text = ""
                                        main.RefreshData.PerformClick()
                                        Assert.Equal(2, calls.DataGrid_calls.Rows.Count)
+                                       ' The High call's cells are painted in High's colour, red, once it is not selected.
+                                       Dim high = calls.DataGrid_calls.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells("SeverityID").Value) = 3)
+                                       calls.DataGrid_calls.ClearSelection()
+                                       Using shown As New Drawing.Bitmap(calls.DataGrid_calls.Width, calls.DataGrid_calls.Height)
+                                           calls.DataGrid_calls.DrawToBitmap(shown, New Drawing.Rectangle(Drawing.Point.Empty, shown.Size))
+                                           Dim cell = calls.DataGrid_calls.GetCellDisplayRectangle(calls.DataGrid_calls.Columns("CallHeading").Index, high.Index, False)
+                                           Assert.Equal(Drawing.Color.FromArgb(238, 149, 151).ToArgb(), shown.GetPixel(cell.Right - 3, cell.Top + cell.Height \ 2).ToArgb())
+                                       End Using
                                    End Sub)
     End Sub
 

@@ -56,6 +56,7 @@ Public Class ReportsJobTests
                                                        stats.StatsGrid.CurrentCell = stats.StatsGrid.Rows(row).Cells(column)
                                                        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(stats.StatsGrid, {New DataGridViewCellEventArgs(column, row)})
                                                    End Sub
+                                       Assert.Equal("2", stats.StatsGrid.Rows(1).Cells(5).FormattedValue)
                                        click(1, 5)
                                        Assert.StartsWith("2 calls logged between", stats.lblFilter.Text)
                                        Assert.EndsWith("for Administrators", stats.lblFilter.Text)
