@@ -26,6 +26,9 @@ case "${1:-}" in
     /usr/bin/python3 -m aiosmtpd -n -l 127.0.0.1:2525 & smtp=$!
     trap 'kill $web $smtp 2>/dev/null' EXIT
     cd src/bin/Debug/net48
-    mono LorriLix.exe
+    # Restart (after a restore) starts a new copy of the program and ends this one, whatever its exit
+    # status: the stand-ins stay until no copy runs.
+    mono LorriLix.exe || true
+    while grep -qs '[L]orriLix\.exe' /proc/[0-9]*/cmdline; do sleep 1; done
     ;;
 esac

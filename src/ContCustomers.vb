@@ -472,7 +472,7 @@ Public Class ContCustomers
     Private Sub cmdImportCustomers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImportCustomers.Click
         Try
 
-            If MsgBox("The customer import format is as follows: CustomerName, Manager, Phone, Mobile, Email, Fax, Web, SLA_ID, GroupID, Notes, Address1, Address2, Address3, Address4, Address5, Custom1, Custom2, Custom3, Custom4, Custom5, Custom6, Custom7, Custom8, Custom9, Custom10, Custom11, Custom12, Custom13, Custom14, Custom15, Custom16, Custom17, Custom18, Custom19, Custom20, ContactName, ContactPhone, ContactMobile, ContactEmail. Your import file should match this format and you should have a backup before continuing. Do you wish to continue?", MsgBoxStyle.Information Or MsgBoxStyle.YesNo, "Import Customer Format") = MsgBoxResult.No Then
+            If MsgBox("The customer import format is as follows: CustomerName, Manager, Phone, Mobile, Email, Fax, Web, GroupID, SLA_ID, Notes, Address1, Address2, Address3, Address4, Address5, Custom1, Custom2, Custom3, Custom4, Custom5, Custom6, Custom7, Custom8, Custom9, Custom10, Custom11, Custom12, Custom13, Custom14, Custom15, Custom16, Custom17, Custom18, Custom19, Custom20, ContactName, ContactPhone, ContactMobile, ContactEmail. Your import file should match this format and you should have a backup before continuing. Do you wish to continue?", MsgBoxStyle.Information Or MsgBoxStyle.YesNo, "Import Customer Format") = MsgBoxResult.No Then
                 Exit Sub
             End If
 
