@@ -15,6 +15,7 @@ Public Class ConfigWizCheckService
         svcname = "MSSQL$JALROBEX"
         ' A new controller each call makes every status read query the service again instead of
         ' reusing a cached value.
+        If sc IsNot Nothing Then sc.Dispose()
         sc = New ServiceController(svcname)
         Select Case sc.Status
             Case ServiceControllerStatus.Stopped
@@ -41,8 +42,11 @@ Public Class ConfigWizCheckService
     Private Sub ConfigWizardCheckService_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Start only requests the start and returns; the timer polls until the service reports
         ' Running.
-        If GetSQLServiceStatus() <> ServiceControllerStatus.Running Then
+        Dim status As ServiceControllerStatus = GetSQLServiceStatus()
+        If status = ServiceControllerStatus.Stopped Then
             sc.Start()
+        ElseIf status = ServiceControllerStatus.Paused Then
+            sc.Continue()
         End If
         Timer1.Enabled = True
     End Sub

@@ -20,6 +20,7 @@ Namespace Global.System.ServiceProcess
     End Enum
 
     Public Class ServiceController
+        Inherits System.ComponentModel.Component
 
         Private ReadOnly mvarName As String
 
@@ -49,6 +50,11 @@ Namespace Global.System.ServiceProcess
         Public Sub Start()
             Dim parts = Setting()
             Process.Start(New ProcessStartInfo(parts(1), If(parts.Length > 2, parts(2), "")) With {.UseShellExecute = False})
+        End Sub
+
+        ' The stand-in's services never pause, so there is none to continue.
+        Public Sub [Continue]()
+            Throw New InvalidOperationException("Cannot resume " & mvarName & " service on computer '.'.")
         End Sub
 
         ' The setting split into port, program and arguments; a service without one is not installed.
