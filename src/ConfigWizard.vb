@@ -162,6 +162,8 @@ Public Class ConfigWizard
             _cn.Close()
         Catch ex As Data.SqlClient.SqlException
             Return ConnectionTestResult.Failed
+        Finally
+            _cn.Dispose()
         End Try
 
         If _databaseVersion < _version Then
