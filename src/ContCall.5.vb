@@ -8,8 +8,8 @@ Partial Public Class ContCall
         ' The elapsed minutes are split into days, hours and minutes. For example, 1505 minutes
         ' gives 1 day, 1 hour and 5 minutes.
         txtElapsed.Text = z_right(TimeSpan.FromMinutes(Val(txtElapsed.Text)).Days, 2) & " Days " & z_right(TimeSpan.FromMinutes(Val(txtElapsed.Text)).Hours, 2) & ":" & z_right(TimeSpan.FromMinutes(Val(txtElapsed.Text)).Minutes, 2)
-        Dim hourElapsed As Integer = DateDiff(DateInterval.Hour, CDate(LogDate_txt.Text), Date.Now)
-        ' DateDiff counts hour boundaries crossed, not whole hours, so 10:59 to 11:01 counts as 1.
+        Dim hourElapsed As Double = DateDiff(DateInterval.Minute, CDate(LogDate_txt.Text), Date.Now) / 60
+        ' Elapsed hours come from elapsed minutes, so 10:59 to 11:01 counts as 2 minutes, not 1 hour.
         ' slaspare is the share of the allowed hours left: 6 of 8 gives 0.25, and 8 or more gives
         ' 0 or less, which counts as breached.
         Dim slaspare As Double = 1 - (hourElapsed / Val(txtHours.Text))
