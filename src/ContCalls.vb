@@ -36,7 +36,8 @@ Public Class ContCalls
 #Region " Close Call "
     Private Sub cmdCloseCall_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim CallID As Integer
-        ' Assumes a selected row; SelectedRows(0) throws when there is none.
+        ' Nothing to close when no row is selected.
+        If DataGrid_calls.SelectedRows.Count = 0 Then Exit Sub
         CallID = DataGrid_calls.SelectedRows(0).Cells("paddedcallid").Value
         Dim frmCCCmt As New frmCallClosure(CallID)
         frmCCCmt.ShowDialog()
@@ -54,8 +55,11 @@ Public Class ContCalls
             ClosePrm.Value = CallID
             CloseCallcmd.Connection = GetcallsTableAdapter.Connection
             GetcallsTableAdapter.Connection.Open()
-            CloseCallcmd.ExecuteScalar()
-            GetcallsTableAdapter.Connection.Close()
+            Try
+                CloseCallcmd.ExecuteScalar()
+            Finally
+                GetcallsTableAdapter.Connection.Close()
+            End Try
             frmMain.RefreshCalls()
         End If
     End Sub
@@ -93,8 +97,14 @@ Public Class ContCalls
                 CallIDPrm.Value = CallID
                 ReassignCmd.Connection = GetcallsTableAdapter.Connection
                 GetcallsTableAdapter.Connection.Open()
-                ReassignCmd.ExecuteScalar()
-                GetcallsTableAdapter.Connection.Close()
+                Try
+                    ReassignCmd.ExecuteScalar()
+                Catch
+                    HourGlass(False)
+                    Throw
+                Finally
+                    GetcallsTableAdapter.Connection.Close()
+                End Try
                 frmMain.RefreshCalls()
                 If frmMain.mvarEmail.UseEmail Then
                     If MsgBox("Do you wish to email " & CType(Sender, ToolStripMenuItem).Text & " to let them know they have a call assigned to them?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Email Analyst?") = MsgBoxResult.Yes Then
@@ -541,7 +551,8 @@ Public Class ContCalls
                     ' Numeric text is compared with = on Int32 and Decimal columns and with Like
                     ' on the rest. Other text only searches non-numeric columns. DateTime columns
                     ' are never searched.
-                    If IsNumeric(Filter_txt.Text) Then
+                    Dim PlainNumber As Decimal
+                    If Decimal.TryParse(Filter_txt.Text, Globalization.NumberStyles.AllowLeadingSign Or Globalization.NumberStyles.AllowDecimalPoint, Globalization.CultureInfo.InvariantCulture, PlainNumber) Then
                         If Type = "Int32" Or Type = "Decimal" Or Type = "DateTime" Then
                             If filter <> "" Then
                                 filter = filter & " or "
