@@ -73,9 +73,9 @@ Partial Public Class ContCustomer
                     ' Cancel keeps the document open. Nothing is saved or deleted.
                     e.Cancel = True
                 Case Windows.Forms.DialogResult.No
-                    If bNewCustomer Then
-                        ' Answering No on a new customer discards the whole record, not just the
-                        ' edits.
+                    If bNewCustomer AndAlso Not bnewCustomerSave Then
+                        ' Answering No on a new customer that was never saved discards the whole
+                        ' record, not just the edits.
                         Delete()
                     End If
                 Case Windows.Forms.DialogResult.Yes
