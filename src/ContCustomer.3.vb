@@ -121,6 +121,7 @@ Partial Public Class ContCustomer
                 ' The attachments are reloaded from the database so the grid drops the deleted
                 ' row.
                 Me.AttachmentsTableAdapter.Fill(Me.DsCustomer1.Attachments, CustomerID)
+                AttachTab.TabText = "Attachments(" & Trim(Str(AttachmentsBindingSource.Count)) & ")"
             End If
         End If
     End Sub
