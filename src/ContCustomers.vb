@@ -264,9 +264,9 @@ Public Class ContCustomers
                             End If
 
 
-                            strFilter_col = strFilter_col & strColName & " =" & Filter_txt.Text
+                            strFilter_col = strFilter_col & strColName & " =" & CDbl(Filter_txt.Text).ToString(System.Globalization.CultureInfo.InvariantCulture)
                             ' Filter on the view
-                            CustomersView.RowFilter = strColName & " =" & Me.Filter_txt.Text & strCustFilter
+                            CustomersView.RowFilter = strColName & " =" & CDbl(Me.Filter_txt.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & strCustFilter
 
                             ' Get the number of instances
                             intNumber = Me.CustomersView.Count
@@ -311,9 +311,9 @@ Public Class ContCustomers
                             End If
 
 
-                            strFilter_col = strFilter_col & strColName & " Like '*" & Filter_txt.Text.Replace("'", "''") & "*'"
+                            strFilter_col = strFilter_col & strColName & " Like '*" & EscapeLikeText(Filter_txt.Text) & "*'"
                             ' Filter on the view
-                            CustomersView.RowFilter = strColName & " Like '*" & Filter_txt.Text.Replace("'", "''") & "*'" & strCustFilter
+                            CustomersView.RowFilter = strColName & " Like '*" & EscapeLikeText(Filter_txt.Text) & "*'" & strCustFilter
                             ' Get the number of instances
                             intNumber = Me.CustomersView.Count
                             ' Add the column name as a filter option
@@ -344,6 +344,20 @@ Public Class ContCustomers
         End If
         Construct_Filter = strFilter_col
     End Function
+    Private Function EscapeLikeText(ByVal strText As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In strText
+            If c = "*"c OrElse c = "%"c OrElse c = "["c OrElse c = "]"c Then
+                sb.Append("[").Append(c).Append("]")
+            ElseIf c = "'"c Then
+                sb.Append("''")
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
+
     Private Sub Clear_Command_buttons()
         Dim i As Integer
         ' Index 0 is All_cmd and is kept. Disposing an item removes it from the strip, so index 1
@@ -443,7 +457,7 @@ Public Class ContCustomers
 
                         If strColType = "Int32" Or strColType = "Decimal" Or strColType = "DateTime" Then
                             ' Filter on the view
-                            CustomersView.RowFilter = strColName & " =" & Me.Filter_txt.Text & strFilter_col
+                            CustomersView.RowFilter = strColName & " =" & CDbl(Me.Filter_txt.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & strFilter_col
                         Else
                             CustomersView.RowFilter = strColName & " Like '*" & Me.Filter_txt.Text & "*'" & strFilter_col
                         End If
@@ -453,7 +467,7 @@ Public Class ContCustomers
 
                         If strColType <> "Int32" And strColType <> "Decimal" And strColType <> "DateTime" Then
                             ' Filter on the view
-                            CustomersView.RowFilter = strColName & " Like '*" & Me.Filter_txt.Text.Replace("'", "''") & "*'" & strFilter_col
+                            CustomersView.RowFilter = strColName & " Like '*" & EscapeLikeText(Me.Filter_txt.Text) & "*'" & strFilter_col
 
                         End If
                     End If
@@ -605,6 +619,7 @@ Public Class ContCustomers
             ' Leaving here also skips the toolbar swap, so after a failed read the normal buttons
             ' stay in place.
             HourGlass(False)
+            MsgBox("The import file could not be read: " & ex.Message, MsgBoxStyle.Exclamation, "Error")
             Exit Sub
 
         End Try
@@ -796,6 +811,7 @@ Public Class ContCustomers
             HourGlass(False)
         Catch ex As Exception
             HourGlass(False)
+            MsgBox("The import stopped at an error: " & ex.Message & ". Customers imported before this point have been saved.", MsgBoxStyle.Exclamation, "Error")
         End Try
         Me.Get_Contacts_by_CustomerIDTableAdapter.Update(Me.customersDataSet.Get_Contacts_by_CustomerID)
         Me.CustomersTableAdapter.Update(Me.DSCustomers1.Customers)
