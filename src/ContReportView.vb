@@ -30,7 +30,7 @@ Public Class ContReportView
 
                 For i = 0 To UBound(strParams)
                     If InStr(strParams(i), "=") > 0 Then
-                        strParam = strParams(i).Split("=")
+                        strParam = strParams(i).Split(New Char() {"="c}, 2)
 
                         m_curParamFieldDiscVal.Value = strParam(1)
                         m_curParamFieldValues = rptDoc.DataDefinition.ParameterFields(0).CurrentValues
@@ -59,12 +59,21 @@ Public Class ContReportView
             If sSelectionFormula <> "" Then
                 rptDoc.RecordSelectionFormula = sSelectionFormula
             End If
+            Dim oldDoc As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(rptViewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
             rptViewer.ReportSource = Nothing
+            If oldDoc IsNot Nothing Then
+                oldDoc.Close()
+                oldDoc.Dispose()
+            End If
             rptViewer.ReportSource = rptDoc
             rptViewer.Show()
             Return True
         Catch exp As Exception
+            rptDoc.Close()
+            rptDoc.Dispose()
             MsgBox(exp.Message)
+        Finally
+            rptD.Dispose()
         End Try
     End Function
 End Class

@@ -9,6 +9,7 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
 
     ''' <summary>A report loaded from its file.</summary>
     Public Class ReportDocument
+        Inherits System.ComponentModel.Component
         Friend ReportName As String = ""
         Friend ReportFile As String = ""
         Private mDataDefinition As New DataDefinition(New List(Of ParameterFieldDefinition))
@@ -37,6 +38,15 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
             ReportFile = filename
             mDataDefinition = New DataDefinition(fields)
             mDatabase = New Database(tables)
+            RecordSelectionFormula = ""
+        End Sub
+
+        ''' <summary>Unloads the report: the document is as new, with no file.</summary>
+        Public Sub Close()
+            ReportName = ""
+            ReportFile = ""
+            mDataDefinition = New DataDefinition(New List(Of ParameterFieldDefinition))
+            mDatabase = New Database(New List(Of Table))
             RecordSelectionFormula = ""
         End Sub
 
