@@ -329,8 +329,8 @@ Public Class DataGridPrint
             PrintDialog.PrinterSettings = PrinterSettings
 
             If PrintDialog.ShowDialog() = DialogResult.OK Then
-                PrinterSettings.DefaultPageSettings.Landscape = True
                 PrinterSettings = PrintDialog.PrinterSettings
+                Me.DefaultPageSettings.Landscape = True
 
                 Print()
             End If
@@ -676,7 +676,7 @@ Public Class DataGridPrint
                                        xOrigin)
             End If
 
-            If mRepeatTitle Or mColumnFrom = 0 Then
+            If mRepeatTitle Or mRowFrom = 0 Then
                 xOrigin += mTitleFont.height * yScale * 1.5
             End If
 
@@ -695,6 +695,7 @@ Public Class DataGridPrint
                     RowRegion = New Region(RowRect)
                     ' Clipping to the cell cuts off text that is wider than its column.
                     e.Graphics.Clip = RowRegion
+                    RowRegion.Dispose()
                     If Col = mColumnTo Then
                         ' DrawRectangle covers one pixel past the width, so the last cell is
                         ' narrowed to keep its right border inside the clip. Inner edges are drawn
@@ -727,7 +728,7 @@ Public Class DataGridPrint
                 Y += ColWidths(Col) * xScale
             Next Col
 
-            xOrigin += mRowHeight
+            xOrigin += mHeaderRowHeight
         End If
 
         ' Print the rows
@@ -747,6 +748,7 @@ Public Class DataGridPrint
                                 CInt(mRowHeight))
                     RowRegion = New Region(RowRect)
                     e.Graphics.Clip = RowRegion
+                    RowRegion.Dispose()
                     If Col = mColumnTo Then
                         RowRect.Width -= 1
                         'only shave off of the bottom row, so as not to restrict title and col headings
