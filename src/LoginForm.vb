@@ -45,6 +45,7 @@ Public Class LoginForm
 
         myconnection = New SqlClient.SqlConnection(My.Settings.Database1ConnectionString)
         myconnection.Open()
+        Try
 
         mycommand = myconnection.CreateCommand()
         mycommand.CommandType = CommandType.Text
@@ -104,6 +105,11 @@ Public Class LoginForm
             MsgBox("Incorrect username or password. Please try again.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Incorrect Password")
 
         End If
+
+        Finally
+            If myreader IsNot Nothing Then myreader.Close()
+            myconnection.Close()
+        End Try
 
     End Function
 
