@@ -2,6 +2,8 @@ Option Explicit On
 
 Public Class RestoreWizConfirmRestore
     Private mvarBackupFileName As String
+    Private mvarLabel1Template As String
+    Private mvarLabel2Template As String
     Public BackupDetails As DataTable
     Public Property BackUpFileName() As String
         Get
@@ -12,14 +14,17 @@ Public Class RestoreWizConfirmRestore
         End Set
     End Property
 
-    Private Sub RestoreWizBackupDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub RestoreWizBackupDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+        If Not Me.Visible Then Exit Sub
+        If mvarLabel1Template Is Nothing Then mvarLabel1Template = Label1.Text
+        If mvarLabel2Template Is Nothing Then mvarLabel2Template = Label2.Text
         With Label1
             ' Reads row 0 of the backup header; "D" gives the long date and "T" the long time.
-            .Text = Replace(.Text, "<date>", Format(BackupDetails.Rows(0).Item("BackupStartDate"), "D"))
+            .Text = Replace(mvarLabel1Template, "<date>", Format(BackupDetails.Rows(0).Item("BackupStartDate"), "D"))
             .Text = Replace(.Text, "<time>", Format(BackupDetails.Rows(0).Item("BackupStartDate"), "T"))
         End With
         With Label2
-            .Text = Replace(.Text, "<date>", Format(BackupDetails.Rows(0).Item("BackupStartDate"), "D"))
+            .Text = Replace(mvarLabel2Template, "<date>", Format(BackupDetails.Rows(0).Item("BackupStartDate"), "D"))
             .Text = Replace(.Text, "<time>", Format(BackupDetails.Rows(0).Item("BackupStartDate"), "T"))
         End With
         ' Restore stays disabled for Timer1's 2000 ms, and Tick then switches the timer off, so it
