@@ -282,7 +282,7 @@ Public Class contReportBuilder
                 ' on the To day still match. For example, From 03/01/2024 and To 03/05/2024 give
                 ' ">=#03/01/2024# and <=#03/06/2024#". The dates are written month first to fit
                 ' the #MM/dd/yyyy# literal.
-                selection_formula = "{get_calls_all;1.CallLoggedDate} >=#" & Me.dateFrom.Value.ToString("MM/dd/yyyy") & "# and {get_calls_all;1.CallLoggedDate} <=#" & DateAdd(DateInterval.Day, 1, Me.DateTo.Value).ToString("MM/dd/yyyy") & "#"
+                selection_formula = "{get_calls_all;1.CallLoggedDate} >=#" & Me.dateFrom.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and {get_calls_all;1.CallLoggedDate} <=#" & DateAdd(DateInterval.Day, 1, Me.DateTo.Value).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             End If
 
             If Trim(Me.txtCallID.Text) <> "" Then
@@ -397,7 +397,7 @@ Public Class contReportBuilder
             If Me.optSelectedDates.Checked = True Then
                 ' Same one-day widening of the To date as the get_calls_all branch, but against
                 ' the get_calls fields used by the assigned-users and assigned-groups reports.
-                selection_formula = "{get_calls;1.CallLoggedDate} >=#" & Me.dateFrom.Value.ToString("MM/dd/yyyy") & "# and {get_calls;1.CallLoggedDate} <=#" & DateAdd(DateInterval.Day, 1, Me.DateTo.Value).ToString("MM/dd/yyyy") & "#"
+                selection_formula = "{get_calls;1.CallLoggedDate} >=#" & Me.dateFrom.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and {get_calls;1.CallLoggedDate} <=#" & DateAdd(DateInterval.Day, 1, Me.DateTo.Value).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
             End If
 
             If Trim(Me.txtCallID.Text) <> "" Then
@@ -450,49 +450,49 @@ Public Class contReportBuilder
 
             If Me.cmbLoggingGroups.SelectedIndex <> 0 Then
                 If selection_formula = "" Then
-                    selection_formula = "{get_calls_all;1.CallLoggedGroupID} = " & CType(Me.cmbLoggingGroups.SelectedItem, ValueDescriptionPair).Value
+                    selection_formula = "{get_calls;1.CallLoggedGroupID} = " & CType(Me.cmbLoggingGroups.SelectedItem, ValueDescriptionPair).Value
                 Else
-                    selection_formula = selection_formula & " and {get_calls_all;1.CallLoggedGroupID} = " & CType(Me.cmbLoggingGroups.SelectedItem, ValueDescriptionPair).Value
+                    selection_formula = selection_formula & " and {get_calls;1.CallLoggedGroupID} = " & CType(Me.cmbLoggingGroups.SelectedItem, ValueDescriptionPair).Value
                 End If
             End If
 
             If Me.cmbLoggingUsers.SelectedIndex <> 0 Then
                 If selection_formula = "" Then
-                    selection_formula = "{get_calls_all;1.CallLoggedAnalystID} = " & CType(Me.cmbLoggingUsers.SelectedItem, ValueDescriptionPair).Value
+                    selection_formula = "{get_calls;1.CallLoggedAnalystID} = " & CType(Me.cmbLoggingUsers.SelectedItem, ValueDescriptionPair).Value
                 Else
-                    selection_formula = selection_formula & " and {get_calls_all;1.CallLoggedAnalystID} = " & CType(Me.cmbLoggingUsers.SelectedItem, ValueDescriptionPair).Value
+                    selection_formula = selection_formula & " and {get_calls;1.CallLoggedAnalystID} = " & CType(Me.cmbLoggingUsers.SelectedItem, ValueDescriptionPair).Value
                 End If
             End If
 
             If Me.cmbAssignedGroups.SelectedIndex <> 0 Then
                 If selection_formula = "" Then
-                    selection_formula = "{get_calls_all;1.CallGroupID} = " & CType(Me.cmbAssignedGroups.SelectedItem, ValueDescriptionPair).Value
+                    selection_formula = "{get_calls;1.CallGroupID} = " & CType(Me.cmbAssignedGroups.SelectedItem, ValueDescriptionPair).Value
                 Else
-                    selection_formula = selection_formula & " and {get_calls_all;1.CallGroupID} = " & CType(Me.cmbAssignedGroups.SelectedItem, ValueDescriptionPair).Value
+                    selection_formula = selection_formula & " and {get_calls;1.CallGroupID} = " & CType(Me.cmbAssignedGroups.SelectedItem, ValueDescriptionPair).Value
                 End If
             End If
 
             If Me.cmbAssignedUsers.SelectedIndex <> 0 Then
                 If selection_formula = "" Then
-                    selection_formula = "{get_calls_all;1.CallAnalystID} = " & CType(Me.cmbAssignedUsers.SelectedItem, ValueDescriptionPair).Value
+                    selection_formula = "{get_calls;1.CallAnalystID} = " & CType(Me.cmbAssignedUsers.SelectedItem, ValueDescriptionPair).Value
                 Else
-                    selection_formula = selection_formula & " and {get_calls_all;1.CallAnalystID} = " & CType(Me.cmbAssignedUsers.SelectedItem, ValueDescriptionPair).Value
+                    selection_formula = selection_formula & " and {get_calls;1.CallAnalystID} = " & CType(Me.cmbAssignedUsers.SelectedItem, ValueDescriptionPair).Value
                 End If
             End If
 
             If Me.cmbClosureGroups.SelectedIndex <> 0 Then
                 If selection_formula = "" Then
-                    selection_formula = "{get_calls_all;1.CallClosureGroupID} = " & CType(Me.cmbClosureGroups.SelectedItem, ValueDescriptionPair).Value
+                    selection_formula = "{get_calls;1.CallClosureGroupID} = " & CType(Me.cmbClosureGroups.SelectedItem, ValueDescriptionPair).Value
                 Else
-                    selection_formula = selection_formula & " and {get_calls_all;1.CallClosureGroupID} = " & CType(Me.cmbClosureGroups.SelectedItem, ValueDescriptionPair).Value
+                    selection_formula = selection_formula & " and {get_calls;1.CallClosureGroupID} = " & CType(Me.cmbClosureGroups.SelectedItem, ValueDescriptionPair).Value
                 End If
             End If
 
             If Me.cmbClosureUsers.SelectedIndex <> 0 Then
                 If selection_formula = "" Then
-                    selection_formula = "{get_calls_all;1.CallClosureAnalystID} = " & CType(Me.cmbClosureUsers.SelectedItem, ValueDescriptionPair).Value
+                    selection_formula = "{get_calls;1.CallClosureAnalystID} = " & CType(Me.cmbClosureUsers.SelectedItem, ValueDescriptionPair).Value
                 Else
-                    selection_formula = selection_formula & " and {get_calls_all;1.CallClosureAnalystID} = " & CType(Me.cmbClosureUsers.SelectedItem, ValueDescriptionPair).Value
+                    selection_formula = selection_formula & " and {get_calls;1.CallClosureAnalystID} = " & CType(Me.cmbClosureUsers.SelectedItem, ValueDescriptionPair).Value
                 End If
             End If
 
