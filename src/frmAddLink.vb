@@ -108,19 +108,20 @@ Public Class frmAddLink
         Dim col As DataColumn
         If Filter_txt.Text <> "" Then
             Dim typee As String
+            Dim num As Decimal
             valu = ""
             For Each col In rory.Columns
                 abc = col.ColumnName.ToString
                 typee = col.DataType.Name
                 If typee <> "DateTime" Then
-                    If IsNumeric(Filter_txt.Text) Then
+                    If Decimal.TryParse(Filter_txt.Text, System.Globalization.NumberStyles.Number, System.Globalization.CultureInfo.CurrentCulture, num) Then
                         If typee = "Int32" Or typee = "Decimal" Or typee = "DateTime" Then
                             If valu <> "" Then
                                 valu = valu + " or "
                             Else
                                 valu = "("
                             End If
-                            valu = valu + abc + " =" + Filter_txt.Text
+                            valu = valu + abc + " =" + num.ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                         Else
                             If valu <> "" Then
