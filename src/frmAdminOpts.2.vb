@@ -233,8 +233,8 @@ Partial Public Class frmAdminOpts
         Dim newid As Integer
         Dim descrip As String
         Dim sla As String
-        Dim slatime As DateTime
-        Dim slatimentime As DateTime
+        Dim slatime As DateTime?
+        Dim slatimentime As DateTime?
         SQLConn = New SqlConnection(My.Settings.Database1ConnectionString)
         SQLCmd = New SqlCommand
 
@@ -257,8 +257,8 @@ Partial Public Class frmAdminOpts
             id = CInt(SQLReader("SLA_ID"))
             sla = SQLReader("SLA_Name").ToString
             descrip = SQLReader("Description").ToString
-            If Not IsDBNull(SQLReader("Time")) Then slatimentime = CDate(SQLReader("Time"))
-            If Not IsDBNull(SQLReader("Date")) Then slatime = CDate(SQLReader("Date"))
+            If Not IsDBNull(SQLReader("Time")) Then slatimentime = CDate(SQLReader("Time")) Else slatimentime = Nothing
+            If Not IsDBNull(SQLReader("Date")) Then slatime = CDate(SQLReader("Date")) Else slatime = Nothing
 
 
             GetSLATimes_IDsTableAdapter.Insert_SLAs(id, sla, descrip, newid, 0, slatime, slatimentime)
