@@ -32,12 +32,13 @@ Partial Public Class frmAdminOpts
                 Panel6.Enabled = True
                 Dim idOfDropdown As Integer
                 If IsDBNull(CustomerCustomsBindingThing.Current.item("DROPDOWN_ID")) Then
-
+                    CustomDropDownValuesBindingSource.Filter = "1 = 2"
+                Else
+                    idOfDropdown = CustomerCustomsBindingThing.Current.item("DROPDOWN_ID")
+                    ' The values are limited to the current field's list. For example, DROPDOWN_ID 7
+                    ' gives the filter "DROPDOWN_ID = 7". The id is an integer, so it needs no quotes.
+                    CustomDropDownValuesBindingSource.Filter = "DROPDOWN_ID = " & idOfDropdown
                 End If
-                idOfDropdown = CustomerCustomsBindingThing.Current.item("DROPDOWN_ID")
-                ' The values are limited to the current field's list. For example, DROPDOWN_ID 7
-                ' gives the filter "DROPDOWN_ID = 7". The id is an integer, so it needs no quotes.
-                CustomDropDownValuesBindingSource.Filter = "DROPDOWN_ID = " & idOfDropdown
 
             Else
                 Panel6.Enabled = False
