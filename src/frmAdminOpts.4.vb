@@ -110,6 +110,7 @@ Partial Public Class frmAdminOpts
     Private Sub cmdDeleteSLA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDeleteSLA.Click
         ' The SLA with ID 1 can never be deleted. The ID is read from the first cell of the first
         ' selected row.
+        If Me.SLAGrid.SelectedRows.Count = 0 Then Exit Sub
         If Me.SLAGrid.SelectedRows(0).Cells(0).Value <> 1 Then
             Me.GetSLAsTableAdapter.Delete(Me.SLAGrid.SelectedRows(0).Cells(0).Value)
             Me.GetSLAsTableAdapter.Fill(Me.DSSLAConfig.GetSLAs)
@@ -210,11 +211,9 @@ Partial Public Class frmAdminOpts
                     Me.CustGroupsBindingSource.Current.Item("GROUPNAME") = NewGroup
                 End If
 
-                ' Moving off the row and back commits the pending edit so that Update sees it. On
-                ' the first row the first step stays at 0, so the second step leaves the selection
-                ' on the next row.
-                Me.CustGroupsBindingSource.Position = Me.CustGroupsBindingSource.Position - 1
-                Me.CustGroupsBindingSource.Position = Me.CustGroupsBindingSource.Position + 1
+                ' EndEdit commits the pending edit so that Update sees it, and the selection stays
+                ' on the same row.
+                Me.CustGroupsBindingSource.EndEdit()
                 Me.CustGroupsTableAdapter.Update(Me.DSCustomers.CustGroups)
             Else
                 MsgBox("Cannot edit this customer group as it is a default!", MsgBoxStyle.Exclamation, "Cannot Edit")
@@ -257,10 +256,9 @@ Partial Public Class frmAdminOpts
                 If NewStatus <> "" Then
                     Me.StatusBindingSource.Current.Item("STATUSNAME") = NewStatus
                 End If
-                ' Stepping away and back commits the edit to the underlying row before Update, as
+                ' EndEdit commits the edit to the underlying row before Update, as
                 ' in the group edit.
-                Me.StatusBindingSource.Position = Me.StatusBindingSource.Position - 1
-                Me.StatusBindingSource.Position = Me.StatusBindingSource.Position + 1
+                Me.StatusBindingSource.EndEdit()
 
                 Me.StatusTableAdapter.Update(Me.DSCustomers.Status)
             Else
