@@ -30,6 +30,7 @@ Public Class frmCustomForm
                 If Not UCase(objcontrol.Name) = "MOVER" And Not UCase(objcontrol.Name) = "MIDRIGHT" And Not UCase(objcontrol.Name) = "BOTTOMMID" _
                 And Not UCase(objcontrol.Name) = "BOTTOMRIGHT" Then
                     CallCustom_frame.Controls.Remove(objcontrol)
+                    objcontrol.Dispose()
                 End If
             Next
         Loop
@@ -406,7 +407,8 @@ Public Class frmCustomForm
 
     ''' <summary>
     ''' This adds a non-nullable Text column, named after the current control, to Call_Custom in the
-    ''' Helpdesk database on the local SQLEXPRESS instance. Alter sends the change to the server.
+    ''' Helpdesk database on the local SQLEXPRESS instance, unless a column of that name already
+    ''' exists. Alter sends the change to the server.
     ''' </summary>
     Private Sub Add_Column()
         Dim dbServer As Microsoft.SqlServer.Management.Smo.Server = New Microsoft.SqlServer.Management.Smo.Server("(local)\SQLEXPRESS")
@@ -418,8 +420,12 @@ Public Class frmCustomForm
 
         db = dbServer.Databases("Helpdesk")
         tbl = db.Tables("Call_Custom")
+        If tbl.Columns.Contains(Currentcontrol.Name) Then
+            Return
+        End If
         col = New Microsoft.SqlServer.Management.Smo.Column(tbl, Currentcontrol.Name, Microsoft.SqlServer.Management.Smo.DataType.Text)
         col.Nullable = False
+        col.AddDefaultConstraint().Text = "''"
         tbl.Columns.Add(col)
         tbl.Alter()
     End Sub
@@ -507,6 +513,10 @@ Public Class frmCustomForm
         ' Only the layout row and the on-screen control are removed. Any Call_Custom column added
         ' for this control stays in the table.
         CallCustom_frame.Controls.Remove(Currentcontrol)
+        If Currentcontrol IsNot Nothing Then
+            Currentcontrol.Dispose()
+            Currentcontrol = Nothing
+        End If
         ClearPoints()
     End Sub
 End Class

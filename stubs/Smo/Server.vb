@@ -58,32 +58,61 @@ Namespace Global.Microsoft.SqlServer.Management.Smo
         Friend ReadOnly Parent As Database
         Friend ReadOnly Name As String
         ''' <summary>The columns added to this object: Alter adds them to the table.</summary>
-        Public ReadOnly Columns As New List(Of Column)
+        Public ReadOnly Columns As ColumnCollection
 
         Friend Sub New(ByVal parent As Database, ByVal name As String)
             Me.Parent = parent
             Me.Name = name
+            Columns = New ColumnCollection(Me)
         End Sub
 
         Public Sub Alter()
             For Each col As Column In Columns.Where(Function(c) Not c.Created)
                 Parent.Parent.Connection.ExecuteWithResults("USE " & Server.Bracket(Parent.Name) & vbCrLf &
-                    "ALTER TABLE [dbo]." & Server.Bracket(Name) & " ADD " & Server.Bracket(col.Name) & " " & Server.Bracket(col.DataType.Name) & If(col.Nullable, " NULL", " NOT NULL"))
+                    "ALTER TABLE [dbo]." & Server.Bracket(Name) & " ADD " & Server.Bracket(col.Name) & " " & Server.Bracket(col.DataType.Name) & If(col.Nullable, " NULL", " NOT NULL") &
+                    If(col.DefaultConstraint Is Nothing, "", " DEFAULT " & col.DefaultConstraint.Text))
                 col.Created = True
             Next
         End Sub
+    End Class
+
+    Public Class ColumnCollection
+        Inherits List(Of Column)
+        Private ReadOnly mParent As Table
+
+        Friend Sub New(ByVal parent As Table)
+            mParent = parent
+        End Sub
+
+        ''' <summary>Whether the table on the server, or this object, has a column of that name.</summary>
+        Public Overloads Function Contains(ByVal name As String) As Boolean
+            If Exists(Function(c) String.Equals(c.Name, name, StringComparison.OrdinalIgnoreCase)) Then Return True
+            Return mParent.Parent.Parent.Connection.ExecuteWithResults("USE " & Server.Bracket(mParent.Parent.Name) & vbCrLf &
+                "SELECT TOP 0 * FROM [dbo]." & Server.Bracket(mParent.Name)).Columns.Contains(name)
+        End Function
     End Class
 
     Public Class Column
         Friend ReadOnly Name As String
         Friend ReadOnly DataType As DataType
         Friend Created As Boolean
+        Friend DefaultConstraint As DefaultConstraint
         Public Property Nullable As Boolean = True
 
         Public Sub New(ByVal parent As Table, ByVal name As String, ByVal dataType As DataType)
             Me.Name = name
             Me.DataType = dataType
         End Sub
+
+        Public Function AddDefaultConstraint() As DefaultConstraint
+            DefaultConstraint = New DefaultConstraint
+            Return DefaultConstraint
+        End Function
+    End Class
+
+    ''' <summary>A column's default: Text is its T-SQL expression.</summary>
+    Public Class DefaultConstraint
+        Public Property Text As String = ""
     End Class
 
     Public Class DataType
