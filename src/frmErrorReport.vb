@@ -60,6 +60,7 @@ Public Class frmErrorReport
         Dim bResult As Boolean = False
 
         Panel3.BringToFront()
+        Me.btnPanel2Submit.Enabled = False
         lblSubmittingInfo.Text = "Submitting error information..."
         ' Lets Panel3 and its "Submitting" text paint before the web call blocks the UI thread.
         Application.DoEvents()
@@ -71,10 +72,12 @@ Public Class frmErrorReport
             ' boxes send empty strings, which Panel2's text says is allowed.
             webService.SubmitError(theError, mvarException.Message, Me.txtCompanyName.Text, Me.txtName.Text, Me.txtEmail.Text, Me.txtComments.Text)
             ' Reached only if the call returns without throwing. A WebException leaves bResult
-            ' False. Any other exception type is not caught and leaves this handler.
+            ' False, and so does any other exception type.
             bResult = True
         Catch ex As System.Net.WebException
+        Catch ex As System.Exception
         End Try
+        Me.btnPanel2Submit.Enabled = True
 
         If bResult = True Then
             ' On success the retry button is hidden, so Close is the only action left.
