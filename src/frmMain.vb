@@ -150,7 +150,7 @@ Public Class frmMain
                     Register = New frmRegister
                     Register.ShowDialog()
                 End If
-                If Not (Mid(Your.Server, 1, 1) = "." Or LCase(Mid(Your.Server, 1, 7) = "local")) Then
+                If Not (Mid(Your.Server, 1, 1) = "." Or LCase(Mid(Your.Server, 1, 7)) = "(local)") Then
                     DatabaseAdminToolStripMenuItem.Visible = False
                     RestoreDatabaseToolStripMenuItem.Visible = False
                 End If
@@ -402,8 +402,12 @@ Public Class frmMain
 
                 ' ExecuteScalar returns the first column of the first row, which is taken as the
                 ' new call ID.
-                SetCallID = .ExecuteScalar()
-                GetcallsTableAdapter.Connection.Close()
+                Try
+                    SetCallID = .ExecuteScalar()
+                Finally
+                    GetcallsTableAdapter.Connection.Close()
+                    ins.Dispose()
+                End Try
 
             End With
             Open_call(SetCallID, NewCall)
