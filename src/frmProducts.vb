@@ -37,6 +37,7 @@ Public Class frmProducts
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         ' Needs a current detail row and a CustomerID that converts to an Integer, or the
         ' conversion throws.
+        If Me.GetProdDetailsBindingSource.Current Is Nothing Then Exit Sub
         Me.Get_CustProductsTableAdapter.Insert(CType(Me.GetProdDetailsBindingSource.Current.item("PRODDETAILID"), Int32?), _
         CType(CustomerID, Integer), _
         "")
