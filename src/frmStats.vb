@@ -84,7 +84,7 @@ Public Class frmStats
                     CallsView.RowFilter = "StatusID >'0'"
             End Select
         Else
-            strGroupID = GroupsGrid.SelectedCells.Item(0).Value
+            strGroupID = GroupsGrid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
             strGroupID = strGroupID.Substring(0, 2)
             GroupID = CInt(strGroupID)
 
