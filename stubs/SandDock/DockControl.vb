@@ -104,12 +104,8 @@ Namespace Global.TD.SandDock
             If e.Cancel Then Return
             Dim h As DockContainer = Host
             If h IsNot Nothing Then h.Controls.Remove(Me)
-            ' Disposed once the caller (often a handler of one of its own buttons) has returned.
-            If h IsNot Nothing AndAlso h.IsHandleCreated Then
-                h.BeginInvoke(New MethodInvoker(AddressOf Dispose))
-            Else
-                Dispose()
-            End If
+            ' Disposed at once, as SandDock does, so a closed tab's timers stop before anything else runs.
+            Dispose()
         End Sub
 
         ''' <summary>Selects this tab in its container and shows it.</summary>
