@@ -61,10 +61,10 @@ Partial Public Class ContCall
                 Me.txtElapsed.Text = DateDiff(DateInterval.Minute, CallBindingSource.Current.Item("CALLLOGGEDDATE"), Date.Now, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
                 Me.txtElapsed.Text = modFunctions.z_right(System.TimeSpan.FromMinutes(Val(Me.txtElapsed.Text)).Days, 2) & " Days " & modFunctions.z_right(System.TimeSpan.FromMinutes(Val(Me.txtElapsed.Text)).Hours, 2) & ":" & modFunctions.z_right(System.TimeSpan.FromMinutes(Val(Me.txtElapsed.Text)).Minutes, 2)
 
-                Dim Threshold As Integer = DateDiff(DateInterval.Hour, CallBindingSource.Current.Item("CALLLOGGEDDATE"), Date.Now, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
+                Dim Threshold As Double = DateDiff(DateInterval.Minute, CallBindingSource.Current.Item("CALLLOGGEDDATE"), Date.Now, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) / 60
                 ' Fraction of the SLA still left. For example, 30 hours since logging against
                 ' SLAHOURS of 24 gives 1 - 30/24 = -0.25, which counts as breached, while 12 hours
-                ' gives 0.5. DateDiff counts hour boundaries crossed, not whole hours elapsed. The
+                ' gives 0.5. The hours come from the elapsed minutes, as in Timer1_Tick. The
                 ' division is Double, so an SLAHOURS of 0 gives an infinite ratio instead of an
                 ' error.
                 Dim timecount As Double = 1 - (Threshold / Val(CallBindingSource.Current.Item("SLAHOURS")))

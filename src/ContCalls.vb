@@ -534,8 +534,9 @@ Public Class ContCalls
         If cboAnalyst.SelectedIndex <> -1 Then AnalystID = CType(cboAnalyst.SelectedItem, ExtendedValueDescriptionPair).Value
         If cboGroups.SelectedIndex <> -1 Then Temp = CType(cboGroups.SelectedItem, ExtendedValueDescriptionPair).Value
         If Filter_txt.Text <> "" Then
-            ' Single quotes are doubled so the text stays inside the Like literal.
-            Dim FilterText As String = Filter_txt.Text.Replace("'", "''")
+            ' Single quotes are doubled so the text stays inside the Like literal, and Like's own
+            ' characters are bracketed.
+            Dim FilterText As String = EscapeLikeText(Filter_txt.Text)
             If cboGroups.SelectedIndex <> 0 Then GroupFilter = " and callGroupID =" & Temp
             If cboAnalyst.SelectedIndex <> 0 Then AnalystFilter = " and callAnalystID =" & AnalystID
             filter = ""
@@ -551,16 +552,15 @@ Public Class ContCalls
                     ' Numeric text is compared with = on Int32 and Decimal columns and with Like
                     ' on the rest. Other text only searches non-numeric columns. DateTime columns
                     ' are never searched.
-                    Dim PlainNumber As Decimal
-                    If Decimal.TryParse(Filter_txt.Text, Globalization.NumberStyles.AllowLeadingSign Or Globalization.NumberStyles.AllowDecimalPoint, Globalization.CultureInfo.InvariantCulture, PlainNumber) Then
+                    If IsNumeric(Filter_txt.Text) Then
                         If Type = "Int32" Or Type = "Decimal" Or Type = "DateTime" Then
                             If filter <> "" Then
                                 filter = filter & " or "
                             Else
                                 filter = "("
                             End If
-                            filter = filter & FieldValue & " =" & Filter_txt.Text
-                            CallsView.RowFilter = FieldValue & " =" & Filter_txt.Text & AnalystFilter & GroupFilter
+                            filter = filter & FieldValue & " =" & NumericFilterText(Filter_txt.Text)
+                            CallsView.RowFilter = FieldValue & " =" & NumericFilterText(Filter_txt.Text) & AnalystFilter & GroupFilter
                             Cnt = CallsView.Count
                             If Cnt > 0 Then
                                 Selected_results.Items.Add(FieldValue & " (" & Str(Cnt) & ")")
@@ -672,7 +672,7 @@ Public Class ContCalls
         Dim S As DataColumn
         Dim FieldValue As String
         Dim Analyst As String = ""
-        Dim FilterText As String = Filter_txt.Text.Replace("'", "''")
+        Dim FilterText As String = EscapeLikeText(Filter_txt.Text)
 
         Group = CType(cboGroups.SelectedItem, ExtendedValueDescriptionPair).Value
         If cboGroups.SelectedIndex <> 0 Then Temp = " and callGroupID =" & Group
@@ -694,7 +694,7 @@ Public Class ContCalls
                 If Type <> "DateTime" Then
                     If IsNumeric(Filter_txt.Text) Then
                         If Type = "Int32" Or Type = "Decimal" Or Type = "DateTime" Then
-                            CallsView.RowFilter = FieldValue & " =" & Filter_txt.Text & Analyst & Temp
+                            CallsView.RowFilter = FieldValue & " =" & NumericFilterText(Filter_txt.Text) & Analyst & Temp
                         Else
                             CallsView.RowFilter = FieldValue & " Like '*" & FilterText & "*'" & Analyst & Temp
                         End If

@@ -151,8 +151,8 @@ Public Class ContComms
                             Else
                                 strRowFilter = "("
                             End If
-                            strRowFilter = strRowFilter & Colname & " =" & Filter_txt.Text
-                            CustomersView.RowFilter = Colname & " =" & Filter_txt.Text & strGroup2
+                            strRowFilter = strRowFilter & Colname & " =" & NumericFilterText(Filter_txt.Text)
+                            CustomersView.RowFilter = Colname & " =" & NumericFilterText(Filter_txt.Text) & strGroup2
                             Dim rows As Int32 = CustomersView.Count
                             If rows > 0 Then
                                 Selected_results.Items.Add(Colname & " (" & Str(rows) & ")")
@@ -169,8 +169,8 @@ Public Class ContComms
                             End If
                             ' Single quotes are doubled so the text stays inside the DataView
                             ' string literal; O'Neil becomes O''Neil.
-                            strRowFilter = strRowFilter & Colname & " Like '*" & Filter_txt.Text.Replace("'", "''") & "*'"
-                            CustomersView.RowFilter = Colname & " Like '*" & Filter_txt.Text.Replace("'", "''") & "*'" & strGroup2
+                            strRowFilter = strRowFilter & Colname & " Like '*" & EscapeLikeText(Filter_txt.Text) & "*'"
+                            CustomersView.RowFilter = Colname & " Like '*" & EscapeLikeText(Filter_txt.Text) & "*'" & strGroup2
                             Dim rows As Int32 = CustomersView.Count
                             If rows > 0 Then
                                 Selected_results.Items.Add(Colname & " (" & Str(rows) & ")")
@@ -184,8 +184,8 @@ Public Class ContComms
                             Else
                                 strRowFilter = "("
                             End If
-                            strRowFilter = strRowFilter & Colname & " Like '*" & Filter_txt.Text.Replace("'", "''") & "*'"
-                            CustomersView.RowFilter = Colname & " Like '*" & Filter_txt.Text.Replace("'", "''") & "*'" & strGroup2
+                            strRowFilter = strRowFilter & Colname & " Like '*" & EscapeLikeText(Filter_txt.Text) & "*'"
+                            CustomersView.RowFilter = Colname & " Like '*" & EscapeLikeText(Filter_txt.Text) & "*'" & strGroup2
                             Dim rows As Int32 = CustomersView.Count
                             If rows > 0 Then
                                 Selected_results.Items.Add(Colname & " (" & Str(rows) & ")")
@@ -295,13 +295,13 @@ Public Class ContComms
                 If Not coltype = "DateTime" Then
                     If IsNumeric(Filter_txt.Text) Then
                         If coltype = "Int32" Or coltype = "Decimal" Or coltype = "DateTime" Then
-                            CustomersView.RowFilter = Colname & " =" & Filter_txt.Text & strGroup2
+                            CustomersView.RowFilter = Colname & " =" & NumericFilterText(Filter_txt.Text) & strGroup2
                         Else
-                            CustomersView.RowFilter = Colname & " Like '*" & Filter_txt.Text.Replace("'", "''") & "*'" & strGroup2
+                            CustomersView.RowFilter = Colname & " Like '*" & EscapeLikeText(Filter_txt.Text) & "*'" & strGroup2
                         End If
                     Else
                         If Not coltype = "Int32" And Not coltype = "Decimal" And Not coltype = "DateTime" Then
-                            CustomersView.RowFilter = Colname & " Like '*" & Filter_txt.Text.Replace("'", "''") & "*'" & strGroup2
+                            CustomersView.RowFilter = Colname & " Like '*" & EscapeLikeText(Filter_txt.Text) & "*'" & strGroup2
                         End If
                     End If
                 End If

@@ -182,8 +182,11 @@ Public Class ContCustomers
         Me.GetCustomerTableAdapter1.Connection.Open()
         ' The NewCustomer procedure is expected to return the new ID in the first column of its
         ' first row. That record then opens with the new-customer flag set.
-        CustomerID = CInt(Cmd.ExecuteScalar())
-        Me.GetCustomerTableAdapter1.Connection.Close()
+        Try
+            CustomerID = CInt(Cmd.ExecuteScalar())
+        Finally
+            Me.GetCustomerTableAdapter1.Connection.Close()
+        End Try
 
 
         frmMain.Open_customer(CustomerID, True)
@@ -264,9 +267,9 @@ Public Class ContCustomers
                             End If
 
 
-                            strFilter_col = strFilter_col & strColName & " =" & CDbl(Filter_txt.Text).ToString(System.Globalization.CultureInfo.InvariantCulture)
+                            strFilter_col = strFilter_col & strColName & " =" & NumericFilterText(Filter_txt.Text)
                             ' Filter on the view
-                            CustomersView.RowFilter = strColName & " =" & CDbl(Me.Filter_txt.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & strCustFilter
+                            CustomersView.RowFilter = strColName & " =" & NumericFilterText(Me.Filter_txt.Text) & strCustFilter
 
                             ' Get the number of instances
                             intNumber = Me.CustomersView.Count
@@ -344,20 +347,6 @@ Public Class ContCustomers
         End If
         Construct_Filter = strFilter_col
     End Function
-    Private Function EscapeLikeText(ByVal strText As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In strText
-            If c = "*"c OrElse c = "%"c OrElse c = "["c OrElse c = "]"c Then
-                sb.Append("[").Append(c).Append("]")
-            ElseIf c = "'"c Then
-                sb.Append("''")
-            Else
-                sb.Append(c)
-            End If
-        Next
-        Return sb.ToString()
-    End Function
-
     Private Sub Clear_Command_buttons()
         Dim i As Integer
         ' Index 0 is All_cmd and is kept. Disposing an item removes it from the strip, so index 1
@@ -457,7 +446,7 @@ Public Class ContCustomers
 
                         If strColType = "Int32" Or strColType = "Decimal" Or strColType = "DateTime" Then
                             ' Filter on the view
-                            CustomersView.RowFilter = strColName & " =" & CDbl(Me.Filter_txt.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & strFilter_col
+                            CustomersView.RowFilter = strColName & " =" & NumericFilterText(Me.Filter_txt.Text) & strFilter_col
                         Else
                             CustomersView.RowFilter = strColName & " Like '*" & Me.Filter_txt.Text & "*'" & strFilter_col
                         End If

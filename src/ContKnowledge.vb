@@ -23,26 +23,6 @@ Public Class ContKnowledge
         Next
         Return Counter
     End Function
-
-    Private Function NumericFilterText() As String
-        ' The typed number written as a plain invariant literal for the filter expression
-        Return CDbl(Filter_txt.Text).ToString("R", System.Globalization.CultureInfo.InvariantCulture)
-    End Function
-
-    Private Function LikeFilterText() As String
-        ' The typed text with quotes doubled and Like special characters bracketed
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In Filter_txt.Text
-            If c = "'"c Then
-                sb.Append("''")
-            ElseIf c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
-                sb.Append("[").Append(c).Append("]")
-            Else
-                sb.Append(c)
-            End If
-        Next
-        Return sb.ToString()
-    End Function
     ''' <summary>
     ''' Each eligible column's own filter is set on KbaseBindingSource just long enough to count its
     ''' hits for the buttons. The returned string ORs all those filters inside parentheses. An empty
@@ -74,9 +54,9 @@ Public Class ContKnowledge
                         If DataType = "Int32" Or DataType = "Decimal" Or DataType = "DateTime" Then
                             If FltText <> "" Then FltText = FltText & " or " Else FltText = "("
                             ' FltText to hold the sql filter statement
-                            FltText = FltText & ColumnName & " =" & NumericFilterText()
+                            FltText = FltText & ColumnName & " =" & NumericFilterText(Filter_txt.Text)
                             ' set KbaseBindingSource to the filtered data 
-                            KbaseBindingSource.Filter = ColumnName & " =" & NumericFilterText()
+                            KbaseBindingSource.Filter = ColumnName & " =" & NumericFilterText(Filter_txt.Text)
                             ' count rows the filtering returns
                             intOut = KbaseBindingSource.Count
                             ' Add ToolBar button
@@ -93,9 +73,9 @@ Public Class ContKnowledge
                             If FltText <> "" Then FltText = FltText & " or " Else FltText = "("
                             ' Single quotes are doubled so the Like literal stays closed, e.g.
                             ' O'Brien becomes 'O''Brien'.
-                            FltText = FltText & ColumnName & " Like '*" & LikeFilterText() & "*'"
+                            FltText = FltText & ColumnName & " Like '*" & EscapeLikeText(Filter_txt.Text) & "*'"
                             ' set KbaseBindingSource to the filtered data 
-                            KbaseBindingSource.Filter = ColumnName & " Like '*" & LikeFilterText() & "*'"
+                            KbaseBindingSource.Filter = ColumnName & " Like '*" & EscapeLikeText(Filter_txt.Text) & "*'"
                             ' count rows the filtering returns
                             intOut = KbaseBindingSource.Count
                             ' Add ToolBar button
@@ -109,9 +89,9 @@ Public Class ContKnowledge
                         ' Search all text
                         If DataType <> "Int32" And DataType <> "Decimal" And DataType <> "DateTime" Then
                             If FltText <> "" Then FltText = FltText & " or " Else FltText = "("
-                            FltText = FltText & ColumnName & " Like '*" & LikeFilterText() & "*'"
+                            FltText = FltText & ColumnName & " Like '*" & EscapeLikeText(Filter_txt.Text) & "*'"
                             ' set KbaseBindingSource to the filtered data 
-                            KbaseBindingSource.Filter = ColumnName & " Like '*" & LikeFilterText() & "*'"
+                            KbaseBindingSource.Filter = ColumnName & " Like '*" & EscapeLikeText(Filter_txt.Text) & "*'"
                             ' count rows the filtering returns
                             intOut = KbaseBindingSource.Count
                             ' Add ToolBar button
@@ -206,16 +186,16 @@ Public Class ContKnowledge
                 If IsNumeric(Filter_txt.Text) Then
                     ' numeric filds
                     If DataType = "Int32" Or DataType = "Decimal" Or DataType = "DateTime" Then
-                        KbaseBindingSource.Filter = ColumnName & " =" & NumericFilterText()
+                        KbaseBindingSource.Filter = ColumnName & " =" & NumericFilterText(Filter_txt.Text)
                     Else
                         ' non-numeric fields
-                        KbaseBindingSource.Filter = ColumnName & " Like '*" & LikeFilterText() & "*'"
+                        KbaseBindingSource.Filter = ColumnName & " Like '*" & EscapeLikeText(Filter_txt.Text) & "*'"
                     End If
                 Else
                     ' Search all text
                     If DataType <> "Int32" And DataType <> "Decimal" And DataType <> "DateTime" Then
                         ' set KbaseBindingSource to the filtered data 
-                        KbaseBindingSource.Filter = ColumnName & " Like '*" & LikeFilterText() & "*'"
+                        KbaseBindingSource.Filter = ColumnName & " Like '*" & EscapeLikeText(Filter_txt.Text) & "*'"
                     End If
                 End If
             End If

@@ -108,20 +108,19 @@ Public Class frmAddLink
         Dim col As DataColumn
         If Filter_txt.Text <> "" Then
             Dim typee As String
-            Dim num As Decimal
             valu = ""
             For Each col In rory.Columns
                 abc = col.ColumnName.ToString
                 typee = col.DataType.Name
                 If typee <> "DateTime" Then
-                    If Decimal.TryParse(Filter_txt.Text, System.Globalization.NumberStyles.Number, System.Globalization.CultureInfo.CurrentCulture, num) Then
+                    If IsNumeric(Filter_txt.Text) Then
                         If typee = "Int32" Or typee = "Decimal" Or typee = "DateTime" Then
                             If valu <> "" Then
                                 valu = valu + " or "
                             Else
                                 valu = "("
                             End If
-                            valu = valu + abc + " =" + num.ToString(System.Globalization.CultureInfo.InvariantCulture)
+                            valu = valu + abc + " =" + NumericFilterText(Filter_txt.Text)
 
                         Else
                             If valu <> "" Then
@@ -131,8 +130,8 @@ Public Class frmAddLink
                             End If
 
                             ' Quotes are doubled so a typed apostrophe stays inside the string
-                            ' literal of the Like pattern.
-                            valu = valu + abc + " Like '*" + Filter_txt.Text.Replace("'", "''") + "*'"
+                            ' literal of the Like pattern, and Like's own characters are bracketed.
+                            valu = valu + abc + " Like '*" + EscapeLikeText(Filter_txt.Text) + "*'"
                         End If
                     Else
                         If typee <> "Int32" And typee <> "Decimal" And typee <> "DateTime" Then
@@ -141,7 +140,7 @@ Public Class frmAddLink
                             Else
                                 valu = "("
                             End If
-                            valu = valu + abc + " Like '*" + Filter_txt.Text.Replace("'", "''") + "*'"
+                            valu = valu + abc + " Like '*" + EscapeLikeText(Filter_txt.Text) + "*'"
                         End If
 
                     End If

@@ -118,4 +118,30 @@ Module modFunctions
         get_field = new_line
     End Function
 
+    ''' <summary>
+    ''' Filter box text for a Like pattern of a RowFilter: quotes are doubled, and *, %, [ and ] are
+    ''' bracketed so that they match themselves. For example, 50% off becomes 50[%] off.
+    ''' </summary>
+    Public Function EscapeLikeText(ByVal strText As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In strText
+            If c = "*"c OrElse c = "%"c OrElse c = "["c OrElse c = "]"c Then
+                sb.Append("[").Append(c).Append("]")
+            ElseIf c = "'"c Then
+                sb.Append("''")
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
+
+    ''' <summary>
+    ''' Filter box text that IsNumeric accepts, as the plain number a RowFilter reads. For example,
+    ''' 1,000 becomes 1000.
+    ''' </summary>
+    Public Function NumericFilterText(ByVal strText As String) As String
+        Return CDbl(strText).ToString(System.Globalization.CultureInfo.InvariantCulture)
+    End Function
+
 End Module
