@@ -37,6 +37,13 @@ Public Class CustomersJobTests
                                        list.btnRunFilter.PerformClick()
                                        Assert.Equal("1 customers", list.Count_lbl.Text)
                                        Assert.Contains(list.Selected_results.Items.Cast(Of Windows.Forms.ToolStripItem), Function(i) i.Text = "CustomerName ( 1)")
+                                       ' A number with a thousands separator, and a Like character inside the text
+                                       list.Filter_txt.Text = "1,000"
+                                       list.btnRunFilter.PerformClick()
+                                       Assert.Equal("0 customers", list.Count_lbl.Text)
+                                       list.Filter_txt.Text = "Bo[lt"
+                                       list.btnRunFilter.PerformClick()
+                                       Assert.Equal("0 customers", list.Count_lbl.Text)
                                    End Sub)
     End Sub
 
@@ -64,6 +71,15 @@ Public Class CustomersJobTests
                                        Assert.Equal(0, ProgramDriver.Scalar(cs, "SELECT DeleteMarked FROM Customers WHERE CustID = " & acme))
                                        OpenList(main).cmdNewCustomer.PerformClick()
                                        Assert.Equal("CU000003", main.SandDockManager1.ActiveTabbedDocument.Name)
+                                       ' A new customer once saved stays when later edits are discarded on close.
+                                       Dim newTab = CType(main.SandDockManager1.ActiveTabbedDocument, ContCustomer)
+                                       newTab.Customer_txt.Text = "Cog"
+                                       newTab.Savecmd.PerformClick()
+                                       newTab.btnEditCustomer.PerformClick()
+                                       newTab.Customer_txt.Text = "Cog Two"
+                                       ProgramDriver.WhenOpens("Unsaved Changes", Sub(box) ProgramDriver.Click(box, "No"))
+                                       newTab.Close()
+                                       Assert.Equal("Cog", ProgramDriver.Scalar(cs, "SELECT CustomerName FROM Customers WHERE CustID = 3"))
                                    End Sub)
     End Sub
 
