@@ -34,6 +34,14 @@ Public Class ReportsJobTests
                                        Assert.Equal(database & ".dbo.get_calls_all;1", report.Database.Tables(0).Location)
                                        Assert.Equal("{get_calls_all;1.CallLoggedDate} >=#03/01/2024# and {get_calls_all;1.CallLoggedDate} <=#03/06/2024# and " &
                                                     "{get_calls_all;1.callID} = 42 and {get_calls_all;1.statusID} = 1", report.RecordSelectionFormula)
+                                       ' Calls by Assigned Analyst reads get_calls, its assigned group filter too.
+                                       builder.btnback.PerformClick()
+                                       builder.ReportsBindingSource.Position = 3
+                                       builder.btnNext.PerformClick()
+                                       builder.cmbAssignedGroups.SelectedIndex = 1
+                                       builder.btnPrint.PerformClick()
+                                       viewer = DirectCast(main.SandDockManager1.ActiveTabbedDocument, LorriLix.ContReportView)
+                                       Assert.EndsWith(" and {get_calls;1.CallGroupID} = 1", DirectCast(viewer.rptViewer.ReportSource, ReportDocument).RecordSelectionFormula)
                                    End Sub)
     End Sub
 
