@@ -103,54 +103,54 @@ Public Class frmAddLink
     ''' CallHeading (String) gives "(CALLID =12 or CallHeading Like '*12*')". Empty text returns "",
     ''' which clears the filter.
     ''' </summary>
-    Private Function Construct_Filter(ByVal rory As System.Data.DataTable)
-        Dim abc, valu As String
+    Private Function Construct_Filter(ByVal SourceTable As System.Data.DataTable)
+        Dim strColName, strFilter As String
         Dim col As DataColumn
         If Filter_txt.Text <> "" Then
-            Dim typee As String
-            valu = ""
-            For Each col In rory.Columns
-                abc = col.ColumnName.ToString
-                typee = col.DataType.Name
-                If typee <> "DateTime" Then
+            Dim strColType As String
+            strFilter = ""
+            For Each col In SourceTable.Columns
+                strColName = col.ColumnName.ToString
+                strColType = col.DataType.Name
+                If strColType <> "DateTime" Then
                     If IsNumeric(Filter_txt.Text) Then
-                        If typee = "Int32" Or typee = "Decimal" Or typee = "DateTime" Then
-                            If valu <> "" Then
-                                valu = valu + " or "
+                        If strColType = "Int32" Or strColType = "Decimal" Or strColType = "DateTime" Then
+                            If strFilter <> "" Then
+                                strFilter = strFilter + " or "
                             Else
-                                valu = "("
+                                strFilter = "("
                             End If
-                            valu = valu + abc + " =" + NumericFilterText(Filter_txt.Text)
+                            strFilter = strFilter + strColName + " =" + NumericFilterText(Filter_txt.Text)
 
                         Else
-                            If valu <> "" Then
-                                valu = valu + " or "
+                            If strFilter <> "" Then
+                                strFilter = strFilter + " or "
                             Else
-                                valu = "("
+                                strFilter = "("
                             End If
 
                             ' Quotes are doubled so a typed apostrophe stays inside the string
                             ' literal of the Like pattern, and Like's own characters are bracketed.
-                            valu = valu + abc + " Like '*" + EscapeLikeText(Filter_txt.Text) + "*'"
+                            strFilter = strFilter + strColName + " Like '*" + EscapeLikeText(Filter_txt.Text) + "*'"
                         End If
                     Else
-                        If typee <> "Int32" And typee <> "Decimal" And typee <> "DateTime" Then
-                            If valu <> "" Then
-                                valu = valu + " or "
+                        If strColType <> "Int32" And strColType <> "Decimal" And strColType <> "DateTime" Then
+                            If strFilter <> "" Then
+                                strFilter = strFilter + " or "
                             Else
-                                valu = "("
+                                strFilter = "("
                             End If
-                            valu = valu + abc + " Like '*" + EscapeLikeText(Filter_txt.Text) + "*'"
+                            strFilter = strFilter + strColName + " Like '*" + EscapeLikeText(Filter_txt.Text) + "*'"
                         End If
 
                     End If
                 End If
             Next
-            valu = valu + ")"
+            strFilter = strFilter + ")"
         Else
-            valu = ""
+            strFilter = ""
         End If
-        Return valu
+        Return strFilter
     End Function
 
     Private Sub Filter_txt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Filter_txt.KeyPress
