@@ -32,7 +32,7 @@ Partial Class frmAdminOpts
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
-    Friend WithEvents CustomerCustomsBindingThing As System.Windows.Forms.BindingSource
+    Friend WithEvents CustomerCustomsBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBoxAdminOpts As System.Windows.Forms.GroupBox

@@ -450,8 +450,8 @@ Partial Public Class frmAdminOpts
 
         ' Binds to the dataset on the main form's default instance, so edits here change the same
         ' in-memory rows that form uses.
-        CustomerCustomsBindingThing.DataSource = My.Forms.frmMain.DsCustomFields1.CustomFields
-        lstCustomFields.DataSource = CustomerCustomsBindingThing
+        CustomerCustomsBindingSource.DataSource = My.Forms.frmMain.DsCustomFields1.CustomFields
+        lstCustomFields.DataSource = CustomerCustomsBindingSource
 
         lstCustomFields.DisplayMember = "Text"
 
@@ -462,8 +462,8 @@ Partial Public Class frmAdminOpts
         ' property throws if this setup runs again.
         chkCustomFieldEnabled.DataBindings.Clear()
         txtCustomFieldName.DataBindings.Clear()
-        txtCustomFieldName.DataBindings.Add("text", CustomerCustomsBindingThing, "text")
-        chkCustomFieldEnabled.DataBindings.Add("checked", CustomerCustomsBindingThing, "Enabled")
+        txtCustomFieldName.DataBindings.Add("text", CustomerCustomsBindingSource, "text")
+        chkCustomFieldEnabled.DataBindings.Add("checked", CustomerCustomsBindingSource, "Enabled")
 
         CustomDropDownValuesBindingSource.DataSource = My.Forms.frmMain.DsCustomFields1.DropDownValues
         lstCustomAvailableValues.DataSource = CustomDropDownValuesBindingSource
@@ -516,7 +516,7 @@ Partial Public Class frmAdminOpts
         ' This binding comes after DataSource and ValueMember are set, so SelectedValue can match
         ' the stored Type value to a row.
         cmbCustomFieldType.DataBindings.Clear()
-        cmbCustomFieldType.DataBindings.Add("SelectedValue", CustomerCustomsBindingThing, "Type")
+        cmbCustomFieldType.DataBindings.Add("SelectedValue", CustomerCustomsBindingSource, "Type")
     End Sub
 
 End Class 'Partial Public Class frmAdminOpts

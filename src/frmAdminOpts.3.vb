@@ -8,9 +8,9 @@ Partial Public Class frmAdminOpts
         If IsDBNull(cmbCustomFieldFormChooser.SelectedValue) = False And TypeOf cmbCustomFieldFormChooser.SelectedValue Is Integer Then
             Select Case cmbCustomFieldFormChooser.SelectedValue
                 Case 1
-                    CustomerCustomsBindingThing.Filter = "FormName = 'ContCall'"
+                    CustomerCustomsBindingSource.Filter = "FormName = 'ContCall'"
                 Case 0
-                    CustomerCustomsBindingThing.Filter = "FormName = 'ContCustomer'"
+                    CustomerCustomsBindingSource.Filter = "FormName = 'ContCustomer'"
             End Select
         End If
 
@@ -18,7 +18,7 @@ Partial Public Class frmAdminOpts
     Private Sub SaveCustomerCustoms()
         ' EndEdit pushes any pending edit in the current row into the table first. Without it,
         ' Update would not write that edit.
-        CustomerCustomsBindingThing.EndEdit()
+        CustomerCustomsBindingSource.EndEdit()
         ' The custom fields table belongs to frmMain's dataset, so it is saved through frmMain's
         ' adapter.
         frmMain.CustomFieldsTableAdapter1.Update(frmMain.DsCustomFields1.CustomFields)
@@ -31,10 +31,10 @@ Partial Public Class frmAdminOpts
 
                 Panel6.Enabled = True
                 Dim idOfDropdown As Integer
-                If IsDBNull(CustomerCustomsBindingThing.Current.item("DROPDOWN_ID")) Then
+                If IsDBNull(CustomerCustomsBindingSource.Current.item("DROPDOWN_ID")) Then
                     CustomDropDownValuesBindingSource.Filter = "1 = 2"
                 Else
-                    idOfDropdown = CustomerCustomsBindingThing.Current.item("DROPDOWN_ID")
+                    idOfDropdown = CustomerCustomsBindingSource.Current.item("DROPDOWN_ID")
                     ' The values are limited to the current field's list. For example, DROPDOWN_ID 7
                     ' gives the filter "DROPDOWN_ID = 7". The id is an integer, so it needs no quotes.
                     CustomDropDownValuesBindingSource.Filter = "DROPDOWN_ID = " & idOfDropdown
@@ -416,7 +416,7 @@ Partial Public Class frmAdminOpts
         If NewDropdownValue <> "" Then
             ' The value is added to the list of the current custom field. The same text is passed
             ' for both value arguments.
-            frmMain.DropDownValuesTableAdapter1.NewDropDownValue(CustomerCustomsBindingThing.Current("DROPDOWN_ID"), NewDropdownValue, NewDropdownValue)
+            frmMain.DropDownValuesTableAdapter1.NewDropDownValue(CustomerCustomsBindingSource.Current("DROPDOWN_ID"), NewDropdownValue, NewDropdownValue)
             ' Refilling shows the new value. The current DROPDOWN_ID filter still limits which
             ' values are listed.
             frmMain.DropDownValuesTableAdapter1.Fill(frmMain.DsCustomFields1.DropDownValues)

@@ -107,7 +107,7 @@ Partial Public Class frmAdminOpts
         Me.Label18 = New System.Windows.Forms.Label
         Me.txtCustomFieldName = New System.Windows.Forms.TextBox
         Me.lstCustomFields = New System.Windows.Forms.ListBox
-        Me.CustomerCustomsBindingThing = New System.Windows.Forms.BindingSource(Me.components)
+        Me.CustomerCustomsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TabbedDocument4 = New TD.SandDock.TabbedDocument
         Me.Panel4 = New System.Windows.Forms.Panel
         Me.GroupBox5 = New System.Windows.Forms.GroupBox
@@ -253,7 +253,7 @@ Partial Public Class frmAdminOpts
         Me.Panel3.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
         Me.Panel6.SuspendLayout()
-        CType(Me.CustomerCustomsBindingThing, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CustomerCustomsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabbedDocument4.SuspendLayout()
         Me.Panel4.SuspendLayout()
         Me.GroupBox5.SuspendLayout()
@@ -1211,7 +1211,7 @@ Partial Public Class frmAdminOpts
         '
         'lstCustomFields
         '
-        Me.lstCustomFields.DataSource = Me.CustomerCustomsBindingThing
+        Me.lstCustomFields.DataSource = Me.CustomerCustomsBindingSource
         Me.lstCustomFields.FormattingEnabled = True
         Me.lstCustomFields.Location = New System.Drawing.Point(25, 92)
         Me.lstCustomFields.Name = "lstCustomFields"
@@ -2319,7 +2319,7 @@ Partial Public Class frmAdminOpts
         Me.GroupBox1.PerformLayout()
         Me.Panel6.ResumeLayout(False)
         Me.Panel6.PerformLayout()
-        CType(Me.CustomerCustomsBindingThing, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CustomerCustomsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabbedDocument4.ResumeLayout(False)
         Me.Panel4.ResumeLayout(False)
         Me.GroupBox5.ResumeLayout(False)
