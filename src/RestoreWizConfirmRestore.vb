@@ -14,7 +14,7 @@ Public Class RestoreWizConfirmRestore
         End Set
     End Property
 
-    Private Sub RestoreWizBackupDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+    Private Sub RestoreWizConfirmRestore_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         If Not Me.Visible Then Exit Sub
         If mvarLabel1Template Is Nothing Then mvarLabel1Template = Label1.Text
         If mvarLabel2Template Is Nothing Then mvarLabel2Template = Label2.Text
