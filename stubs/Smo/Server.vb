@@ -84,9 +84,8 @@ Namespace Global.Microsoft.SqlServer.Management.Smo
             mParent = parent
         End Sub
 
-        ''' <summary>Whether the table on the server, or this object, has a column of that name.</summary>
+        ''' <summary>Whether the table on the server has a column of that name.</summary>
         Public Overloads Function Contains(ByVal name As String) As Boolean
-            If Exists(Function(c) String.Equals(c.Name, name, StringComparison.OrdinalIgnoreCase)) Then Return True
             Return mParent.Parent.Parent.Connection.ExecuteWithResults("USE " & Server.Bracket(mParent.Parent.Name) & vbCrLf &
                 "SELECT TOP 0 * FROM [dbo]." & Server.Bracket(mParent.Name)).Columns.Contains(name)
         End Function
