@@ -86,11 +86,11 @@ Partial Public Class ContCall
     'get user email address
     CallUsersTableAdapter.Fill(DsCall.CallUsers)
     Dim dta = DsCall.CallUsers
-    ' If several rows match, the last one's address wins. If none match, ToAddress stays empty and
-    ' the check below stops the send.
+    ' If several rows match, the last one's address wins. If none match, or the address is NULL,
+    ' ToAddress stays empty and the check below stops the send.
     For Each dr As DataRow In dta.Rows
       If dr("User_ID") = UserID Then
-        ToAddress = dr("Email")
+        ToAddress = dr("Email") & ""
       End If
     Next
 

@@ -126,10 +126,11 @@ Public Class ContCalls
             MsgBox("Your SMTP settings are not set. Go to Options to set these up!", MsgBoxStyle.Exclamation, "SMTP settings not found")
             Exit Sub
         End If
-        ' If several rows share the user ID, the last one's email is used.
+        ' If several rows share the user ID, the last one's email is used. A NULL email reads as
+        ' none.
         For Each Row As DataRow In DsCalls.Users.Rows
             If Row.Item("User_ID") = UserID Then
-                strEmail = Row.Item("Email")
+                strEmail = Row.Item("Email") & ""
             End If
         Next
         If strEmail = "" Then

@@ -149,6 +149,23 @@ Public Class CallsJobTests
                                        DirectCast(tab.mnuReassign.DropDownItems(0), ToolStripMenuItem).DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = "Administrator").PerformClick()
                                        Assert.True(told)
                                        Assert.Equal(1, Db("SELECT CallAnalystID FROM Calls"))
+                                       ' Bob's address is NULL, as Add User leaves it: the same message, from the tab and from the list.
+                                       Dim toBob = Sub(reassign As ToolStripDropDownItem)
+                                                       told = False
+                                                       ProgramDriver.WhenOpens("LorriLix", Sub(box) ProgramDriver.Click(box, "Yes"))
+                                                       ProgramDriver.WhenOpens("Email Analyst?", Sub(box) ProgramDriver.Click(box, "Yes"))
+                                                       ProgramDriver.WhenOpens("No Email Found", Sub(box)
+                                                                                                   told = True
+                                                                                                   ProgramDriver.Click(box, "OK")
+                                                                                               End Sub)
+                                                       DirectCast(reassign.DropDownItems(0), ToolStripMenuItem).DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = "Bob").PerformClick()
+                                                       Assert.True(told)
+                                                   End Sub
+                                       toBob(tab.mnuReassign)
+                                       main.mnuCalls.PerformClick()
+                                       Dim calls = DirectCast(main.SandDockManager1.ActiveTabbedDocument, LorriLix.ContCalls)
+                                       calls.DataGrid_calls.Rows(0).Selected = True
+                                       toBob(calls.mnuReassign)
                                    End Sub)
     End Sub
 
