@@ -322,7 +322,8 @@ Public Class ContComms
 
         OFD.CheckFileExists = True
         OFD.Title = "Select file(s) to attach"
-        OFD.ShowDialog()
+        ' Cancel keeps the dialog's earlier FileNames, so nothing is added then.
+        If OFD.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' Multiselect is on in the designer, so every chosen file is listed.
         For i = 0 To UBound(OFD.FileNames)

@@ -122,7 +122,8 @@ Public Class frmEmail
 
         OFD.CheckFileExists = True
         OFD.Title = "Select file(s) to attach"
-        OFD.ShowDialog()
+        ' Cancel keeps the dialog's earlier FileNames, so nothing is added then.
+        If OFD.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         Dim lngI As Integer
 
@@ -175,8 +176,10 @@ Public Class frmEmail
                 smtpMail.UseDefaultCredentials = False
 
                 Mailmsg.From = New System.Net.Mail.MailAddress(txtFrom.Text)
-                ' The recipient and attachments are cleared after a successful Send, so sending again
-                ' from the same window does not add them twice.
+                ' The message belongs to the form, so the recipient and attachments of an earlier
+                ' Send, sent or failed, are cleared first and are not added twice.
+                Mailmsg.To.Clear()
+                Mailmsg.Attachments.Clear()
                 Mailmsg.To.Add(strEmail)
 
                 Mailmsg.Subject = txtSubject.Text
@@ -214,8 +217,6 @@ Public Class frmEmail
                 End If
 
                 smtpMail.Send(Mailmsg)
-                Mailmsg.To.Clear()
-                Mailmsg.Attachments.Clear()
 
                 ' The row is written only after Send succeeds, stamped with the current time.
                 ' Clearing bNew afterwards keeps Cancel from deleting a sent email.

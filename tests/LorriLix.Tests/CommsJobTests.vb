@@ -81,6 +81,16 @@ Public Class CommsJobTests
                                            comms.ToolStripRemove.PerformClick()
                                            Assert.Equal("2 customers", comms.Count_lbl.Text)
 
+                                           ' A file chosen in the dialog is listed once; the dialog cancelled next time adds nothing.
+                                           comms.OFD.FileName = Path.GetTempFileName()
+                                           ProgramDriver.WhenOpens("Select file(s) to attach", Sub(dialog) ProgramDriver.Click(dialog, "Open"))
+                                           ProgramDriver.WhenOpens("Select file(s) to attach", Sub(dialog) ProgramDriver.Click(dialog, "Cancel"))
+                                           comms.ToolStripAddAttach.PerformClick()
+                                           ' The dialog's one form is shown again: a tick while it is hidden lets the driver answer it anew.
+                                           Threading.Thread.Sleep(100)
+                                           Application.DoEvents()
+                                           comms.ToolStripAddAttach.PerformClick()
+                                           Assert.Equal({comms.OFD.FileName}, comms.lstAttachment.Items.Cast(Of String)())
                                            comms.txtSubject.Text = "News"
                                            comms.txtMessage.Text = "Dear <Customer Name>"
                                            comms.ToolStripPreviewEmail.PerformClick()
@@ -119,7 +129,7 @@ Public Class CommsJobTests
     End Sub
 
     ' A new email from a customer's Email History tab is sent to that customer and saved; sent
-    ' again, it carries its attachment once.
+    ' again, after a failed send or a sent one, it carries its recipient and attachment once.
     <Fact>
     Public Sub EmailFromTheHistoryTabIsSentAndSaved()
         Dim attachment = Path.GetTempFileName()
@@ -132,11 +142,26 @@ Public Class CommsJobTests
                                                                                                           Dim email = DirectCast(form, LorriLix.frmEmail)
                                                                                                           email.txtSubject.Text = "Your account"
                                                                                                           email.txtMessage.Text = "Hello Bravo"
-                                                                                                          email.lstAttachment.Items.Add(attachment)
+                                                                                                          ' Chosen in the dialog, then the dialog cancelled: the file is listed once.
+                                                                                                          email.OFD.FileName = attachment
+                                                                                                          ProgramDriver.WhenOpens("Select file(s) to attach", Sub(dialog) ProgramDriver.Click(dialog, "Open"))
+                                                                                                          ProgramDriver.WhenOpens("Select file(s) to attach", Sub(dialog) ProgramDriver.Click(dialog, "Cancel"))
+                                                                                                          email.ToolStripAddAttach.PerformClick()
+                                                                                                          Threading.Thread.Sleep(100)
+                                                                                                          Application.DoEvents()
+                                                                                                          email.ToolStripAddAttach.PerformClick()
+                                                                                                          Dim closed As New TcpListener(Net.IPAddress.Loopback, 0)
+                                                                                                          closed.Start()
+                                                                                                          main.mvarEmail = New LorriLix.Email(True, "127.0.0.1", False, "", "", CStr(CType(closed.LocalEndpoint, Net.IPEndPoint).Port), "helpdesk@example.com")
+                                                                                                          closed.Stop()
+                                                                                                          email.ToolStripSend.PerformClick()
+                                                                                                          main.mvarEmail = New LorriLix.Email(True, "127.0.0.1", False, "", "", CStr(sink.Port), "helpdesk@example.com")
                                                                                                           email.ToolStripSend.PerformClick()
                                                                                                           email.ToolStripSend.PerformClick()
                                                                                                           email.ToolStripSaveClose.PerformClick()
                                                                                                       End Sub))
+                                           ProgramDriver.WhenOpens("LorriLix", Sub(box) ProgramDriver.Click(box, "Yes"))
+                                           ProgramDriver.WhenOpens("LorriLix", Sub(box) ProgramDriver.Click(box, "OK"))
                                            For i = 1 To 2
                                                ProgramDriver.WhenOpens("LorriLix", Sub(box) ProgramDriver.Click(box, "Yes"))
                                                ProgramDriver.WhenOpens("Email Sent", Sub(box) ProgramDriver.Click(box, "OK"))
@@ -146,6 +171,7 @@ Public Class CommsJobTests
                                        End Sub)
             Assert.Equal({"To: bravo@example.com", "To: bravo@example.com"}, sink.Seen("To:", 2))
             Dim mails = String.Join(vbLf, sink.Lines).Split({"MESSAGE FOLLOWS"}, StringSplitOptions.None)
+            Assert.Equal(2, mails(1).Split({"filename="}, StringSplitOptions.None).Length)
             Assert.Equal(2, mails(2).Split({"filename="}, StringSplitOptions.None).Length)
         End Using
     End Sub
