@@ -461,11 +461,14 @@ Public Class frmCustomForm
 
     Private Sub cmdRemoveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRemoveItem.Click
         ' Only the first selected entry is removed. The combo and the edit list share the same
-        ' indexes because they are filled in the same order.
+        ' indexes because they are filled in the same order. Its stored row is matched by the
+        ' item's text and its 1-based position, as cmdAddItem stores them, read before removal.
         If Not Combo_lst.SelectedIndices.Count = 0 Then
+            Dim strItem As String = Combo_lst.SelectedItem
+            Dim intPosition As Integer = Combo_lst.SelectedIndices(0) + 1
             CurrentComboBox.Items.RemoveAt(Combo_lst.SelectedIndices(0))
             Combo_lst.Items.RemoveAt(Combo_lst.SelectedIndices(0))
-            Me.CustomDetailTableAdapter.Delete(CurrentComboBox.Name, txtCombo.Text, CurrentComboBox.Items.Count())
+            Me.CustomDetailTableAdapter.Delete(CurrentComboBox.Name, strItem, intPosition)
         End If
     End Sub
 

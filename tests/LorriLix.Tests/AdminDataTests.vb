@@ -214,5 +214,19 @@ Public Class AdminDataTests
         detail.Fill(ds.CustomDetail)
         Assert.Empty(ds.CustomMain)
         Assert.Empty(ds.CustomDetail)
+
+        ' Remove Item on the form deletes the selected item's own row, whatever the input box holds.
+        main.Insert(2, "ComboBox", 30, 30, "", 21, 100)
+        detail.Insert("2", "Red", 1)
+        detail.Insert("2", "Green", 2)
+        Using form As New LorriLix.frmCustomForm()
+            form.Show()
+            Dim combo = form.CallCustom_frame.Controls.OfType(Of Windows.Forms.ComboBox)().First()
+            combo.GetType().GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(combo, {EventArgs.Empty})
+            form.Combo_lst.SelectedIndex = 1
+            form.cmdRemoveItem.PerformClick()
+        End Using
+        detail.Fill(ds.CustomDetail)
+        Assert.Equal("Red", Values(ds.CustomDetail, "Text"))
     End Sub
 End Class
