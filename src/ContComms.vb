@@ -574,6 +574,8 @@ Public Class ContComms
         Dim BoldFont As System.Drawing.Font
         Dim NewFontStyle As FontStyle
 
+        ' A selection of mixed fonts has no SelectionFont: it takes the control's font first.
+        If txtMessage.SelectionFont Is Nothing Then txtMessage.SelectionFont = txtMessage.Font
         If txtMessage.SelectionFont.Bold Then
             NewFontStyle = FontStyle.Regular
         Else
@@ -599,6 +601,8 @@ Public Class ContComms
         Dim ItalicFont As System.Drawing.Font
         Dim NewFontStyle As FontStyle
 
+        ' A selection of mixed fonts has no SelectionFont: it takes the control's font first.
+        If txtMessage.SelectionFont Is Nothing Then txtMessage.SelectionFont = txtMessage.Font
         If txtMessage.SelectionFont.Italic Then
             NewFontStyle = FontStyle.Regular
         Else
@@ -621,6 +625,8 @@ Public Class ContComms
         Dim UnderlineFont As System.Drawing.Font
         Dim NewFontStyle As FontStyle
 
+        ' A selection of mixed fonts has no SelectionFont: it takes the control's font first.
+        If txtMessage.SelectionFont Is Nothing Then txtMessage.SelectionFont = txtMessage.Font
         If txtMessage.SelectionFont.Underline Then
             NewFontStyle = FontStyle.Regular
         Else

@@ -245,6 +245,8 @@ Public Class frmEmail
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Dim NewFontStyle As System.Drawing.FontStyle
 
+        ' A selection of mixed fonts has no SelectionFont: it takes the control's font first.
+        If txtMessage.SelectionFont Is Nothing Then txtMessage.SelectionFont = txtMessage.Font
         If txtMessage.SelectionFont.Bold = True Then
             NewFontStyle = FontStyle.Regular
         Else
@@ -270,6 +272,8 @@ Public Class frmEmail
 
         Dim NewFontStyle As System.Drawing.FontStyle
 
+        ' A selection of mixed fonts has no SelectionFont: it takes the control's font first.
+        If txtMessage.SelectionFont Is Nothing Then txtMessage.SelectionFont = txtMessage.Font
         If txtMessage.SelectionFont.Italic = True Then
             NewFontStyle = FontStyle.Regular
         Else
@@ -292,6 +296,8 @@ Public Class frmEmail
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         Dim NewFontStyle As System.Drawing.FontStyle
 
+        ' A selection of mixed fonts has no SelectionFont: it takes the control's font first.
+        If txtMessage.SelectionFont Is Nothing Then txtMessage.SelectionFont = txtMessage.Font
         If txtMessage.SelectionFont.Underline = True Then
             NewFontStyle = FontStyle.Regular
         Else
