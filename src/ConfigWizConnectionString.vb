@@ -8,7 +8,7 @@ Public Class ConfigWizConnectionString
         frmMain.Your.Server = server
         frmMain.Your.Database = database
         frmMain.Your.Save()
-        My.Settings.SetDatabase1ConnectionString("Data Source=" & server & ";Initial Catalog=" & database & ";User ID=JalroBex;Password=YOUR_DB_PASSWORD")
+        My.Settings.SetDatabase1ConnectionString(server, database)
     End Sub
 
 #Region " Event Handlers "

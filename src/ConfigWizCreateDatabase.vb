@@ -27,8 +27,11 @@ Public Class ConfigWizCreateDatabase
     ''' script in it batch by batch, split at the GO lines.
     ''' </summary>
     Private Sub CreateDatabase()
-        Dim _cs As String = "Data Source=.\JALROBEX;Initial Catalog={0};User ID=JalroBex;Password=YOUR_DB_PASSWORD"
-        Dim _cn As New SqlConnection(String.Format(_cs, "master"))
+        ' The program's login, from the Database1ConnectionString setting, on the local instance.
+        Dim _cs As New SqlConnectionStringBuilder(My.Settings.Database1ConnectionString)
+        _cs.DataSource = ".\JALROBEX"
+        _cs.InitialCatalog = "master"
+        Dim _cn As New SqlConnection(_cs.ConnectionString)
         Dim _cmd As SqlCommand
 
         _cn.Open()
@@ -37,7 +40,8 @@ Public Class ConfigWizCreateDatabase
         _cmd.ExecuteNonQuery()
         _cn.Close()
 
-        _cn = New SqlConnection(String.Format(_cs, "JalroBex"))
+        _cs.InitialCatalog = "JalroBex"
+        _cn = New SqlConnection(_cs.ConnectionString)
         _cn.Open()
         For Each _batch As String In Regex.Split(My.Resources.CreateDatabase, "^GO\r?$", RegexOptions.Multiline)
             If _batch.Trim <> "" Then

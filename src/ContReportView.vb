@@ -43,8 +43,10 @@ Public Class ContReportView
             tbLConInfo.ConnectionInfo.ServerName = frmMain.Your.Server
             tbLConInfo.ConnectionInfo.DatabaseName = frmMain.Your.Database
             tbLConInfo.ConnectionInfo.IntegratedSecurity = False
-            tbLConInfo.ConnectionInfo.UserID = "JalroBex"
-            tbLConInfo.ConnectionInfo.Password = "<db-password>"
+            ' The program's own login, from the Database1ConnectionString setting.
+            Dim csbLogin As New SqlClient.SqlConnectionStringBuilder(My.Settings.Database1ConnectionString)
+            tbLConInfo.ConnectionInfo.UserID = csbLogin.UserID
+            tbLConInfo.ConnectionInfo.Password = csbLogin.Password
 
             ' Each table is pointed at the current database, so table Calls in database Db becomes
             ' "Db.dbo.Calls".

@@ -93,7 +93,7 @@ Public Class frmMain
 
         ' Built from the saved server and database each time the form loads, so the config wizard
         ' above can fill a blank server or database before this line reads them.
-        My.Settings.SetDatabase1ConnectionString("Data Source=" & Your.Server & ";Initial Catalog=" & Your.Database & ";User ID=JalroBex;Password=YOUR_DB_PASSWORD")
+        My.Settings.SetDatabase1ConnectionString(Your.Server, Your.Database)
 
         ' Check database version.
         Select Case objWizard.CheckDatabaseVersion
