@@ -64,6 +64,14 @@ Public Class CommsJobTests
         Return id
     End Function
 
+    ' A file alone in a new folder: Mono's file dialog, clicked while it still lists a crowded folder such as
+    ' /tmp, never closes.
+    Private Shared Function NewAttachment() As String
+        Dim file = Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName, "report.txt")
+        IO.File.WriteAllText(file, "report")
+        Return file
+    End Function
+
     ' The Email tab: a line removed from the recipients gets no mail; the preview and every mail
     ' fill the placeholders; each mail sent is kept in the history.
     <Fact>
@@ -82,13 +90,12 @@ Public Class CommsJobTests
                                            Assert.Equal("2 customers", comms.Count_lbl.Text)
 
                                            ' A file chosen in the dialog is listed once; the dialog cancelled next time adds nothing.
-                                           comms.OFD.FileName = Path.GetTempFileName()
+                                           comms.OFD.FileName = NewAttachment()
                                            ProgramDriver.WhenOpens("Select file(s) to attach", Sub(dialog) ProgramDriver.Click(dialog, "Open"))
                                            ProgramDriver.WhenOpens("Select file(s) to attach", Sub(dialog) ProgramDriver.Click(dialog, "Cancel"))
                                            comms.ToolStripAddAttach.PerformClick()
-                                           ' The dialog's one form is shown again: a tick while it is hidden lets the driver answer it anew.
-                                           Threading.Thread.Sleep(100)
-                                           Application.DoEvents()
+                                           ' The dialog's one form is shown again: ticks while it is hidden let the driver answer it anew.
+                                           ProgramDriver.Wait(300)
                                            comms.ToolStripAddAttach.PerformClick()
                                            Assert.Equal({comms.OFD.FileName}, comms.lstAttachment.Items.Cast(Of String)())
                                            comms.txtSubject.Text = "News"
@@ -132,7 +139,7 @@ Public Class CommsJobTests
     ' again, after a failed send or a sent one, it carries its recipient and attachment once.
     <Fact>
     Public Sub EmailFromTheHistoryTabIsSentAndSaved()
-        Dim attachment = Path.GetTempFileName()
+        Dim attachment = NewAttachment()
         Using sink As New SmtpSink()
             ProgramDriver.Run(fixture, Sub(main)
                                            main.mvarEmail = New LorriLix.Email(True, "127.0.0.1", False, "", "", CStr(sink.Port), "helpdesk@example.com")
@@ -147,8 +154,7 @@ Public Class CommsJobTests
                                                                                                           ProgramDriver.WhenOpens("Select file(s) to attach", Sub(dialog) ProgramDriver.Click(dialog, "Open"))
                                                                                                           ProgramDriver.WhenOpens("Select file(s) to attach", Sub(dialog) ProgramDriver.Click(dialog, "Cancel"))
                                                                                                           email.ToolStripAddAttach.PerformClick()
-                                                                                                          Threading.Thread.Sleep(100)
-                                                                                                          Application.DoEvents()
+                                                                                                          ProgramDriver.Wait(300)
                                                                                                           email.ToolStripAddAttach.PerformClick()
                                                                                                           Dim closed As New TcpListener(Net.IPAddress.Loopback, 0)
                                                                                                           closed.Start()

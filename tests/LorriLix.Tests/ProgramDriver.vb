@@ -124,6 +124,15 @@ Public Module ProgramDriver
         answers.Add(New KeyValuePair(Of String, Action(Of Form))(caption, answer))
     End Sub
 
+    ' Runs the message loop for a while, so the driver's timer ticks meanwhile.
+    Public Sub Wait(milliseconds As Integer)
+        Dim until = DateTime.Now.AddMilliseconds(milliseconds)
+        Do While DateTime.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
     Public Sub Click(container As Control, buttonText As String)
         Dim button = AllControls(container).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = buttonText)
         button.PerformClick()
