@@ -140,32 +140,26 @@ Public Class CallsJobTests
                                        Dim tab = DirectCast(main.SandDockManager1.ActiveTabbedDocument, LorriLix.ContCall)
                                        main.mvarEmail = New LorriLix.Email(True, "127.0.0.1", False, "", "", "25", "")
                                        Dim told = False
-                                       ProgramDriver.WhenOpens("LorriLix", Sub(box) ProgramDriver.Click(box, "Yes"))
-                                       ProgramDriver.WhenOpens("Email Analyst?", Sub(box) ProgramDriver.Click(box, "Yes"))
-                                       ProgramDriver.WhenOpens("No Email Found", Sub(box)
-                                                                                   told = True
-                                                                                   ProgramDriver.Click(box, "OK")
-                                                                               End Sub)
-                                       DirectCast(tab.mnuReassign.DropDownItems(0), ToolStripMenuItem).DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = "Administrator").PerformClick()
-                                       Assert.True(told)
+                                       ' Administrator's address is empty; Bob's is NULL, as Add User leaves it. Each gets the message.
+                                       Dim reassignTo = Sub(reassign As ToolStripDropDownItem, analyst As String)
+                                                            told = False
+                                                            ProgramDriver.WhenOpens("LorriLix", Sub(box) ProgramDriver.Click(box, "Yes"))
+                                                            ProgramDriver.WhenOpens("Email Analyst?", Sub(box) ProgramDriver.Click(box, "Yes"))
+                                                            ProgramDriver.WhenOpens("No Email Found", Sub(box)
+                                                                                                        told = True
+                                                                                                        ProgramDriver.Click(box, "OK")
+                                                                                                    End Sub)
+                                                            DirectCast(reassign.DropDownItems(0), ToolStripMenuItem).DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = analyst).PerformClick()
+                                                            Assert.True(told)
+                                                        End Sub
+                                       reassignTo(tab.mnuReassign, "Administrator")
                                        Assert.Equal(1, Db("SELECT CallAnalystID FROM Calls"))
-                                       ' Bob's address is NULL, as Add User leaves it: the same message, from the tab and from the list.
-                                       Dim toBob = Sub(reassign As ToolStripDropDownItem)
-                                                       told = False
-                                                       ProgramDriver.WhenOpens("LorriLix", Sub(box) ProgramDriver.Click(box, "Yes"))
-                                                       ProgramDriver.WhenOpens("Email Analyst?", Sub(box) ProgramDriver.Click(box, "Yes"))
-                                                       ProgramDriver.WhenOpens("No Email Found", Sub(box)
-                                                                                                   told = True
-                                                                                                   ProgramDriver.Click(box, "OK")
-                                                                                               End Sub)
-                                                       DirectCast(reassign.DropDownItems(0), ToolStripMenuItem).DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = "Bob").PerformClick()
-                                                       Assert.True(told)
-                                                   End Sub
-                                       toBob(tab.mnuReassign)
+                                       ' Bob, from the tab and from the list.
+                                       reassignTo(tab.mnuReassign, "Bob")
                                        main.mnuCalls.PerformClick()
                                        Dim calls = DirectCast(main.SandDockManager1.ActiveTabbedDocument, LorriLix.ContCalls)
                                        calls.DataGrid_calls.Rows(0).Selected = True
-                                       toBob(calls.mnuReassign)
+                                       reassignTo(calls.mnuReassign, "Bob")
                                    End Sub)
     End Sub
 
